@@ -96,7 +96,7 @@ Module EDIFunctions
     End Function
 
     Function bdQuickFind(ByVal xConStr As String, ByVal xField As String, ByVal xValue As String, ByVal xTable As String, _
-                            ByVal xField1 As String, ByVal xValue1 As String, Optional ByVal yField As String = Nothing, Optional ByVal yField1 As String = Nothing) As String
+                            Optional ByVal xField1 As String = "", Optional ByVal xValue1 As String = "", Optional ByVal yField As String = Nothing, Optional ByVal yField1 As String = Nothing) As String
         Dim myReturnedValue As String = Nothing
         Dim myReturnedValue1 As String = Nothing
         Dim QuickReturnedValue As String = Nothing

@@ -1,3 +1,4 @@
+Option Infer Off
 Imports System.Data
 Imports System.Data.Sql
 Imports System.Data.SqlClient
@@ -21,10 +22,9 @@ Public Class Form1
         My.Forms.LoginForm1.ShowDialog()
         If My.User.IsAuthenticated Then
             Dim bOnline As Boolean = False
-            ' Deployment.CurrentVersion exists only in a ClickOnce-deployed run, so it is read
-            ' only when no debugger is attached.
+            ' Deployment.CurrentVersion exists only in a ClickOnce-deployed run.
             If System.Diagnostics.Debugger.IsAttached = False Then
-                Me.Text = Me.Text & " Version - " & My.Application.Deployment.CurrentVersion.ToString
+                If My.Application.IsNetworkDeployed Then Me.Text = Me.Text & " Version - " & My.Application.DeployedVersion()
                 bOnline = False
             Else
                 Me.Text = Me.Text & " Version - In Debug Mode"
@@ -36,16 +36,17 @@ Public Class Form1
             Me.ToolStripStatusLabel1.Text = "Guest"
             Dim ctl As Control
             ' A guest has every control disabled. Only the menu strip is re-enabled, with its
-            ' About item.
+            ' About item; settings, errors and reporting stay disabled.
             For Each ctl In Me.Controls
                 Dim s As String = ctl.GetType.ToString
                 ctl.Enabled = False
             Next
             Me.MenuStrip2.Enabled = True
-            Me.ManageSettingsToolStripMenuItem.Enabled = False
-            Me.ErrorLogToolStripMenuItem.Enabled = False
+            Me.ManageSettingsToolStripMenuItem2.Enabled = False
+            Me.ManageErrorsToolStripMenuItem1.Enabled = False
+            Me.ReportingToolStripMenuItem2.Enabled = False
             Me.AdHocFunctionsToolStripMenuItem.Enabled = False
-            Me.AboutToolStripMenuItem.Enabled = True
+            Me.AboutToolStripMenuItem2.Enabled = True
         End If
 
     End Sub
@@ -758,8 +759,8 @@ Public Class Form1
                 Next
                 Me.MenuStrip2.Enabled = True
                 Me.ManageSettingsToolStripMenuItem2.Enabled = False
-                Me.ErrorLogToolStripMenuItem.Enabled = False
-                Me.AboutToolStripMenuItem.Enabled = True
+                Me.ManageErrorsToolStripMenuItem1.Enabled = False
+                Me.AboutToolStripMenuItem2.Enabled = True
                 Me.ManageErrorsToolStripMenuItem1.Enabled = False
                 Me.AdHocFunctionsToolStripMenuItem.Enabled = False
             End If
@@ -772,8 +773,8 @@ Public Class Form1
                 Next
                 Me.MenuStrip2.Enabled = True
                 Me.ManageSettingsToolStripMenuItem2.Enabled = False
-                Me.ErrorLogToolStripMenuItem.Enabled = False
-                Me.AboutToolStripMenuItem.Enabled = True
+                Me.ManageErrorsToolStripMenuItem1.Enabled = False
+                Me.AboutToolStripMenuItem2.Enabled = True
                 Me.ManageErrorsToolStripMenuItem1.Enabled = False
                 Me.AdHocFunctionsToolStripMenuItem.Enabled = False
                 Me.ReportingToolStripMenuItem2.Enabled = False

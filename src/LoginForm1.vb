@@ -26,7 +26,7 @@ Public Class LoginForm1
             Exit Sub
         End If
         Dim thisVersion As String
-        If My.Application.IsNetworkDeployed = True Then thisVersion = My.Application.Deployment.CurrentVersion.ToString Else thisVersion = "debug"
+        If My.Application.IsNetworkDeployed = True Then thisVersion = My.Application.DeployedVersion() Else thisVersion = "debug"
         LogUserAction(My.Settings.conSTR, "renleFen Ver " & thisVersion, My.User.Name, "Login")
 
         Me.Close()
