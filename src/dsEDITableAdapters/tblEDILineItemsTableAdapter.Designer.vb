@@ -1,7 +1,94 @@
 Namespace dsEDITableAdapters
     
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
     Partial Public Class tblEDILineItemsTableAdapter
         Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -723,5 +810,649 @@ Namespace dsEDITableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_txtUpdateUser", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "txtUpdateUser", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@id", Global.System.Data.SqlDbType.BigInt, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "id", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = Global.RenleFen.My.MySettings.Default.conSTR
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT id, FK_EDIClaimInputID, txtBatchNo, txtClaimNo, nLineNo, tTariffCode, tMo"& _ 
+                "difierCode, tSurchargeCode, tNoCharge, tLabCode, tFixFee, tICD10, tICPC, tCPT, t"& _ 
+                "CDT, tOptomCode, tNappiCode, dAmtDueScheme, dAmtClaimed, dGrossPrice, dNetPrice,"& _ 
+                " dNoofDays, dNoofHours, dNoofKms, dNoofMinutes, dNoofSeconds, dNoofUnits, Tax_Pe"& _ 
+                "rc, TAX_Normal, PAT_DiscountPerc, PAT_DiscountAmt, FTX_Item, FTX_ReferringDRName"& _ 
+                ", FTX_ProcDesc, FTX_ICPCDesc, FTX_ICD10Desc, FTX_DiagnosisCodeDesc, FTX_CPTCodeD"& _ 
+                "esc, FTX_CompCodeDesc, RFF_ToothNo, RFF_TR, RFF_TN, RFF_TreatInHosp, RFF_RegNo, "& _ 
+                "RFF_RadRefNo, RFF_ReferringDR, RFF_ProcedureCode, RFF_PlaceOfService, RFF_ThirdP"& _ 
+                "arty, RFF_Maternity, RFF_DentLab, RFF_LAB, RFF_InvoiceNo, RFF_SportInj, RFF_Inju"& _ 
+                "redOnDuty, RFF_ICPC, RFF_ICDCode, RFF_DiagnosesCode, RFF_CurrentProcedTerm, RFF_"& _ 
+                "ComplaintCode, RFF_CodeList, RFF_AcuteCronic, RFF_AuthNo, txtPrevBatchNo, dteUpd"& _ 
+                "ateDate, txtUpdateUser"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   tblEDILineItems"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT id, FK_EDIClaimInputID, txtBatchNo, txtClaimNo, nLineNo, tTariffCode, tMo"& _ 
+                "difierCode, tSurchargeCode, tNoCharge, tLabCode, tFixFee, tICD10, tICPC, tCPT, t"& _ 
+                "CDT, tOptomCode, tNappiCode, dAmtDueScheme, dAmtClaimed, dGrossPrice, dNetPrice,"& _ 
+                " dNoofDays, dNoofHours, dNoofKms, dNoofMinutes, dNoofSeconds, dNoofUnits, Tax_Pe"& _ 
+                "rc, TAX_Normal, PAT_DiscountPerc, PAT_DiscountAmt, FTX_Item, FTX_ReferringDRName"& _ 
+                ", FTX_ProcDesc, FTX_ICPCDesc, FTX_ICD10Desc, FTX_DiagnosisCodeDesc, FTX_CPTCodeD"& _ 
+                "esc, FTX_CompCodeDesc, RFF_ToothNo, RFF_TR, RFF_TN, RFF_TreatInHosp, RFF_RegNo, "& _ 
+                "RFF_RadRefNo, RFF_ReferringDR, RFF_ProcedureCode, RFF_PlaceOfService, RFF_ThirdP"& _ 
+                "arty, RFF_Maternity, RFF_DentLab, RFF_LAB, RFF_InvoiceNo, RFF_SportInj, RFF_Inju"& _ 
+                "redOnDuty, RFF_ICPC, RFF_ICDCode, RFF_DiagnosesCode, RFF_CurrentProcedTerm, RFF_"& _ 
+                "ComplaintCode, RFF_CodeList, RFF_AcuteCronic, RFF_AuthNo, txtPrevBatchNo, dteUpd"& _ 
+                "ateDate, txtUpdateUser"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   tblEDILineItems"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE  (tModifierCode IS NOT NULL) AND (txtBatchNo IN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"           (SELECT txtBatchNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            FROM   EDIClaimInput"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            WHERE  (txtStatus IS NULL)))"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsEDI.tblEDILineItemsDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As dsEDI.tblEDILineItemsDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As dsEDI.tblEDILineItemsDataTable = New dsEDI.tblEDILineItemsDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByModifierClaimsOnly(ByVal dataTable As dsEDI.tblEDILineItemsDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As dsEDI.tblEDILineItemsDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataSet As dsEDI) As Integer
+            Return Me.Adapter.Update(dataSet, "tblEDILineItems")
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+        Public Overloads Overridable Function Delete( _
+                    ByVal Original_id As Long, _
+                    ByVal Original_FK_EDIClaimInputID As Long, _
+                    ByVal Original_txtBatchNo As String, _
+                    ByVal Original_txtClaimNo As String, _
+                    ByVal Original_nLineNo As Global.System.Nullable(Of Short), _
+                    ByVal Original_tTariffCode As String, _
+                    ByVal Original_tModifierCode As String, _
+                    ByVal Original_tSurchargeCode As String, _
+                    ByVal Original_tNoCharge As String, _
+                    ByVal Original_tLabCode As String, _
+                    ByVal Original_tFixFee As String, _
+                    ByVal Original_tICD10 As String, _
+                    ByVal Original_tICPC As String, _
+                    ByVal Original_tCPT As String, _
+                    ByVal Original_tCDT As String, _
+                    ByVal Original_tOptomCode As String, _
+                    ByVal Original_tNappiCode As String, _
+                    ByVal Original_dAmtDueScheme As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_dAmtClaimed As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_dGrossPrice As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_dNetPrice As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_dNoofDays As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_dNoofHours As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_dNoofKms As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_dNoofMinutes As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_dNoofSeconds As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_dNoofUnits As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_Tax_Perc As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_TAX_Normal As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_PAT_DiscountPerc As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_PAT_DiscountAmt As Global.System.Nullable(Of Decimal), _
+                    ByVal Original_FTX_Item As String, _
+                    ByVal Original_FTX_ReferringDRName As String, _
+                    ByVal Original_FTX_ProcDesc As String, _
+                    ByVal Original_FTX_ICPCDesc As String, _
+                    ByVal Original_FTX_ICD10Desc As String, _
+                    ByVal Original_FTX_DiagnosisCodeDesc As String, _
+                    ByVal Original_FTX_CPTCodeDesc As String, _
+                    ByVal Original_FTX_CompCodeDesc As String, _
+                    ByVal Original_RFF_ToothNo As String, _
+                    ByVal Original_RFF_TR As String, _
+                    ByVal Original_RFF_TN As String, _
+                    ByVal Original_RFF_TreatInHosp As String, _
+                    ByVal Original_RFF_RegNo As String, _
+                    ByVal Original_RFF_RadRefNo As String, _
+                    ByVal Original_RFF_ReferringDR As String, _
+                    ByVal Original_RFF_ProcedureCode As String, _
+                    ByVal Original_RFF_PlaceOfService As String, _
+                    ByVal Original_RFF_ThirdParty As String, _
+                    ByVal Original_RFF_Maternity As String, _
+                    ByVal Original_RFF_DentLab As String, _
+                    ByVal Original_RFF_LAB As String, _
+                    ByVal Original_RFF_InvoiceNo As String, _
+                    ByVal Original_RFF_SportInj As String, _
+                    ByVal Original_RFF_InjuredOnDuty As String, _
+                    ByVal Original_RFF_ICPC As String, _
+                    ByVal Original_RFF_ICDCode As String, _
+                    ByVal Original_RFF_DiagnosesCode As String, _
+                    ByVal Original_RFF_CurrentProcedTerm As String, _
+                    ByVal Original_RFF_ComplaintCode As String, _
+                    ByVal Original_RFF_CodeList As String, _
+                    ByVal Original_RFF_AcuteCronic As String, _
+                    ByVal Original_RFF_AuthNo As String, _
+                    ByVal Original_txtPrevBatchNo As String, _
+                    ByVal Original_dteUpdateDate As Global.System.Nullable(Of Date), _
+                    ByVal Original_txtUpdateUser As String) As Integer
+            Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_id,Long)
+            Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_FK_EDIClaimInputID,Long)
+            If (Original_txtBatchNo Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(3).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(3).Value = CType(Original_txtBatchNo,String)
+            End If
+            If (Original_txtClaimNo Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(4).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(5).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(4).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(Original_txtClaimNo,String)
+            End If
+            If (Original_nLineNo.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(6).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(7).Value = CType(Original_nLineNo.Value,Short)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(6).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(7).Value = Global.System.DBNull.Value
+            End If
+            If (Original_tTariffCode Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(8).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(9).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(8).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(9).Value = CType(Original_tTariffCode,String)
+            End If
+            If (Original_tModifierCode Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(10).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(11).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(10).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(11).Value = CType(Original_tModifierCode,String)
+            End If
+            If (Original_tSurchargeCode Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(12).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(13).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(12).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(13).Value = CType(Original_tSurchargeCode,String)
+            End If
+            If (Original_tNoCharge Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(14).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(15).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(14).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(15).Value = CType(Original_tNoCharge,String)
+            End If
+            If (Original_tLabCode Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(16).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(17).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(16).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(17).Value = CType(Original_tLabCode,String)
+            End If
+            If (Original_tFixFee Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(18).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(19).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(18).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(19).Value = CType(Original_tFixFee,String)
+            End If
+            If (Original_tICD10 Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(20).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(21).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(20).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(21).Value = CType(Original_tICD10,String)
+            End If
+            If (Original_tICPC Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(22).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(23).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(22).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(23).Value = CType(Original_tICPC,String)
+            End If
+            If (Original_tCPT Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(24).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(25).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(24).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(25).Value = CType(Original_tCPT,String)
+            End If
+            If (Original_tCDT Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(26).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(27).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(26).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(27).Value = CType(Original_tCDT,String)
+            End If
+            If (Original_tOptomCode Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(28).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(29).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(28).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(29).Value = CType(Original_tOptomCode,String)
+            End If
+            If (Original_tNappiCode Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(30).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(31).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(30).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(31).Value = CType(Original_tNappiCode,String)
+            End If
+            If (Original_dAmtDueScheme.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(32).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(33).Value = CType(Original_dAmtDueScheme.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(32).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(33).Value = Global.System.DBNull.Value
+            End If
+            If (Original_dAmtClaimed.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(34).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(35).Value = CType(Original_dAmtClaimed.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(34).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(35).Value = Global.System.DBNull.Value
+            End If
+            If (Original_dGrossPrice.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(36).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(37).Value = CType(Original_dGrossPrice.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(36).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(37).Value = Global.System.DBNull.Value
+            End If
+            If (Original_dNetPrice.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(38).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(39).Value = CType(Original_dNetPrice.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(38).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(39).Value = Global.System.DBNull.Value
+            End If
+            If (Original_dNoofDays.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(40).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(41).Value = CType(Original_dNoofDays.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(40).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(41).Value = Global.System.DBNull.Value
+            End If
+            If (Original_dNoofHours.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(42).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(43).Value = CType(Original_dNoofHours.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(42).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(43).Value = Global.System.DBNull.Value
+            End If
+            If (Original_dNoofKms.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(44).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(45).Value = CType(Original_dNoofKms.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(44).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(45).Value = Global.System.DBNull.Value
+            End If
+            If (Original_dNoofMinutes.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(46).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(47).Value = CType(Original_dNoofMinutes.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(46).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(47).Value = Global.System.DBNull.Value
+            End If
+            If (Original_dNoofSeconds.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(48).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(49).Value = CType(Original_dNoofSeconds.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(48).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(49).Value = Global.System.DBNull.Value
+            End If
+            If (Original_dNoofUnits.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(50).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(51).Value = CType(Original_dNoofUnits.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(50).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(51).Value = Global.System.DBNull.Value
+            End If
+            If (Original_Tax_Perc.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(52).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(53).Value = CType(Original_Tax_Perc.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(52).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(53).Value = Global.System.DBNull.Value
+            End If
+            If (Original_TAX_Normal.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(54).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(55).Value = CType(Original_TAX_Normal.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(54).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(55).Value = Global.System.DBNull.Value
+            End If
+            If (Original_PAT_DiscountPerc.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(56).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(57).Value = CType(Original_PAT_DiscountPerc.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(56).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(57).Value = Global.System.DBNull.Value
+            End If
+            If (Original_PAT_DiscountAmt.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(58).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(59).Value = CType(Original_PAT_DiscountAmt.Value,Decimal)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(58).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(59).Value = Global.System.DBNull.Value
+            End If
+            If (Original_FTX_Item Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(60).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(61).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(60).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(61).Value = CType(Original_FTX_Item,String)
+            End If
+            If (Original_FTX_ReferringDRName Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(62).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(63).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(62).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(63).Value = CType(Original_FTX_ReferringDRName,String)
+            End If
+            If (Original_FTX_ProcDesc Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(64).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(65).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(64).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(65).Value = CType(Original_FTX_ProcDesc,String)
+            End If
+            If (Original_FTX_ICPCDesc Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(66).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(67).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(66).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(67).Value = CType(Original_FTX_ICPCDesc,String)
+            End If
+            If (Original_FTX_ICD10Desc Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(68).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(69).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(68).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(69).Value = CType(Original_FTX_ICD10Desc,String)
+            End If
+            If (Original_FTX_DiagnosisCodeDesc Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(70).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(71).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(70).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(71).Value = CType(Original_FTX_DiagnosisCodeDesc,String)
+            End If
+            If (Original_FTX_CPTCodeDesc Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(72).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(73).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(72).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(73).Value = CType(Original_FTX_CPTCodeDesc,String)
+            End If
+            If (Original_FTX_CompCodeDesc Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(74).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(75).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(74).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(75).Value = CType(Original_FTX_CompCodeDesc,String)
+            End If
+            If (Original_RFF_ToothNo Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(76).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(77).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(76).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(77).Value = CType(Original_RFF_ToothNo,String)
+            End If
+            If (Original_RFF_TR Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(78).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(79).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(78).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(79).Value = CType(Original_RFF_TR,String)
+            End If
+            If (Original_RFF_TN Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(80).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(81).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(80).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(81).Value = CType(Original_RFF_TN,String)
+            End If
+            If (Original_RFF_TreatInHosp Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(82).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(83).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(82).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(83).Value = CType(Original_RFF_TreatInHosp,String)
+            End If
+            If (Original_RFF_RegNo Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(84).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(85).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(84).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(85).Value = CType(Original_RFF_RegNo,String)
+            End If
+            If (Original_RFF_RadRefNo Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(86).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(87).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(86).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(87).Value = CType(Original_RFF_RadRefNo,String)
+            End If
+            If (Original_RFF_ReferringDR Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(88).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(89).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(88).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(89).Value = CType(Original_RFF_ReferringDR,String)
+            End If
+            If (Original_RFF_ProcedureCode Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(90).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(91).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(90).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(91).Value = CType(Original_RFF_ProcedureCode,String)
+            End If
+            If (Original_RFF_PlaceOfService Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(92).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(93).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(92).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(93).Value = CType(Original_RFF_PlaceOfService,String)
+            End If
+            If (Original_RFF_ThirdParty Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(94).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(95).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(94).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(95).Value = CType(Original_RFF_ThirdParty,String)
+            End If
+            If (Original_RFF_Maternity Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(96).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(97).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(96).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(97).Value = CType(Original_RFF_Maternity,String)
+            End If
+            If (Original_RFF_DentLab Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(98).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(99).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(98).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(99).Value = CType(Original_RFF_DentLab,String)
+            End If
+            If (Original_RFF_LAB Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(100).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(101).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(100).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(101).Value = CType(Original_RFF_LAB,String)
+            End If
+            If (Original_RFF_InvoiceNo Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(102).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(103).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(102).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(103).Value = CType(Original_RFF_InvoiceNo,String)
+            End If
+            If (Original_RFF_SportInj Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(104).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(105).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(104).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(105).Value = CType(Original_RFF_SportInj,String)
+            End If
+            If (Original_RFF_InjuredOnDuty Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(106).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(107).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(106).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(107).Value = CType(Original_RFF_InjuredOnDuty,String)
+            End If
+            If (Original_RFF_ICPC Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(108).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(109).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(108).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(109).Value = CType(Original_RFF_ICPC,String)
+            End If
+            If (Original_RFF_ICDCode Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(110).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(111).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(110).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(111).Value = CType(Original_RFF_ICDCode,String)
+            End If
+            If (Original_RFF_DiagnosesCode Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(112).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(113).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(112).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(113).Value = CType(Original_RFF_DiagnosesCode,String)
+            End If
+            If (Original_RFF_CurrentProcedTerm Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(114).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(115).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(114).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(115).Value = CType(Original_RFF_CurrentProcedTerm,String)
+            End If
+            If (Original_RFF_ComplaintCode Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(116).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(117).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(116).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(117).Value = CType(Original_RFF_ComplaintCode,String)
+            End If
+            If (Original_RFF_CodeList Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(118).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(119).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(118).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(119).Value = CType(Original_RFF_CodeList,String)
+            End If
+            If (Original_RFF_AcuteCronic Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(120).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(121).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(120).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(121).Value = CType(Original_RFF_AcuteCronic,String)
+            End If
+            If (Original_RFF_AuthNo Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(122).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(123).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(122).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(123).Value = CType(Original_RFF_AuthNo,String)
+            End If
+            If (Original_txtPrevBatchNo Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(124).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(125).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(124).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(125).Value = CType(Original_txtPrevBatchNo,String)
+            End If
+            If (Original_dteUpdateDate.HasValue = true) Then
+                Me.Adapter.DeleteCommand.Parameters(126).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(127).Value = CType(Original_dteUpdateDate.Value,Date)
+            Else
+                Me.Adapter.DeleteCommand.Parameters(126).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(127).Value = Global.System.DBNull.Value
+            End If
+            If (Original_txtUpdateUser Is Nothing) Then
+                Me.Adapter.DeleteCommand.Parameters(128).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(129).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.DeleteCommand.Parameters(128).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(129).Value = CType(Original_txtUpdateUser,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+            If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.DeleteCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.DeleteCommand.Connection.Close
+                End If
+            End Try
+        End Function
     End Class
 End Namespace
