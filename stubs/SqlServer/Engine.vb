@@ -789,7 +789,7 @@ Public Class Session
 
     ' sp_executesql: the statement with its parameters as variables.
     Public Sub ExecuteSql(stmt As String, ps As List(Of RpcParam))
-        Dim saved = (Vars, VarTypes)
+        Dim saved = (Vars, VarTypes, FmtOnly, Browse)
         Vars = New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         VarTypes = New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         For Each p In ps
@@ -804,7 +804,8 @@ Public Class Session
             Next
         Finally
             InProc -= 1
-            Vars = saved.Item1 : VarTypes = saved.Item2
+            ' As in SQL Server, SET options made inside sp_executesql end with the call.
+            Vars = saved.Item1 : VarTypes = saved.Item2 : FmtOnly = saved.Item3 : Browse = saved.Item4
         End Try
     End Sub
 
