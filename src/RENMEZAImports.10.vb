@@ -355,7 +355,7 @@ Partial Public Class RENMEZAImports
 
         Try
             xSystem = "DATABASESERVER"
-            Dim strConn As Object = "Data Source=DATABASESERVER;Initial Catalog=RenleFen;Integrated Security=True"
+            Dim strConn As Object = My.Settings.conSTR
 
             ' Unlike the other machine checks, this one does not use ToUpper, so the name has to
             ' match in exact case.

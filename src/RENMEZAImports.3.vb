@@ -274,9 +274,7 @@ Partial Public Class RENMEZAImports
                     End If
                     If xCICSI = "S" And String.IsNullOrEmpty(xCodType) Then
                         xCodType = copyDataSet.Tables("Procedures").Rows(ImRow)("CPT-Code")
-                    End If
-
-                    If xCICSI = "S" And Not String.IsNullOrEmpty(xCodType) Then
+                    ElseIf xCICSI = "S" And Not String.IsNullOrEmpty(xCodType) Then
                         If String.IsNullOrEmpty(xOptions) Then
                             xOptions = copyDataSet.Tables("Procedures").Rows(ImRow)("CPT-Code")
                         Else
@@ -309,7 +307,7 @@ Partial Public Class RENMEZAImports
 
                 For ImRow = 0 To xRef - 1
                     Select Case xCols
-                        Case 3 And xBenefit.Columns(0).ColumnName = "TARIFF-FROM"
+                        Case 3 And xBenefit.Columns(0).ColumnName.ToUpper = "TARIFF-FROM"
                             strBenSQL = strBenSQL & "Insert into tblAuthAdd Values('GetID','Ben'," & "0,0,0,0,0,@BenFrom" & ImRow & ",@BenTo" & ImRow & "); "
                             xBenCmd.Parameters.AddWithValue("@BenFrom" & ImRow, copyDataSet.Tables("Benefit").Rows(ImRow)("Tariff-From"))
                             xBenCmd.Parameters.AddWithValue("@BenTo" & ImRow, copyDataSet.Tables("Benefit").Rows(ImRow)("Tariff-To"))

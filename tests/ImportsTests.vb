@@ -1,0 +1,294 @@
+''' <summary>
+''' Jobs of issue 10: FTP downloads and the BHF import, the member, orthodontic and pre-authorisation imports,
+''' the Manage Settings screens, Reporting and About, each run through the program's own handlers.
+''' </summary>
+Public Class ImportsTests
+    Private Shared ReadOnly Rnd As New Random()
+    Private Shared ReadOnly AnyPublic As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
+    Public Sub New()
+        TestSetup.Init()
+        SignIn("admin", "renlefen")
+        Dialogs.Reset()
+    End Sub
+
+    Private Shared Sub Click(target As Object, handler As String)
+        target.GetType.GetMethod(handler, AnyPublic).Invoke(target, {Nothing, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Unique(digits As Integer) As String
+        Return CStr(Rnd.Next(CInt(10 ^ (digits - 1)), CInt(10 ^ digits) - 1))
+    End Function
+
+    ''' <summary>Puts one text file in a zip in the import folder, as the member, ortho and auth files arrive.</summary>
+    Private Shared Function MakeZip(zipName As String, entryName As String, content As String) As String
+        Dim xPath As String = RenleFen.My.MySettings.Default.strRENMEZAImpDir & zipName
+        Using zip As New Ionic.Zip.ZipFile()
+            zip.AddEntry(entryName, content)
+            zip.Save(xPath)
+        End Using
+        Return xPath
+    End Function
+
+    ''' <summary>A member with one dependant row each, as lstMemberDependant finds them; returns {scheme header id, detail ids…}.</summary>
+    Private Shared Function AddMember(memNo As String, fund As String, schemeID As Integer, surname As String, first As String, ParamArray deps() As Object) As Integer()
+        Dim ids As New List(Of Integer)
+        Sql(ConClaims, "Insert into tblMemScheme (FK_SchemeID, tMemNumber, tMM_Surname, tMM_Name, tMM_Initials, tStatus, tFund) Values (@p0, @p1, @p2, @p3, @p4, 'Cur', @p5)", schemeID, memNo, surname, first, first.Substring(0, 1), fund)
+        ids.Add(CInt(Scalar(ConClaims, "Select max(id) from tblMemScheme where tMemNumber = @p0", memNo)))
+        For i = 0 To deps.Length - 1 Step 5
+            Sql(ConClaims, "Insert into tblMemDetails (FK_MemberID, nDepID, tMemType, tSurname, tNames, tInitials, dDOB, tSchemeStatus, tIDNo) Values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)",
+                ids(0), deps(i), deps(i + 1), surname, deps(i + 2), CStr(deps(i + 2)).Substring(0, 1), #3/12/1987#, deps(i + 3), deps(i + 4))
+            ids.Add(CInt(Scalar(ConClaims, "Select max(id) from tblMemDetails where FK_MemberID = @p0", ids(0))))
+        Next
+        Return ids.ToArray
+    End Function
+
+    Private Shared Function FtpRow(xType As String) As DataRow
+        Return Table(ConSTR, "Select * from tblFTPDetails where Type = @p0", xType).Rows(0)
+    End Function
+
+    Private Shared Function FtpUri(dr As DataRow, folder As String, name As String) As String
+        Return "ftp://" & dr("FTPServer") & ":" & dr("FTPPort") & "/" & CStr(dr(folder)).Trim("/"c) & "/" & name
+    End Function
+
+    <Fact>
+    Public Sub ReadFtpDirectoryAndBhfUpdateDownloadThenImportBhfFillsTblMHCP()
+        Dim xPrac As String = "9" & Unique(6)
+        Dim f As RenleFen.Form1 = RenleFen.My.MyProject.Forms.Form1
+        For Each xCase In {New With {.Type = "Switch", .Handler = "Button2_Click", .Body = "UNA:+.? 'UNB+UNOA:1'"},
+                           New With {.Type = "BHF", .Handler = "GetDailyBHFUpdateToolStripMenuItem_Click", .Body = xPrac & "|" & xPrac & "|010|Dr|AB|Tester|Tester Dental|Active"}}
+            Dim dr As DataRow = FtpRow(xCase.Type)
+            Dim xName As String = "RF" & xCase.Type & Unique(8) & ".txt"
+            Directory.CreateDirectory(dr("BackupFolder"))
+            Using wc As New Net.WebClient With {.Credentials = New Net.NetworkCredential(dr("FTPUser").ToString, dr("FTPPassword").ToString)}
+                wc.UploadData(FtpUri(dr, "FTPFolder", xName), Text.Encoding.ASCII.GetBytes(xCase.Body))
+                Click(f, xCase.Handler)
+                Assert.Equal(xCase.Body, File.ReadAllText(dr("SaveFolder") & xName))
+                Dim del As Net.FtpWebRequest = Net.WebRequest.Create(FtpUri(dr, "FTPFolder", xName))
+                del.Credentials = wc.Credentials
+                del.Method = Net.WebRequestMethods.Ftp.DeleteFile
+                del.GetResponse().Close()
+            End Using
+            If xCase.Type = "Switch" Then File.Delete(dr("SaveFolder") & xName)
+        Next
+
+        Click(f, "ImportBHFFilesToolStripMenuItem_Click")
+        Dim mhcp As DataTable = Table(ConClaims, "Select tPracticeName, tStatus from tblMHCP where nPracNo = @p0", xPrac)
+        Assert.Equal("Tester Dental", mhcp.Rows(0)("tPracticeName"))
+        Assert.Empty(Dialogs.Messages)
+    End Sub
+
+    ''' <summary>
+    ''' One file with a new member (N), a surname change with a new child (A), a member missing from the file (C),
+    ''' a dependant back after leaving (R) and a spouse leaving the scheme (L).
+    ''' </summary>
+    <Fact>
+    Public Sub ImportMembersAddsChangesResignsAndReinstates()
+        Sql(ConClaims, "Delete from tblMemDetails where FK_MemberID in (Select id from tblMemScheme where tFund = 'Topmed')")
+        Sql(ConClaims, "Delete from tblMemScheme where tFund = 'Topmed'")
+        Dim xPolicy As String = "TP" & Unique(6)
+        Sql(ConClaims, "Insert into tblSchemeTable (tSchemeCode, tSchemeName, tOption) Values ('TM', 'Topmed test', @p0)", xPolicy)
+        Dim xScheme As Integer = CInt(Scalar(ConClaims, "Select id from tblSchemeTable where tOption = @p0", xPolicy))
+        Dim b As Integer = CInt(Unique(5)) * 10
+        Dim mL As String = CStr(b + 1), mR As String = CStr(b + 2), mA As String = CStr(b + 3), mN As String = CStr(b + 4), mC As String = CStr(b + 5)
+        Dim idA = AddMember(mA, "Topmed", xScheme, "Smith", "John", 0, "Main", "John", "Active", "7001015000081", 1, "Spouse", "Mary", "Active", "7201015000082")
+        Dim idC = AddMember(mC, "Topmed", xScheme, "Gone", "Peter", 0, "Main", "Peter", "Active", "6501015000083")
+        Dim idR = AddMember(mR, "Topmed", xScheme, "Back", "Rita", 0, "Main", "Rita", "Left", "6801015000084")
+        Dim idL = AddMember(mL, "Topmed", xScheme, "Leaver", "Lee", 0, "Main", "Lee", "Active", "6901015000085", 1, "Spouse", "Lia", "Active", "7101015000086")
+
+        Dim lines As New List(Of String)
+        For Each x As String() In {New String() {mN, "0", "Nora", "New", "F", "H", "CURRENT", "7501015000087"}, New String() {mN, "1", "Ned", "New", "M", "S", "CURRENT", "7601015000088"},
+                       New String() {mA, "0", "John", "Smyth", "M", "H", "CURRENT", "7001015000081"}, New String() {mA, "1", "Mary", "Smyth", "F", "S", "CURRENT", "7201015000082"},
+                       New String() {mA, "2", "Tom", "Smyth", "M", "D", "CURRENT", "9501015000089"}, New String() {mR, "0", "Rita", "Back", "F", "H", "CURRENT", "6801015000084"},
+                       New String() {mL, "0", "Lee", "Leaver", "M", "H", "CURRENT", "6901015000085"}, New String() {mL, "1", "Lia", "Leaver", "F", "S", "LEFT SCHEME", "7101015000086"}}
+            lines.Add(String.Join(",", {"466", "Topmed", xPolicy, "01", x(0), x(1), "Mr", "2024-05-31", x(2), "", x(3), "12-Mar-87", x(2).Substring(0, 1), x(7),
+                                        "E", x(4), x(5), "", "2020-01-01", "2020-01-01", x(6), "2024-01-01", "2020-01-01", "", ""}))
+        Next
+        lines.Add("END")
+        Dim xZip As String = "CON466B_TOPMED_" & Unique(6)
+        MakeZip(xZip & ".zip", xZip & ".dat", String.Join(vbCrLf, lines) & vbCrLf)
+
+        Click(RenleFen.My.MyProject.Forms.Form1, "Button8_Click")
+
+        Assert.Equal({"Update completed normally"}, Dialogs.Messages.ToArray)
+        Dim hdr = Function(m As String) Table(ConClaims, "Select * from tblMemScheme where tMemNumber = @p0 and tFund = 'Topmed' order by id", m)
+        Dim dep = Function(m As String) Table(ConClaims, "Select d.* from tblMemDetails d inner join tblMemScheme s on s.id = d.FK_MemberID where s.tMemNumber = @p0 and s.tFund = 'Topmed' order by d.nDepID, d.id", m)
+        Assert.Equal("Cur", hdr(mN).Rows(0)("tStatus"))
+        Assert.Equal({"Main|New|Active", "Spouse|New|Active"}, dep(mN).Rows.Cast(Of DataRow).Select(Function(r) r("tMemType") & "|" & r("tSurname") & "|" & r("tSchemeStatus")).ToArray)
+        Assert.Equal("Smyth", hdr(mA).Rows(0)("tMM_Surname"))
+        Assert.Equal({"Smyth|Active", "Smyth|Active", "Smyth|Active"}, dep(mA).Rows.Cast(Of DataRow).Select(Function(r) r("tSurname") & "|" & r("tSchemeStatus")).ToArray)
+        Assert.Equal("Res", hdr(mC).Rows(0)("tStatus"))
+        Assert.Equal("Left", dep(mC).Rows(0)("tSchemeStatus"))
+        Assert.Equal({"Active", "R"}, {dep(mR).Rows(0)("tSchemeStatus"), dep(mR).Rows(0)("tFlag1")})
+        Assert.Equal({"Active|", "Left|X"}, dep(mL).Rows.Cast(Of DataRow).Select(Function(r) r("tSchemeStatus") & "|" & r("tFlag1").ToString).ToArray)
+        Assert.Equal(8, CInt(Scalar(ConClaims, "Select count(*) from tmpMemberList where Policy = @p0", xPolicy)))
+        Dim imp As String = RenleFen.My.MySettings.Default.strRENMEZAImpDir
+        Assert.True(File.Exists(FtpRow("Mem")("BackupFolder") & xZip & ".zip"))
+        Assert.False(File.Exists(imp & xZip & ".zip") Or File.Exists(imp & xZip & ".dat"))
+        File.Delete(FtpRow("Mem")("BackupFolder") & xZip & ".zip")
+    End Sub
+
+    <Fact>
+    Public Sub ImportOrthodonticAuthorisationsWritesOneRowPerTariff()
+        Dim xMem As String = "8" & Unique(7), xPrac As String = "8" & Unique(6), xAgree As String = "OA" & Unique(6)
+        Dim ids = AddMember(xMem, Nothing, 1, "Brace", "Bea", 0, "Main", "Bea", "Active", "8001015000081")
+        Sql(ConClaims, "Insert into tblMHCP (nPracNo, tPracticeName) Values (@p0, 'Ortho Practice')", xPrac)
+        Dim xml As String = "<Orthodontics><Agreement><Agreement-Number>" & xAgree & "</Agreement-Number><Member-Number>" & xMem &
+            "</Member-Number><Dependant-Number>0</Dependant-Number><Practice>" & xPrac & "</Practice><Partner>1</Partner><Quote-Date>2024-02-01</Quote-Date>" &
+            "<Tariff-Details><Tariff-Detail><Tariff>8840</Tariff><Accept-Full>12000</Accept-Full><Accept-Initial>2000</Accept-Initial><Accept-Monthly>500</Accept-Monthly></Tariff-Detail>" &
+            "<Tariff-Detail><Tariff>8841</Tariff><Accept-Full>900</Accept-Full><Accept-Initial>900</Accept-Initial><Accept-Monthly>0</Accept-Monthly></Tariff-Detail></Tariff-Details></Agreement></Orthodontics>"
+        Dim xName As String = "ORTHO" & Unique(6)
+        MakeZip(xName & ".zip", xName & ".xml", xml)
+
+        Click(RenleFen.My.MyProject.Forms.Form1, "Button9_Click")
+
+        Assert.Empty(Dialogs.Messages)
+        Dim rows As DataTable = Table(ConClaims, "Select * from tblMemOrthodontics where tAuth = @p0 order by tTariff", xAgree)
+        Assert.Equal({"8840", "8841"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("tTariff"))).ToArray)
+        Assert.Equal({ids(0), ids(1), 20}, {CInt(rows.Rows(0)("FK_MemberID")), CInt(rows.Rows(0)("FK_DependantID")), CInt(rows.Rows(0)("nNoPayments"))})
+        Assert.Equal(12000D, CDec(rows.Rows(0)("nAccFull")))
+        Assert.True(File.Exists(RenleFen.My.MySettings.Default.strRENMEZABackupDir & xName & ".zip"))
+        Assert.False(File.Exists(RenleFen.My.MySettings.Default.strRENMEZAImpDir & xName & ".xml"))
+    End Sub
+
+    ''' <summary>Two secondary procedure codes and two benefit ranges: each is stored once, nothing asked.</summary>
+    <Fact>
+    Public Sub ImportPreAuthorisationsWritesAuthoritySupplierAndBenefitRows()
+        Dim xMem As String = "7" & Unique(7), xAuth As String = "PA" & Unique(6)
+        Dim ids = AddMember(xMem, Nothing, 1, "Auth", "Ann", 0, "Main", "Ann", "Active", "8101015000081")
+        Dim xml As String = "<Authorisations><Authorisation><Auth-Number>" & xAuth & "</Auth-Number><Member-Number>" & xMem & "</Member-Number>" &
+            "<Dependent-Number>0</Dependent-Number><Type>Dental</Type><Status>Approved</Status><Start-Date>2024-03-01</Start-Date><End-Date>2024-09-30</End-Date>" &
+            "<Suppliers-Details><Supplier><Practice>0123456</Practice><Partner>1</Partner><Role>A</Role></Supplier><Supplier><Practice>0654321</Practice><Partner>2</Partner><Role>R</Role></Supplier></Suppliers-Details>" &
+            "<Diagnoses><ICD-Code Type=""P"">K02.1</ICD-Code></Diagnoses>" &
+            "<Procedures><Type>P</Type><CPT-Code>8101</CPT-Code></Procedures><Procedures><Type>S</Type><CPT-Code>8102</CPT-Code></Procedures><Procedures><Type>S</Type><CPT-Code>8103</CPT-Code></Procedures>" &
+            "<Benefit-Details><Benefit><Tariff-From>8101</Tariff-From><Tariff-To>8199</Tariff-To></Benefit><Benefit><Tariff-From>8301</Tariff-From><Tariff-To>8399</Tariff-To></Benefit></Benefit-Details>" &
+            "</Authorisation></Authorisations>"
+        Dim xName As String = "Auth" & Unique(7)
+        MakeZip(xName & ".zip", xName & ".xml", xml)
+
+        Click(RenleFen.My.MyProject.Forms.Form1, "Button13_Click")
+
+        Assert.Empty(Dialogs.Messages)
+        Dim auth As DataRow = Table(ConClaims, "Select * from tblAuthority where tAuthNo = @p0", xAuth).Rows(0)
+        Assert.Equal({ids(0), ids(1)}, {CInt(auth("FK_MemberID")), CInt(auth("FK_DependantID"))})
+        Assert.Equal({"0123456", "0654321", "K02.1", "8101", "8102", "8103", "Approved"},
+                     {auth("tPracPrimary"), auth("tPracSecondary"), auth("tICDPrimary"), auth("tCPTPrimary"), auth("tCPTSecondary"), auth("tCPTOther"), auth("tStatus")})
+        Dim add As DataTable = Table(ConClaims, "Select * from tblAuthAdd where FK_AuthorityID = @p0 order by id", auth("id"))
+        Assert.Equal({"Sup|0123456|A|", "Sup|0654321|R|", "Ben|0|0|8101", "Ben|0|0|8301"},
+                     add.Rows.Cast(Of DataRow).Select(Function(r) r("tType") & "|" & r("tPracNo") & "|" & r("tRole") & "|" & If(r("tType") = "Ben", r("tTariffFrom"), "")).ToArray)
+        Assert.True(File.Exists(RenleFen.My.MySettings.Default.strRENMEZABackupDir & xName & ".zip"))
+    End Sub
+
+    Private Shared Function OpenChild(Of T As Form)(settings As RenleFen.frmManageSettings, handler As String) As T
+        Click(settings, handler)
+        Return settings.MdiChildren.OfType(Of T).Last
+    End Function
+
+    <Fact>
+    Public Sub SendTestEmailMailsTheLocalSmtpServerAndSendsNothingWithoutAMailType()
+        Dim settings As New RenleFen.frmManageSettings
+        settings.Show()
+        For Each xChoose In {True, False}
+            Dim xTo As String = "test" & Unique(8) & "@renlefen.example"
+            Dialogs.OnModal = Sub(frm)
+                                  Dim dia As RenleFen.diaTestEmail = frm
+                                  dia.ComboBox1.SelectedIndex = If(xChoose, dia.ComboBox1.FindStringExact("ServerMail"), -1)
+                                  dia.TextBox1.Text = xTo
+                                  dia.RichTextBox1.Text = "Body of " & xTo
+                                  dia.OK_Button.PerformClick()
+                              End Sub
+            Click(settings, "SendTestEmailToolStripMenuItem_Click")
+            Assert.Empty(Dialogs.Messages)
+            Dim mails = Directory.GetFiles("/tmp/renlefen/mail", "*", SearchOption.AllDirectories).Where(Function(p) File.ReadAllText(p).Contains(xTo)).ToList
+            Assert.Equal(If(xChoose, 1, 0), mails.Count)
+            If xChoose Then Assert.Contains("Subject: Test Email", File.ReadAllText(mails(0)))
+            If xChoose Then Assert.Contains("Body of " & xTo, File.ReadAllText(mails(0)))
+        Next
+        settings.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UserCreatedAndChangedInFrmUserNewLogsInWithItsRole()
+        Dim settings As New RenleFen.frmManageSettings
+        settings.Show()
+        Dim xUser As String = "u" & Unique(8)
+        Dim create = OpenChild(Of RenleFen.frmUserNew)(settings, "CreateUserLoginPasswordToolStripMenuItem_Click")
+        create.ComboBox1.Text = xUser
+        create.TextBox1.Text = "first"
+        create.NumericUpDown1.Value = 50
+        Click(create, "Button1_Click")
+        Dim p As New iToothSharedCode.iTooth_Principal(ConSTR, xUser, "first")
+        Assert.True(p.Identity.IsAuthenticated)
+        Assert.Equal("50", CObj(p.Identity).Role)
+        Assert.True(iToothSharedCode.Security.IsNewUser(ConSTR, xUser))
+
+        Dim edit = OpenChild(Of RenleFen.frmUserNew)(settings, "ChangeUserDetailsToolStripMenuItem_Click")
+        edit.ComboBox1.SelectedIndex = edit.ComboBox1.FindStringExact(xUser)
+        edit.TextBox1.Text = "second"
+        edit.NumericUpDown1.Value = 99
+        Click(edit, "Button1_Click")
+        Assert.False(New iToothSharedCode.iTooth_Principal(ConSTR, xUser, "first").Identity.IsAuthenticated)
+        Assert.Equal("99", CObj(New iToothSharedCode.iTooth_Principal(ConSTR, xUser, "second").Identity).Role)
+        Assert.Equal(2, Dialogs.Messages.Count)
+        settings.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ErrorInfoSplitDateMailTypesAndSwitchesAreSaved()
+        Dim settings As New RenleFen.frmManageSettings
+        settings.Show()
+        Dim xCode As String = "T" & Unique(5)
+        Dim errInfo = OpenChild(Of RenleFen.frmErrAddInfo)(settings, "AdditionalErrorCodeInfoToolStripMenuItem_Click")
+        errInfo.DsErrors.Tables("tblErrCodeAdditional").Rows.Add(Nothing, xCode, "Added by test")
+        errInfo.GetType.GetMethod("DataGridView1_RowValidated", AnyPublic).Invoke(errInfo, {Nothing, New DataGridViewCellEventArgs(0, 0)})
+        Assert.Equal("Added by test", Scalar(ConClaims, "Select tErrDesc from tblErrCodeAdditional where tErrCode = @p0", xCode))
+
+        Dim xMail As String = "Mail" & Unique(6), xSwitch As String = "SW" & Unique(6)
+        Dim mail = OpenChild(Of RenleFen.frmEmail)(settings, "SetupMailTypesToolStripMenuItem_Click")
+        Dim mr As DataRow = mail.DsEmail.Tables("tblEmailSettings").NewRow
+        mr("txtMailType") = xMail
+        mr("txtSMTPServer") = "127.0.0.1"
+        mail.DsEmail.Tables("tblEmailSettings").Rows.Add(mr)
+        Click(mail, "Button1_Click")
+        Assert.Equal("127.0.0.1", Scalar(ConSTR, "Select txtSMTPServer from tblEmailSettings where txtMailType = @p0", xMail))
+        Dim sw = OpenChild(Of RenleFen.frmSwitchManager)(settings, "SwitchRegistrationsToolStripMenuItem_Click")
+        Assert.Contains(sw.DsEmail.Tables("tblSwitchInfo").Rows.Cast(Of DataRow), Function(r) r("tSwitchID") = "TESTSWITCH")
+        Dim sr As DataRow = sw.DsEmail.Tables("tblSwitchInfo").NewRow
+        For Each c In {"tSwitchID", "tSwitchName", "tMailTo", "fMailFormat", "txtAttachmentFormat"}
+            sr(c) = If(c = "tSwitchID", xSwitch, "Norm")
+        Next
+        sw.DsEmail.Tables("tblSwitchInfo").Rows.Add(sr)
+        Click(sw, "Button1_Click")
+        Assert.Equal("Norm", Scalar(ConSTR, "Select tSwitchName from tblSwitchInfo where tSwitchID = @p0", xSwitch))
+        Dim ftp = OpenChild(Of FTPChecker.FTPParamaters)(settings, "FTPSettingsToolStripMenuItem_Click")
+        Assert.True(ftp.Visible)
+
+        Dim split = OpenChild(Of RenleFen.frmSplit)(settings, "SplitClaimsToolStripMenuItem_Click")
+        Click(split, "Button1_Click")
+        Assert.Equal(0, CInt(Scalar(ConSTR, "Select count(*) from tblSplitClaim")))
+        split = OpenChild(Of RenleFen.frmSplit)(settings, "SplitClaimsToolStripMenuItem_Click")
+        Assert.True(split.Button2.Enabled)
+        split.DateTimePicker1.Value = #6/15/2024#
+        Click(split, "Button2_Click")
+        Assert.Equal(#6/15/2024#, CDate(Scalar(ConSTR, "Select dteSplitClaim from tblSplitClaim")))
+        split = OpenChild(Of RenleFen.frmSplit)(settings, "SplitClaimsToolStripMenuItem_Click")
+        Assert.False(split.Button2.Enabled)
+        Click(split, "Button1_Click")
+        Assert.Equal(0, CInt(Scalar(ConSTR, "Select count(*) from tblSplitClaim")))
+        Assert.Equal(3, Dialogs.Messages.Where(Function(m) m.StartsWith("Split date") Or m.StartsWith("The system has been updated")).Count)
+        settings.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReportingAndAboutOpenFromTheMenu()
+        Dim f As RenleFen.Form1 = RenleFen.My.MyProject.Forms.Form1
+        Click(f, "ReportingToolStripMenuItem_Click")
+        Click(f, "AboutToolStripMenuItem_Click")
+        Dim shown = Application.OpenForms.Cast(Of Form).ToList
+        Assert.Contains(shown, Function(x) TypeOf x Is ITooth_Reports.frmReportSelector)
+        Assert.Contains(shown, Function(x) TypeOf x Is RenleFen.MyAbout AndAlso x.Visible)
+        For Each x In shown.Where(Function(s) TypeOf s Is ITooth_Reports.frmReportSelector Or TypeOf s Is RenleFen.MyAbout)
+            x.Close()
+        Next
+    End Sub
+End Class
