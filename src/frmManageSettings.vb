@@ -278,7 +278,7 @@ Public Class frmManageSettings
     End Sub
 
     Private Sub CreateNewUserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim f As New frmCreateUser
+        Dim f As New frmUserNew
         f.MdiParent = Me
         f.Show()
     End Sub
