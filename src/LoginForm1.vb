@@ -29,6 +29,7 @@ Public Class LoginForm1
         If My.Application.IsNetworkDeployed = True Then thisVersion = My.Application.DeployedVersion() Else thisVersion = "debug"
         LogUserAction(My.Settings.conSTR, "renleFen Ver " & thisVersion, My.User.Name, "Login")
 
+        TextBox2.CausesValidation = False ' the hidden retype box is not validated as the dialog closes
         Me.Close()
 
 
