@@ -198,11 +198,11 @@ Partial Public Class ReadEDIFACT
                     'Research tariff to get amount for column 4
                     strServiceDate = Format(ds.Tables("EDILines").Rows(y).Item("DTM_ServiceDate"), "yyyy-MMM-dd")
                     strTempPracNo = iToothSharedCode.TariffCalcs.CheckNetworkPractice(My.Settings.conClaims, xTreatPrac, strServiceDate, xScheme)
-                    ' The single-unit path passes the raw EDI amount and units to the tariff
-                    ' calculation. The member share is the claimed amount minus the benefit, e.g.
+                    ' The single-unit path passes the raw EDI amount and the row's units to the
+                    ' tariff calculation. The member share is the claimed amount minus the benefit, e.g.
                     ' 125.50 - 100.00 = 25.50. Any failure sets the benefit to 0, so the member
                     ' carries the whole line.
-                    newClaimDetailRow.Item("nLineAmt_Benefit") = iToothSharedCode.TariffCalcs.CalcTariffAmt(My.Settings.conClaims, ds.Tables("EDILines").Rows(y).Item("tTariffCode"), strServiceDate, CStr(xPracType), (ds.Tables("EDILines").Rows(y).Item("dAmtClaimed") / 100), (ds.Tables("EDILines").Rows(y).Item("dNoofUnits") / 100), strTempPracNo)
+                    newClaimDetailRow.Item("nLineAmt_Benefit") = iToothSharedCode.TariffCalcs.CalcTariffAmt(My.Settings.conClaims, ds.Tables("EDILines").Rows(y).Item("tTariffCode"), strServiceDate, CStr(xPracType), (ds.Tables("EDILines").Rows(y).Item("dAmtClaimed") / 100), newClaimDetailRow.Item("nUnits"), strTempPracNo)
                     ' --tLineAmt_Member
                     newClaimDetailRow.Item("nLineAmt_Member") = Decimal.Parse(newClaimDetailRow.Item("tLineAmt")) - Decimal.Parse(newClaimDetailRow.Item("nLineAmt_Benefit"))
                 Catch ex As Exception

@@ -141,9 +141,9 @@ Public Class SendClaimFile
 
         xFileName = String.Empty
 
-        ' Name is <strClaimDir>\<prefix>_<yyyyMMdd>_<seq>.dat, for example
+        ' Name is <strClaimDir><prefix>_<yyyyMMdd>_<seq>.dat, for example
         ' <prefix>_20140307_3.dat.
-        xFileName = My.Settings.strClaimDir & "\" & xAr2(1) & "_" & xDate & "_" & xSeq.ToString & ".dat"
+        xFileName = My.Settings.strClaimDir & xAr2(1) & "_" & xDate & "_" & xSeq.ToString & ".dat"
 
 
         Try
@@ -321,7 +321,7 @@ Public Class SendClaimFile
         Try
             ' Zip and backup errors are only shown to the user. Logging, closing and queuing still
             ' run after them.
-            frmStartClaimOutput.Move2Backup(zipFileName)
+            frmStartClaimOutput.Move2Backup(xFileName)
         Catch ex As Exception
             MsgBox(ex.Message, , Form1.Text)
         End Try

@@ -126,7 +126,7 @@ Partial Public Class WordDocCreator
             For xLoop2 = 0 To xCreatedLetters.Count - 1
                 If xCreatedLetters(xLoop2) = xFileName Then
                     Dim xData As Object = xFileName.Split("_")
-                    xFileName = XClaimRowArr(4) & "_" & DateAndTime.Year(Now()) & xMonth & xDay & "_1" & "_" & XClaimRowArr(1) & "_" & XClaimRowArr(3) & "_" & xBatchNo.ToUpper
+                    xFileName = XClaimRowArr(4) & "_" & DateAndTime.Year(Now()) & xMonth & xDay & "_" & xData(2) + 1 & "_" & XClaimRowArr(1) & "_" & XClaimRowArr(3) & "_" & xBatchNo.ToUpper
                     xFileName = xFileName.Replace("/", "_")
                 End If
             Next
@@ -298,7 +298,7 @@ Partial Public Class WordDocCreator
             For xLoop2 = 0 To xCreatedLetters.Count - 1
                 If xCreatedLetters(xLoop2) = xFileName Then
                     Dim xData As Object = xFileName.Split("_")
-                    xFileName = XClaimRowArr(4) & "_" & DateAndTime.Year(Now()) & xMonth & xDay & "_1" & "_" & XClaimRowArr(1) & "_" & XClaimRowArr(3) & "_" & xBatchNo.ToUpper
+                    xFileName = XClaimRowArr(4) & "_" & DateAndTime.Year(Now()) & xMonth & xDay & "_" & xData(2) + 1 & "_" & XClaimRowArr(1) & "_" & XClaimRowArr(3) & "_" & xBatchNo.ToUpper
                     xFileName = xFileName.Replace("/", "_")
                 End If
             Next

@@ -67,7 +67,10 @@ Public Class frmModifier
         Dim xAmt, xNewAmt As Decimal
         Dim xID As Integer
         Dim row As DataGridViewRow
-        For Each row In DataGridView1.Rows
+        Dim xRow As Integer = 0
+        ' Rows are taken by index, because reloading the grid below changes the row collection.
+        Do While xRow < DataGridView1.Rows.Count
+            row = DataGridView1.Rows(xRow)
             ' A line with no modifier becomes the target. Each modifier line after it is folded
             ' into the nearest plain line above it.
             If IsDBNull(row.Cells("tModifierCode").Value) Then
@@ -87,7 +90,8 @@ Public Class frmModifier
                 ComboBox2_TextChanged(sender, e)
 
             End If
-        Next row
+            xRow += 1
+        Loop
 
     End Sub
     Private Sub UpdateClaimLines(ByVal xID As Integer, ByVal xMod As String, ByVal xAmt As Decimal)

@@ -76,8 +76,8 @@ Public Class frmStartClaimOutput
         Dim strBackup As String = My.Settings.strClaimBackup
         Dim xAr
 
-        xAr = Split(xFileName, "\")
-        ' The backup setting must end with a backslash: "C:\Claims\a.zip" with "D:\Bak\" gives
+        xAr = xFileName.Split("\"c, "/"c)
+        ' The backup setting must end with a separator: "C:\Claims\a.zip" with "D:\Bak\" gives
         ' "D:\Bak\a.zip". A file already there makes File.Move throw.
         strBackup = strBackup & xAr(xAr.Length - 1)
         If IO.File.Exists(xFileName) Then
