@@ -81,6 +81,7 @@ Public Class Form1
             Dim ds As DataRow
             ds = ErrDataSet.Tables("Confirmations").NewRow
             ds("txtFileName") = File
+            ds("txtAttachement") = ""
             ReadEDIFACT.ReadIntoMain(File.Name, ds)
             Dim strSwitchInfo As String = ReadEDIFACT.MNS(ds("txtSwitchID"))
             If String.IsNullOrEmpty(strSwitchInfo) = False Then

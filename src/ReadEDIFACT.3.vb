@@ -47,7 +47,7 @@ Partial Public Class ReadEDIFACT
             If strComponent = "8099" Then
                 ' A fee under component 8099 is lab work. Its value goes into the claim and
                 ' running lab totals, and the line's own value is stored as 0.
-                xClaimLabValue = dsNewLine(xFieldName)
+                xClaimLabValue += dsNewLine(xFieldName)
                 xLabValue += dsNewLine(xFieldName)
                 dsNewLine(xFieldName) = 0
             End If

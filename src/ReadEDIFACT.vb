@@ -202,7 +202,6 @@ Partial Public Class ReadEDIFACT
         ' These counters are Shared and survive between calls, so they are cleared before the next
         ' file.
         xUNZCounter = 0 '''resets
-        intNoOfClaims = 0
         xLog = xLog & vbCrLf & Now.ToLongTimeString & "Checking Headers for errors "
         Form1.Form1_ProbarLbl1.Text = "Checking Header errors for " & xFile
         Form1.Form1_ProbarLbl2.Text = ""
@@ -224,6 +223,7 @@ Partial Public Class ReadEDIFACT
         Form1.Form1_ProbarLbl1.Refresh()
         Form1.Form1_ProbarLbl2.Refresh()
         UpdateBatch(xFile, intNoOfClaims, "New")
+        intNoOfClaims = 0
         dr("txtClaimTotal") = (xBatchClaimTotal + xLabValue).ToString
 
         ' Cleared after being written to dr because they are Shared and would otherwise add into
