@@ -241,13 +241,11 @@ Partial Public Class RENMEZAImports
                     If strPriICD = "P" Then
                         xPri = copyDataSet.Tables("ICD-Code").Rows(ImRow)("ICD-Code_text")
                     End If
-                    If strPriICD = "S" And String.IsNullOrEmpty(xSec) Then
+                    If strPriICD = "S" And xSec = "None" Then
                         xSec = copyDataSet.Tables("ICD-Code").Rows(ImRow)("ICD-Code_text")
-                    End If
+                    ElseIf strPriICD = "S" Then
 
-                    If strPriICD = "S" And Not String.IsNullOrEmpty(xSec) Then
-
-                        If String.IsNullOrEmpty(btnType) Then
+                        If btnType = "None" Then
                             btnType = copyDataSet.Tables("ICD-Code").Rows(ImRow)("ICD-Code_text")
                         Else
                             btnType = btnType & "," & copyDataSet.Tables("ICD-Code").Rows(ImRow)("ICD-Code_text")

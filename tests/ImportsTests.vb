@@ -159,7 +159,7 @@ Public Class ImportsTests
         Dim xml As String = "<Authorisations><Authorisation><Auth-Number>" & xAuth & "</Auth-Number><Member-Number>" & xMem & "</Member-Number>" &
             "<Dependent-Number>0</Dependent-Number><Type>Dental</Type><Status>Approved</Status><Start-Date>2024-03-01</Start-Date><End-Date>2024-09-30</End-Date>" &
             "<Suppliers-Details><Supplier><Practice>0123456</Practice><Partner>1</Partner><Role>A</Role></Supplier><Supplier><Practice>0654321</Practice><Partner>2</Partner><Role>R</Role></Supplier></Suppliers-Details>" &
-            "<Diagnoses><ICD-Code Type=""P"">K02.1</ICD-Code></Diagnoses>" &
+            "<Diagnoses><ICD-Code Type=""P"">K02.1</ICD-Code><ICD-Code Type=""S"">K03.2</ICD-Code><ICD-Code Type=""S"">K04.0</ICD-Code></Diagnoses>" &
             "<Procedures><Type>P</Type><CPT-Code>8101</CPT-Code></Procedures><Procedures><Type>S</Type><CPT-Code>8102</CPT-Code></Procedures><Procedures><Type>S</Type><CPT-Code>8103</CPT-Code></Procedures>" &
             "<Benefit-Details><Benefit><Tariff-From>8101</Tariff-From><Tariff-To>8199</Tariff-To></Benefit><Benefit><Tariff-From>8301</Tariff-From><Tariff-To>8399</Tariff-To></Benefit></Benefit-Details>" &
             "</Authorisation></Authorisations>"
@@ -171,8 +171,8 @@ Public Class ImportsTests
         Assert.Empty(Dialogs.Messages)
         Dim auth As DataRow = Table(ConClaims, "Select * from tblAuthority where tAuthNo = @p0", xAuth).Rows(0)
         Assert.Equal({ids(0), ids(1)}, {CInt(auth("FK_MemberID")), CInt(auth("FK_DependantID"))})
-        Assert.Equal({"0123456", "0654321", "K02.1", "8101", "8102", "8103", "Approved"},
-                     {auth("tPracPrimary"), auth("tPracSecondary"), auth("tICDPrimary"), auth("tCPTPrimary"), auth("tCPTSecondary"), auth("tCPTOther"), auth("tStatus")})
+        Assert.Equal({"0123456", "0654321", "K02.1", "K03.2", "K04.0", "8101", "8102", "8103", "Approved"},
+                     {auth("tPracPrimary"), auth("tPracSecondary"), auth("tICDPrimary"), auth("tICDSecondary"), auth("tICDOther"), auth("tCPTPrimary"), auth("tCPTSecondary"), auth("tCPTOther"), auth("tStatus")})
         Dim add As DataTable = Table(ConClaims, "Select * from tblAuthAdd where FK_AuthorityID = @p0 order by id", auth("id"))
         Assert.Equal({"Sup|0123456|A|", "Sup|0654321|R|", "Ben|0|0|8101", "Ben|0|0|8301"},
                      add.Rows.Cast(Of DataRow).Select(Function(r) r("tType") & "|" & r("tPracNo") & "|" & r("tRole") & "|" & If(r("tType") = "Ben", r("tTariffFrom"), "")).ToArray)
