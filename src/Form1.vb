@@ -139,9 +139,9 @@ Public Class Form1
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Me.Cursor = Cursors.WaitCursor
-        ' Any text containing "201" is accepted as a batch number. Anything else is refused and
-        ' the box is highlighted.
-        If tb_BatchNo.Text.Contains("201") Then
+        ' Any text containing "20" (a batch number of this century, yyyy/n-C) is accepted as a batch
+        ' number. Anything else, the prompt text included, is refused and the box is highlighted.
+        If tb_BatchNo.Text.Contains("20") Then
             ReadEDIFACT.CheckHeaderErr("", tb_BatchNo.Text, False)
             ReadEDIFACT.CheckLineErr("", tb_BatchNo.Text)
         Else
@@ -159,7 +159,7 @@ Public Class Form1
 
     Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
         Me.Cursor = Cursors.WaitCursor
-        If tb_BatchNo.Text.Contains("201") Then
+        If tb_BatchNo.Text.Contains("20") Then
             Dim sBatchNo As String = tb_BatchNo.Text
             RunClinicalRuleValidation.ClinValidation.RunClinValidation(My.Settings.conClaims, sBatchNo, 0, True, 0, Nothing, Nothing, Nothing)
             MsgBox("Clinical Rule Validation Done", MsgBoxStyle.OkOnly, Me.Text)
@@ -172,7 +172,7 @@ Public Class Form1
 
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
         Me.Cursor = Cursors.WaitCursor
-        If tb_BatchNo.Text.Contains("201") Then
+        If tb_BatchNo.Text.Contains("20") Then
             ITooth_Reports.rptClass.ExportBatchReport(tb_BatchNo.Text, False)
         Else
             MsgBox("You must enter a batch Number", MsgBoxStyle.OkOnly, Me.Text)
@@ -200,7 +200,7 @@ Public Class Form1
 
     Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click
         Me.Cursor = Cursors.WaitCursor
-        If tb_BatchNo.Text.Contains("201") Then
+        If tb_BatchNo.Text.Contains("20") Then
             ' The batch number is passed already wrapped in single quotes, while RunClinValidation
             ' takes it bare.
             RunClinicalRuleValidation.SchemeLimitations.RunSchemeLimitiations(My.Settings.conClaims, "'" & tb_BatchNo.Text & "'", 0)
@@ -277,7 +277,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button17_Click(sender As System.Object, e As System.EventArgs) Handles Button17.Click
-        If Me.tb_BatchNo.Text.Contains("201") Then
+        If Me.tb_BatchNo.Text.Contains("20") Then
             Dim x As Integer
             x = MsgBox("Do provider letters for Claims - Click Yes or do provider letters for Pre-Auth's (Click No)", MsgBoxStyle.YesNo)
             If x = MsgBoxResult.Yes Then
@@ -636,7 +636,7 @@ Public Class Form1
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Me.Cursor = Cursors.WaitCursor
-        If tb_BatchNo.Text.Contains("201") = False Then
+        If tb_BatchNo.Text.Contains("20") = False Then
             MsgBox("You must enter a batch Number", MsgBoxStyle.OkOnly, Me.Text)
             tb_BatchNo.BackColor = Color.LightPink
             Me.Cursor = Cursors.Arrow
@@ -760,8 +760,8 @@ Public Class Form1
                 Next
                 Me.MenuStrip2.Enabled = True
                 Me.ManageSettingsToolStripMenuItem2.Enabled = False
-                Me.ManageErrorsToolStripMenuItem1.Enabled = False
-                Me.AboutToolStripMenuItem2.Enabled = True
+                Me.ErrorLogToolStripMenuItem.Enabled = False
+                Me.AboutToolStripMenuItem.Enabled = True
                 Me.ManageErrorsToolStripMenuItem1.Enabled = False
                 Me.AdHocFunctionsToolStripMenuItem.Enabled = False
             End If
@@ -774,8 +774,8 @@ Public Class Form1
                 Next
                 Me.MenuStrip2.Enabled = True
                 Me.ManageSettingsToolStripMenuItem2.Enabled = False
-                Me.ManageErrorsToolStripMenuItem1.Enabled = False
-                Me.AboutToolStripMenuItem2.Enabled = True
+                Me.ErrorLogToolStripMenuItem.Enabled = False
+                Me.AboutToolStripMenuItem.Enabled = True
                 Me.ManageErrorsToolStripMenuItem1.Enabled = False
                 Me.AdHocFunctionsToolStripMenuItem.Enabled = False
                 Me.ReportingToolStripMenuItem2.Enabled = False

@@ -29,13 +29,15 @@ Public Class LoginForm1
         If My.Application.IsNetworkDeployed = True Then thisVersion = My.Application.DeployedVersion() Else thisVersion = "debug"
         LogUserAction(My.Settings.conSTR, "renleFen Ver " & thisVersion, My.User.Name, "Login")
 
-        TextBox2.CausesValidation = False ' the hidden retype box is not validated as the dialog closes
+        ' The hidden retype box is not validated as the dialog closes.
+        TextBox2.CausesValidation = False
         Me.Close()
 
 
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Cancel.Click
+        TextBox2.CausesValidation = False
         Me.Close()
         Application.Exit()
 

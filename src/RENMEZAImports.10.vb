@@ -95,7 +95,7 @@ Partial Public Class RENMEZAImports
         ' record.
         If DepView.Count <> CurrentView.Count And CurrentView.Count > 0 Then
             MsgBox("Member Dependant rows are not in balance - Quiting" & DepView.Count & " vs " & CurrentView.Count)
-        Else
+        ElseIf CurrentView.Count > 0 Then
 
             For intCurDep = 0 To DepView.Count - 1
 

@@ -137,6 +137,7 @@ Partial Public Class RENMEZAImports
                     accFull = dsInvoice.Tables("Tariff-Detail").Rows.Item(TariffRow).Item("Accept-Full")
                     AccInitial = dsInvoice.Tables("Tariff-Detail").Rows.Item(TariffRow).Item("Accept-Initial")
                     AccMonthly = dsInvoice.Tables("Tariff-Detail").Rows.Item(TariffRow).Item("Accept-Monthly")
+                    NumOfPayments = 0
                     If AccMonthly > 0 Then
                         NumOfPayments = (accFull - AccInitial) / AccMonthly
                     End If
@@ -205,6 +206,7 @@ Partial Public Class RENMEZAImports
                 .Body = xMsg
             End With
 
+            GetLogonDetails("Mem")
             EmailColl = New ArrayList
             EmailColl = frmManageSettings.GetMailParameters(My.Settings.AppMailType)
             TestEmailVariable.xBody = xMsg & vbCrLf & "Regards" & vbCrLf & "Fenritro EDI Team"
@@ -262,7 +264,7 @@ Partial Public Class RENMEZAImports
                 End If
 
                 ''Move the zip file to Backup drive
-                xFileDetail.CopyTo(My.Settings.strRENMEZABackupDir & xFileDetail.Name)
+                xFileDetail.CopyTo(My.Settings.strRENMEZABackupDir & xFileDetail.Name, True)
 
                 ''Erase imported File from Drive
                 xFileDetail.Delete()

@@ -60,6 +60,8 @@ Partial Public Class RENMEZAImports
             GC.Collect()
             Exit Sub
         End If
+        ' With no stored main members there is nothing to compare.
+        If xDv2.Count = 0 Then Exit Sub
 
         Dim r2 As Integer
         Dim xDv21, xDv22 As DataRowView

@@ -83,7 +83,6 @@ Partial Class diaTestEmail
         '
         'ComboBox1
         '
-        Me.ComboBox1.DataSource = Me.TblEmailSettingsBindingSource
         Me.ComboBox1.DisplayMember = "txtMailType"
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(218, 45)

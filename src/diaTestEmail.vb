@@ -23,5 +23,8 @@ Public Class diaTestEmail
     Private Sub diaTestEmail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Fills the table the combo box is bound to, clearing any earlier rows first.
         Me.TblEmailSettingsTableAdapter1.Fill(Me.DsEmail.tblEmailSettings)
+        ' Bound after the fill: Mono's combo box, bound to the empty table, shows the first type
+        ' without selecting it.
+        Me.ComboBox1.DataSource = Me.TblEmailSettingsBindingSource
     End Sub
 End Class

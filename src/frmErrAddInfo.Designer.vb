@@ -45,7 +45,6 @@ Partial Class frmErrAddInfo
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdDataGridViewTextBoxColumn, Me.TErrCodeDataGridViewTextBoxColumn, Me.TErrDescDataGridViewTextBoxColumn})
-        Me.DataGridView1.DataSource = Me.TblErrCodeAdditionalBindingSource
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.Location = New System.Drawing.Point(0, 0)
         Me.DataGridView1.Name = "DataGridView1"
@@ -65,7 +64,7 @@ Partial Class frmErrAddInfo
         'TblErrCodeAdditionalBindingSource
         '
         Me.TblErrCodeAdditionalBindingSource.DataMember = "tblErrCodeAdditional"
-        Me.TblErrCodeAdditionalBindingSource.DataSource = Me.DsErrorsBindingSource
+        Me.TblErrCodeAdditionalBindingSource.DataSource = Me.DsErrors
         '
         'IdDataGridViewTextBoxColumn
         '

@@ -2,6 +2,8 @@ Public Class frmErrAddInfo
 
     Private Sub frmErrAddInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TblErrCodeAdditionalTableAdapter1.Fill(Me.DsErrors.tblErrCodeAdditional)
+        ' Bound after the fill: Mono's grid, bound to the empty table, starts a new row while it fills.
+        Me.DataGridView1.DataSource = Me.TblErrCodeAdditionalBindingSource
 
     End Sub
 

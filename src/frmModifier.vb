@@ -149,18 +149,16 @@ Public Class frmModifier
 
         Next row
 
-        Dim xLine As Integer = 0
         For Each row As DataGridViewRow In DataGridView1.Rows
             If IsDBNull(row.Cells("tModifierCode").Value) Then
-                DataGridView1.Rows(xLine).Cells("tModifierCode").Value = xMod
+                row.Cells("tModifierCode").Value = xMod
                 ' Each plain line gets its share of the modifier in proportion to its amount. For
                 ' lines of 60 and 40 with a modifier of 10, the base is 100, so the lines become
                 ' 60 + 60/100*10 = 66 and 40 + 4 = 44. If the plain lines sum to zero, the Decimal
                 ' division throws.
-                DataGridView1.Rows(xLine).Cells("dAmtClaimed").Value = CDec(DataGridView1.Rows(xLine).Cells("dAmtClaimed").Value) + CDec(DataGridView1.Rows(xLine).Cells("dAmtClaimed").Value) / xOrigAmt * xAmt
+                row.Cells("dAmtClaimed").Value = CDec(row.Cells("dAmtClaimed").Value) + CDec(row.Cells("dAmtClaimed").Value) / xOrigAmt * xAmt
                 'add mod claim in back into original claim
-                UpdateClaimLines(row.Cells("id").Value, xMod, CDec(DataGridView1.Rows(xLine).Cells("dAmtClaimed").Value))
-                xLine += 1
+                UpdateClaimLines(row.Cells("id").Value, xMod, CDec(row.Cells("dAmtClaimed").Value))
             Else
                 DeleteClaimLines(row.Cells("id").Value)
             End If

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Public Class frmMove2FTP
 
     ''' <summary>
-    ''' Shared, so it outlives any one form instance. This class only reads it and never clears it.
+    ''' Shared, so it outlives any one form instance. Button1_Click empties it before each run.
     ''' </summary>
     Public Shared xCreateList As ArrayList = New ArrayList
 
@@ -57,6 +57,7 @@ Public Class frmMove2FTP
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        xCreateList.Clear()
         Dim strBatch As String = String.Empty
         If ListBox2.Items.Count = 0 Then
             Exit Sub

@@ -99,6 +99,8 @@ Public Class frmResubmit
     ''' gets ticked.
     ''' </summary>
     Private Sub SelectAll()
+        ' Mono's grid keeps the rows it showed before the filter changed until the bindings are reset.
+        Me.LstErrorsHeaderBindingSource.ResetBindings(False)
         Dim xRows As Integer = Me.DataGridView1.Rows.Count
         For Each xRow As DataGridViewRow In Me.DataGridView1.Rows
             xRow.Cells(0).Value = -1

@@ -5,11 +5,17 @@ Public Class frmUserNew
             Me.Text = "Change User Details"
             ComboBox1.DropDownStyle = ComboBoxStyle.DropDownList
             Dim ds As New DataSet
-            Dim da As New SqlClient.SqlDataAdapter("Select name from Users order by name", My.Settings.conSTR)
+            Dim da As New SqlClient.SqlDataAdapter("Select name, Role from Users order by name", My.Settings.conSTR)
             da.Fill(ds, "Users")
             ComboBox1.DataSource = ds.Tables("Users")
             ComboBox1.DisplayMember = "name"
         End If
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ' The picked user's current role is shown, so changing only the password keeps it.
+        Dim row As DataRowView = TryCast(ComboBox1.SelectedItem, DataRowView)
+        If row IsNot Nothing Then NumericUpDown1.Value = CInt(Val(row("Role").ToString))
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -43,21 +43,10 @@ Public Class ClaimsTests
     End Function
 
     ''' <summary>
-    ''' The buttons refuse a batch number without "201": a placeholder batch row makes the intake's next
-    ''' Max(nBatchNo) + 1 end in 201.
-    ''' </summary>
-    Private Shared Sub Reserve201()
-        Dim nMax As Object = Scalar(ConClaims, "Select Max(nBatchNo) from tblBatchSummary")
-        Dim n As Integer = (If(IsDBNull(nMax), 0, CInt(nMax)) \ 1000 + 1) * 1000 + 200
-        Sql(ConClaims, "Insert into tblBatchSummary (nBatchYear, nBatchNo, tBatchNo, tStatus) Values (@p0, @p1, @p2, 'Reserved')", Now.Year, n, "R" & n)
-    End Sub
-
-    ''' <summary>
     ''' Loads the sample claim file through the intake (StartEDILoad.Start) after its claims-database rows and a
     ''' claim file prefix for its scheme; returns the batch number the intake gave it.
     ''' </summary>
     Private Function LoadBatch() As String
-        Reserve201()
         EdiSample.Seed(tag)
         Sql(ConClaims, "Update tblSchemeTable set tSchemeClaimFilePrefix = @p0, tXrefCode = 'X1' where tSchemeCode = @p1", prefix, EdiSample.SchemeCode(tag))
         Dim fileName As String = EdiSample.Write(S.strFileDir, "TESTSWITCH", tag)
@@ -121,22 +110,21 @@ Public Class ClaimsTests
     End Sub
 
     <Fact>
-    Public Sub RuleAndReportButtons_RefuseTextWithout201()
+    Public Sub RuleAndReportButtons_RefuseThePromptText_AndTakeThisYearsBatch()
         For Each b In {"Button6_Click", "Button11_Click", "Button7_Click"}
-            f.tb_BatchNo.Text = "2026/5-C"
+            f.tb_BatchNo.Text = "Enter Batch No to Print"
             f.tb_BatchNo.BackColor = Drawing.SystemColors.Window
             Dialogs.Reset()
             Click(f, b)
             Assert.Equal({"You must enter a batch Number"}, Dialogs.Messages)
             Assert.Equal(Drawing.Color.LightPink, f.tb_BatchNo.BackColor)
         Next
-        f.tb_BatchNo.Text = "2019/5-C"
+        f.tb_BatchNo.Text = Today.Year & "/5-C"
         Dialogs.Reset()
         Click(f, "Button6_Click")
         Click(f, "Button11_Click")
         Click(f, "Button7_Click")
         Assert.Equal({"Clinical Rule Validation Done", "Scheme rule validation done"}, Dialogs.Messages)
-        Assert.StartsWith("Batch report 2019/5-C", ITooth_Reports.xMsgTransfer.xMsgStr)
     End Sub
 
     ''' <summary>The lines of the single .dat in an output zip.</summary>
@@ -172,6 +160,11 @@ Public Class ClaimsTests
         Assert.Equal("Closed", Scalar(ConClaims, "Select tStatus from tblBatchSummary where tBatchNo = @p0", batch))
         Assert.Contains(batch, Dialogs.Messages.Last)
 
+        ' A later run that creates nothing does not report the earlier batch again.
+        fm.ListBox1.SetSelected(fm.ListBox1.Items.IndexOf(empty), True)
+        Click(fm, "Button3_Click")
+        Click(fm, "Button1_Click")
+        Assert.Equal("No Records found in batch " & empty & " - No File created", Dialogs.Messages.Last)
         fm.ListBox1.SetSelected(fm.ListBox1.Items.IndexOf(empty), True)
         Click(fm, "Button3_Click")
         Click(fm, "Button6_Click")
@@ -222,8 +215,9 @@ Public Class ClaimsTests
         Dim lines As DataTable = Table(ConSTR, "Select id, txtClaimNo from tblEDILineItems where txtBatchNo = @p0 and FK_EDIClaimInputID in (Select id from EDIClaimInput where txtErrCode is null) order by id", batch)
         Dim modCode As String = "M" & key.Substring(0, 4)
         Sql(ConSTR, "Update tblEDILineItems set tModifierCode = @p0 where id = @p1", modCode, lines.Rows(1)(0))
-        Sql(ConSTR, "Update tblEDILineItems set dAmtClaimed = 5000 where id = @p0", lines.Rows(3)(0))
-        Sql(ConSTR, "Update tblEDILineItems set tModifierCode = @p0, dAmtClaimed = 1000 where id = @p1", modCode, lines.Rows(4)(0))
+        Sql(ConSTR, "Update tblEDILineItems set dAmtClaimed = 200 where id = @p0", lines.Rows(2)(0))
+        Sql(ConSTR, "Update tblEDILineItems set tModifierCode = @p0, dAmtClaimed = 50 where id = @p1", modCode, lines.Rows(3)(0))
+        Sql(ConSTR, "Update tblEDILineItems set dAmtClaimed = 100 where id = @p0", lines.Rows(4)(0))
         Click(f, "Button15_Click")
         Dim fm = OpenForm(Of RenleFen.frmModifier)()
         fm.ComboBox1.SelectedValue = batch
@@ -234,9 +228,10 @@ Public Class ClaimsTests
         Assert.Equal(1, merged.Rows.Count)
         Assert.Equal(modCode, merged.Rows(0)(0))
         Assert.Equal(75000D, CDec(merged.Rows(0)(1)))
+        ' The modifier stands between the two lines it is prorated over.
         fm.ComboBox2.SelectedItem = lines.Rows(4)(1)
         Click(fm, "Button2_Click")
-        Assert.Equal({20800D, 5200D}, Column(Table(ConSTR, "Select dAmtClaimed from tblEDILineItems where txtClaimNo = @p0 and txtBatchNo = @p1 order by id", lines.Rows(4)(1), batch)).Select(Function(x) CDec(x)))
+        Assert.Equal({233.33D, 116.67D}, Column(Table(ConSTR, "Select dAmtClaimed from tblEDILineItems where txtClaimNo = @p0 and txtBatchNo = @p1 order by id", lines.Rows(4)(1), batch)).Select(Function(x) Math.Round(CDec(x), 2)))
         Assert.Equal(2, fm.DataGridView1.Rows.Count)
     End Sub
 

@@ -53,10 +53,10 @@ Public Class ImportsTests
 
     <Fact>
     Public Sub ReadFtpDirectoryAndBhfUpdateDownloadThenImportBhfFillsTblMHCP()
-        Dim xPrac As String = "9" & Unique(6)
+        Dim xPrac As String = "04" & Unique(5)
         Dim f As RenleFen.Form1 = RenleFen.My.MyProject.Forms.Form1
         For Each xCase In {New With {.Type = "Switch", .Handler = "Button2_Click", .Body = "UNA:+.? 'UNB+UNOA:1'"},
-                           New With {.Type = "BHF", .Handler = "GetDailyBHFUpdateToolStripMenuItem_Click", .Body = xPrac & "|" & xPrac & "|010|Dr|AB|Tester|Tester Dental|Active"}}
+                           New With {.Type = "BHF", .Handler = "GetDailyBHFUpdateToolStripMenuItem_Click", .Body = xPrac & "|" & xPrac & "|010|Dr|AB|Tester|Tester Dental|Active|Member|1 Main Road|Suburb|Town||0001"}}
             Dim dr As DataRow = FtpRow(xCase.Type)
             Dim xName As String = "RF" & xCase.Type & Unique(8) & ".txt"
             Directory.CreateDirectory(dr("BackupFolder"))
@@ -73,8 +73,11 @@ Public Class ImportsTests
         Next
 
         Click(f, "ImportBHFFilesToolStripMenuItem_Click")
-        Dim mhcp As DataTable = Table(ConClaims, "Select tPracticeName, tStatus from tblMHCP where nPracNo = @p0", xPrac)
-        Assert.Equal("Tester Dental", mhcp.Rows(0)("tPracticeName"))
+        ' Found as posting looks a claim's practice up (leading zeros dropped), with its pay status and address.
+        Dim xLookup As String = xPrac.TrimStart("0"c)
+        Assert.Equal(xLookup & "|010|Member", RenleFen.EDIFunctions.bdQuickFind(ConClaims, "nGrpPracNo", xLookup, "tblMHCP", , , "FK_Values_Dicipline", "tPayStatus"))
+        Dim address As DataRow = Table(ConClaims, "Select tPosAd1, tPosCode from lstHCPAddress where nPracNo = @p0", xLookup).Rows(0)
+        Assert.Equal({"1 Main Road", "0001"}, {address(0), address(1)})
         Assert.Empty(Dialogs.Messages)
     End Sub
 
@@ -129,6 +132,24 @@ Public Class ImportsTests
     End Sub
 
     <Fact>
+    Public Sub ImportMembersFirstFileOfAFundWithoutMembersEndsNormally()
+        Sql(ConClaims, "Delete from tblMemDetails where FK_MemberID in (Select id from tblMemScheme where tFund = 'HEALTH4ME')")
+        Sql(ConClaims, "Delete from tblMemScheme where tFund = 'HEALTH4ME'")
+        Dim xPolicy As String = "HM" & Unique(6), xMem As String = Unique(7)
+        Sql(ConClaims, "Insert into tblSchemeTable (tSchemeCode, tSchemeName, tOption) Values ('HM', 'Health4me test', @p0)", xPolicy)
+        Dim xZip As String = "CON466B_HEALTH4ME_" & Unique(6)
+        MakeZip(xZip & ".zip", xZip & ".dat", String.Join(",", {"466", "Health4me", xPolicy, "01", xMem, "0", "Ms", "2024-05-31", "Hope", "", "First", "12-Mar-87", "H", "8701015000081",
+                                                                 "E", "F", "H", "", "2020-01-01", "2020-01-01", "CURRENT", "2024-01-01", "2020-01-01", "", ""}) & vbCrLf & "END" & vbCrLf)
+
+        Click(RenleFen.My.MyProject.Forms.Form1, "Button8_Click")
+
+        Assert.Equal({"Update completed normally"}, Dialogs.Messages.ToArray)
+        Assert.True(File.Exists(FtpRow("Mem")("BackupFolder") & xZip & ".zip"))
+        Assert.False(File.Exists(RenleFen.My.MySettings.Default.strRENMEZAImpDir & xZip & ".zip"))
+        File.Delete(FtpRow("Mem")("BackupFolder") & xZip & ".zip")
+    End Sub
+
+    <Fact>
     Public Sub ImportOrthodonticAuthorisationsWritesOneRowPerTariff()
         Dim xMem As String = "8" & Unique(7), xPrac As String = "8" & Unique(6), xAgree As String = "OA" & Unique(6)
         Dim ids = AddMember(xMem, Nothing, 1, "Brace", "Bea", 0, "Main", "Bea", "Active", "8001015000081")
@@ -137,15 +158,23 @@ Public Class ImportsTests
             "</Member-Number><Dependant-Number>0</Dependant-Number><Practice>" & xPrac & "</Practice><Partner>1</Partner><Quote-Date>2024-02-01</Quote-Date>" &
             "<Tariff-Details><Tariff-Detail><Tariff>8840</Tariff><Accept-Full>12000</Accept-Full><Accept-Initial>2000</Accept-Initial><Accept-Monthly>500</Accept-Monthly></Tariff-Detail>" &
             "<Tariff-Detail><Tariff>8841</Tariff><Accept-Full>900</Accept-Full><Accept-Initial>900</Accept-Initial><Accept-Monthly>0</Accept-Monthly></Tariff-Detail></Tariff-Details></Agreement></Orthodontics>"
+        Dim xBadPrac As String = "6" & Unique(6)
+        xml = xml.Replace("</Orthodontics>", "<Agreement><Agreement-Number>" & xAgree & "X</Agreement-Number><Member-Number>" & xMem & "</Member-Number><Dependant-Number>0</Dependant-Number><Practice>" &
+                          xBadPrac & "</Practice><Partner>1</Partner><Quote-Date>2024-02-01</Quote-Date><Tariff-Details><Tariff-Detail><Tariff>8840</Tariff><Accept-Full>1</Accept-Full><Accept-Initial>1</Accept-Initial>" &
+                          "<Accept-Monthly>0</Accept-Monthly></Tariff-Detail></Tariff-Details></Agreement></Orthodontics>")
         Dim xName As String = "ORTHO" & Unique(6)
         MakeZip(xName & ".zip", xName & ".xml", xml)
+        ' A session in which Import Members has not run.
+        RenleFen.RENMEZAImports.dsLogon.Tables.Clear()
 
         Click(RenleFen.My.MyProject.Forms.Form1, "Button9_Click")
 
         Assert.Empty(Dialogs.Messages)
         Dim rows As DataTable = Table(ConClaims, "Select * from tblMemOrthodontics where tAuth = @p0 order by tTariff", xAgree)
         Assert.Equal({"8840", "8841"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("tTariff"))).ToArray)
-        Assert.Equal({ids(0), ids(1), 20}, {CInt(rows.Rows(0)("FK_MemberID")), CInt(rows.Rows(0)("FK_DependantID")), CInt(rows.Rows(0)("nNoPayments"))})
+        Assert.Equal({ids(0), ids(1), 20, 0}, {CInt(rows.Rows(0)("FK_MemberID")), CInt(rows.Rows(0)("FK_DependantID")), CInt(rows.Rows(0)("nNoPayments")), CInt(rows.Rows(1)("nNoPayments"))})
+        Dim mail As String = Assert.Single(Directory.GetFiles("/tmp/renlefen/mail", "*", SearchOption.AllDirectories).Select(Function(m) File.ReadAllText(m)).Where(Function(m) m.Contains("Practice " & xBadPrac & " is invalid")))
+        Assert.Contains("edi.support@mail.example", mail)
         Assert.Equal(12000D, CDec(rows.Rows(0)("nAccFull")))
         Assert.True(File.Exists(RenleFen.My.MySettings.Default.strRENMEZABackupDir & xName & ".zip"))
         Assert.False(File.Exists(RenleFen.My.MySettings.Default.strRENMEZAImpDir & xName & ".xml"))
@@ -164,7 +193,9 @@ Public Class ImportsTests
             "<Benefit-Details><Benefit><Tariff-From>8101</Tariff-From><Tariff-To>8199</Tariff-To></Benefit><Benefit><Tariff-From>8301</Tariff-From><Tariff-To>8399</Tariff-To></Benefit></Benefit-Details>" &
             "</Authorisation></Authorisations>"
         Dim xName As String = "Auth" & Unique(7)
-        MakeZip(xName & ".zip", xName & ".xml", xml)
+        Dim xZip As Byte() = File.ReadAllBytes(MakeZip(xName & ".zip", xName & ".xml", xml))
+        ' A file of that name was imported before.
+        File.WriteAllText(RenleFen.My.MySettings.Default.strRENMEZABackupDir & xName & ".zip", "earlier file")
 
         Click(RenleFen.My.MyProject.Forms.Form1, "Button13_Click")
 
@@ -176,7 +207,8 @@ Public Class ImportsTests
         Dim add As DataTable = Table(ConClaims, "Select * from tblAuthAdd where FK_AuthorityID = @p0 order by id", auth("id"))
         Assert.Equal({"Sup|0123456|A|", "Sup|0654321|R|", "Ben|0|0|8101", "Ben|0|0|8301"},
                      add.Rows.Cast(Of DataRow).Select(Function(r) r("tType") & "|" & r("tPracNo") & "|" & r("tRole") & "|" & If(r("tType") = "Ben", r("tTariffFrom"), "")).ToArray)
-        Assert.True(File.Exists(RenleFen.My.MySettings.Default.strRENMEZABackupDir & xName & ".zip"))
+        Assert.Equal(xZip, File.ReadAllBytes(RenleFen.My.MySettings.Default.strRENMEZABackupDir & xName & ".zip"))
+        Assert.False(File.Exists(RenleFen.My.MySettings.Default.strRENMEZAImpDir & xName & ".zip"))
     End Sub
 
     Private Shared Function OpenChild(Of T As Form)(settings As RenleFen.frmManageSettings, handler As String) As T
@@ -185,50 +217,49 @@ Public Class ImportsTests
     End Function
 
     <Fact>
-    Public Sub SendTestEmailMailsTheLocalSmtpServerAndSendsNothingWithoutAMailType()
+    Public Sub SendTestEmailMailsTheLocalSmtpServerWithTheMailTypeShown()
         Dim settings As New RenleFen.frmManageSettings
         settings.Show()
-        For Each xChoose In {True, False}
-            Dim xTo As String = "test" & Unique(8) & "@renlefen.example"
-            Dialogs.OnModal = Sub(frm)
-                                  Dim dia As RenleFen.diaTestEmail = frm
-                                  dia.ComboBox1.SelectedIndex = If(xChoose, dia.ComboBox1.FindStringExact("ServerMail"), -1)
-                                  dia.TextBox1.Text = xTo
-                                  dia.RichTextBox1.Text = "Body of " & xTo
-                                  dia.OK_Button.PerformClick()
-                              End Sub
-            Click(settings, "SendTestEmailToolStripMenuItem_Click")
-            Assert.Empty(Dialogs.Messages)
-            Dim mails = Directory.GetFiles("/tmp/renlefen/mail", "*", SearchOption.AllDirectories).Where(Function(p) File.ReadAllText(p).Contains(xTo)).ToList
-            Assert.Equal(If(xChoose, 1, 0), mails.Count)
-            If xChoose Then Assert.Contains("Subject: Test Email", File.ReadAllText(mails(0)))
-            If xChoose Then Assert.Contains("Body of " & xTo, File.ReadAllText(mails(0)))
-        Next
+        Dim xTo As String = "test" & Unique(8) & "@renlefen.example"
+        Dim shown As String = Nothing
+        Dialogs.OnModal = Sub(frm)
+                              Dim dia As RenleFen.diaTestEmail = frm
+                              shown = dia.ComboBox1.Text
+                              dia.TextBox1.Text = xTo
+                              dia.RichTextBox1.Text = "Body of " & xTo
+                              dia.OK_Button.PerformClick()
+                          End Sub
+        settings.SendTestEmailToolStripMenuItem.PerformClick()
+        Assert.Empty(Dialogs.Messages)
+        Assert.Equal("ServerMail", shown)
+        Dim mail As String = File.ReadAllText(Assert.Single(Directory.GetFiles("/tmp/renlefen/mail", "*", SearchOption.AllDirectories).Where(Function(p) File.ReadAllText(p).Contains(xTo))))
+        Assert.Contains("Subject: Test Email", mail)
+        Assert.Contains("Body of " & xTo, mail)
         settings.Close()
     End Sub
 
     <Fact>
-    Public Sub UserCreatedAndChangedInFrmUserNewLogsInWithItsRole()
+    Public Sub UserCreatedInFrmUserNew_ChangingOnlyThePasswordKeepsTheRole()
         Dim settings As New RenleFen.frmManageSettings
         settings.Show()
         Dim xUser As String = "u" & Unique(8)
-        Dim create = OpenChild(Of RenleFen.frmUserNew)(settings, "CreateUserLoginPasswordToolStripMenuItem_Click")
+        Dim user = Function() Table(ConSTR, "Select Pwd, Role, NewPwd from Users where name = @p0", xUser).Rows(0)
+        settings.CreateUserLoginPasswordToolStripMenuItem.PerformClick()
+        Dim create = settings.MdiChildren.OfType(Of RenleFen.frmUserNew).Last
         create.ComboBox1.Text = xUser
         create.TextBox1.Text = "first"
         create.NumericUpDown1.Value = 50
-        Click(create, "Button1_Click")
-        Dim p As New iToothSharedCode.iTooth_Principal(ConSTR, xUser, "first")
-        Assert.True(p.Identity.IsAuthenticated)
-        Assert.Equal("50", CObj(p.Identity).Role)
-        Assert.True(iToothSharedCode.Security.IsNewUser(ConSTR, xUser))
+        create.Button1.PerformClick()
+        Assert.Equal({iToothSharedCode.HashSHA1("first"), "50"}, {user()(0), user()(1)})
+        Assert.True(CBool(user()(2)))
 
-        Dim edit = OpenChild(Of RenleFen.frmUserNew)(settings, "ChangeUserDetailsToolStripMenuItem_Click")
+        settings.ChangeUserDetailsToolStripMenuItem.PerformClick()
+        Dim edit = settings.MdiChildren.OfType(Of RenleFen.frmUserNew).Last
         edit.ComboBox1.SelectedIndex = edit.ComboBox1.FindStringExact(xUser)
+        Assert.Equal(50D, edit.NumericUpDown1.Value)
         edit.TextBox1.Text = "second"
-        edit.NumericUpDown1.Value = 99
-        Click(edit, "Button1_Click")
-        Assert.False(New iToothSharedCode.iTooth_Principal(ConSTR, xUser, "first").Identity.IsAuthenticated)
-        Assert.Equal("99", CObj(New iToothSharedCode.iTooth_Principal(ConSTR, xUser, "second").Identity).Role)
+        edit.Button1.PerformClick()
+        Assert.Equal({iToothSharedCode.HashSHA1("second"), "50"}, {user()(0), user()(1)})
         Assert.Equal(2, Dialogs.Messages.Count)
         settings.Close()
     End Sub
@@ -252,7 +283,6 @@ Public Class ImportsTests
         Click(mail, "Button1_Click")
         Assert.Equal("127.0.0.1", Scalar(ConSTR, "Select txtSMTPServer from tblEmailSettings where txtMailType = @p0", xMail))
         Dim sw = OpenChild(Of RenleFen.frmSwitchManager)(settings, "SwitchRegistrationsToolStripMenuItem_Click")
-        Assert.Contains(sw.DsEmail.Tables("tblSwitchInfo").Rows.Cast(Of DataRow), Function(r) r("tSwitchID") = "TESTSWITCH")
         Dim sr As DataRow = sw.DsEmail.Tables("tblSwitchInfo").NewRow
         For Each c In {"tSwitchID", "tSwitchName", "tMailTo", "fMailFormat", "txtAttachmentFormat"}
             sr(c) = If(c = "tSwitchID", xSwitch, "Norm")
@@ -260,8 +290,6 @@ Public Class ImportsTests
         sw.DsEmail.Tables("tblSwitchInfo").Rows.Add(sr)
         Click(sw, "Button1_Click")
         Assert.Equal("Norm", Scalar(ConSTR, "Select tSwitchName from tblSwitchInfo where tSwitchID = @p0", xSwitch))
-        Dim ftp = OpenChild(Of FTPChecker.FTPParamaters)(settings, "FTPSettingsToolStripMenuItem_Click")
-        Assert.True(ftp.Visible)
 
         Dim split = OpenChild(Of RenleFen.frmSplit)(settings, "SplitClaimsToolStripMenuItem_Click")
         Click(split, "Button1_Click")

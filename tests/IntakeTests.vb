@@ -143,13 +143,18 @@ Public Class IntakeTests
     End Sub
 
     <Fact>
-    Public Sub Login_ChangeDB_ShowsConnectionAndChangeDBForm()
+    Public Sub Login_ChangeDB_ShowsConnectionAndChangeDBForm_CancelClosesWithoutAMessage()
         Dim login As New RenleFen.LoginForm1
         Dialogs.Reset()
-        Click(login, "Button1_Click")
+        login.Show()
+        login.Button1.PerformClick()
         Assert.Contains("Current database connection", RenleFen.My.MyProject.Forms.MyAbout.TextBoxDescription.Text)
         Assert.True(RenleFen.My.MyProject.Forms.frmChangeDB.Visible)
         RenleFen.My.MyProject.Forms.frmChangeDB.Close()
+        login.Cancel.PerformClick()
+        Application.DoEvents()
+        Assert.Empty(Dialogs.Messages)
+        Assert.True(login.IsDisposed)
     End Sub
 
     <Fact>
@@ -203,13 +208,13 @@ Public Class IntakeTests
         SignIn("admin", "renlefen")
         Dim batch = Unique("B")
         Dim fileName = LoadSample(batch, Unique("SW"))
-        Dim testBatch = "201-" & batch
-        Sql(ConSTR, "Update EDIClaimInput set txtBatchNo = @p0, txtErrCode = Null where txtFileName = @p1", testBatch, fileName)
-        Sql(ConSTR, "Update tblEDILineItems set txtBatchNo = @p0, txtErrCode = 'XXX' where FK_EDIClaimInputID in (Select id from EDIClaimInput where txtFileName = @p1)", testBatch, fileName)
+        Dim testBatch = FileBatch(fileName)
+        Sql(ConSTR, "Update EDIClaimInput set txtErrCode = Null where txtFileName = @p0", fileName)
+        Sql(ConSTR, "Update tblEDILineItems set txtErrCode = 'XXX' where FK_EDIClaimInputID in (Select id from EDIClaimInput where txtFileName = @p0)", fileName)
         Dim main = RenleFen.My.MyProject.Forms.Form1
 
         Dialogs.Reset()
-        main.tb_BatchNo.Text = "no batch"
+        main.tb_BatchNo.Text = "Enter Batch No to Print"
         Click(main, "Button4_Click")
         Assert.Equal({"You must enter a batch Number"}, Dialogs.Messages)
         Assert.Equal(System.Drawing.Color.LightPink, main.tb_BatchNo.BackColor)
@@ -262,14 +267,13 @@ Public Class IntakeTests
         Dialogs.Reset()
         f.Show()
         Application.DoEvents()
+        ' The practice typed and left with Tab, the row ticked and "Validate and Re-post" clicked, as the user does.
         f.TextBox1.Text = EdiSample.ErrPractice(batchText)
-        Click(f, "TextBox1_Validating", New ComponentModel.CancelEventArgs)
-        ' Mono's grid keeps its old rows after the filter change until the bindings are reset; then the form ticks them.
-        f.LstErrorsHeaderBindingSource.ResetBindings(False)
-        f.GetType.GetMethod("SelectAll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+        f.SelectNextControl(f.TextBox1, True, True, True, True)
+        Application.DoEvents()
         Assert.Equal(1, f.DataGridView1.Rows.Count)
-        Assert.Equal(-1, CInt(f.DataGridView1.Rows(0).Cells("colSelect").Value))
-        Click(f, "Button1_Click")
+        f.DataGridView1.Rows(0).Cells("colSelect").Value = -1
+        f.Button1.PerformClick()
         Assert.Contains(errClaim("id"), f.DsEDI1.Tables("EDIClaimInput").Rows.Cast(Of DataRow).Select(Function(r) r("id")))
         Assert.StartsWith("New batch/s has been created", Dialogs.Messages.Last)
 

@@ -19,10 +19,10 @@ Namespace My
         ''' compiled-in default takes the value the .config gives it.
         ''' </summary>
         Friend Shared Sub LoadUserSettings()
-            Dim section = TryCast(Configuration.ConfigurationManager.GetSection("userSettings/RenleFen.My.MySettings"), Configuration.ClientSettingsSection)
+            Dim section As Configuration.ClientSettingsSection = TryCast(Configuration.ConfigurationManager.GetSection("userSettings/RenleFen.My.MySettings"), Configuration.ClientSettingsSection)
             If section Is Nothing Then Return
             For Each element As Configuration.SettingElement In section.Settings
-                Dim prop = MySettings.Default.Properties(element.Name)
+                Dim prop As Configuration.SettingsProperty = MySettings.Default.Properties(element.Name)
                 If prop IsNot Nothing AndAlso Object.Equals(CStr(prop.DefaultValue), CStr(MySettings.Default(element.Name))) Then
                     MySettings.Default(element.Name) = Convert.ChangeType(element.Value.ValueXml.InnerText, prop.PropertyType)
                 End If
