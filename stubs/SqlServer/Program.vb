@@ -95,7 +95,6 @@ Public Class TdsConnection
                         Case &H1 : Batch(data, w)
                         Case &H3 : Rpc(data, w)
                         Case &H7 : BulkLoad(data, w)
-                        Case &HE : TransactionRequest(data, w)
                         Case &H6 : w.Done(&HFD, &H20, 0, 0)
                         Case Else : Throw New SqlError("Unsupported TDS packet type " & type)
                     End Select
@@ -271,30 +270,6 @@ Public Class TdsConnection
             Throw New SqlError(Session.LastLine(ex.Message), 4816)
         End Try
         w.Done(&HFD, &H10, &HC3, rows.Count)
-    End Sub
-
-    Private Sub TransactionRequest(d As Byte(), w As TokenWriter)
-        Dim p = SkipHeaders(d)
-        Dim req = BitConverter.ToUInt16(d, p)
-        Dim desc = BitConverter.GetBytes(CLng(1))
-        Select Case req
-            Case 5 ' begin
-                If Sess.TranCount = 0 Then Exec1(Sess.Conn, "BEGIN")
-                Sess.TranCount += 1
-                w.EnvChangeBytes(8, desc, {})
-            Case 7 ' commit
-                If Sess.TranCount > 0 Then Exec1(Sess.Conn, "COMMIT")
-                Sess.TranCount = 0
-                w.EnvChangeBytes(9, {}, desc)
-            Case 8 ' rollback
-                If Sess.TranCount > 0 Then Exec1(Sess.Conn, "ROLLBACK")
-                Sess.TranCount = 0
-                w.EnvChangeBytes(10, {}, desc)
-            Case 9 ' save point: nothing to keep
-            Case Else
-                Throw New SqlError("Distributed transactions are not supported.")
-        End Select
-        w.Done(&HFD, 0, 0, 0)
     End Sub
 End Class
 

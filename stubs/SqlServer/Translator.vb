@@ -281,12 +281,9 @@ Public Module TSql
                     Case "ISNULL" : r.Add(New Tok(TK.Word, "ifnull")) : i += 1 : Continue While
                     Case "SUBSTRING" : r.Add(New Tok(TK.Word, "substr")) : i += 1 : Continue While
                     Case "DATALENGTH" : r.Add(New Tok(TK.Word, "length")) : i += 1 : Continue While
-                    Case "LEFT", "RIGHT" : r.Add(New Tok(TK.Word, "tsql_" & u.ToLowerInvariant())) : i += 1 : Continue While
-                    Case "CEILING" : r.Add(New Tok(TK.Word, "tsql_ceiling")) : i += 1 : Continue While
-                    Case "FLOOR" : r.Add(New Tok(TK.Word, "tsql_floor")) : i += 1 : Continue While
                     Case "SCOPE_IDENTITY"
                         r.Add(New Tok(TK.Word, "@__identity")) : i = MatchParen(t, i + 1) + 1 : Continue While
-                    Case "DATEADD", "DATEDIFF", "DATEPART", "DATENAME"
+                    Case "DATEADD", "DATEDIFF"
                         r.Add(x) : r.Add(t(i + 1))
                         If i + 2 < t.Count AndAlso t(i + 2).Kind = TK.Word Then r.Add(New Tok(TK.Str, t(i + 2).Text.ToLowerInvariant())) : i += 3 Else i += 2
                         Continue While
@@ -498,7 +495,7 @@ Public Module TSql
     End Function
 
     Private ReadOnly StrFuncs As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
-        "ltrim", "rtrim", "upper", "lower", "substr", "concat", "tsql_left", "tsql_right", "replace", "trim", "space", "replicate", "str"}
+        "ltrim", "rtrim", "upper", "lower", "substr", "concat", "replace", "trim", "str"}
     Private ReadOnly ChainStop As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "SELECT", "AS", "FROM", "WHERE", "AND", "OR", "THEN", "ELSE", "WHEN", "SET", "VALUES", "ON", "BY", "END", "CASE", "LIKE", "IN", "NOT", "IS", "LIMIT", "DISTINCT"}
 
@@ -577,12 +574,9 @@ Public Module TSql
         s = s.Trim()
         Dim pre As String() = Nothing
         Select Case style
-            Case 101, 1 : pre = {"M/d/yyyy", "M/d/yyyy H:mm:ss", "M/d/yyyy h:mm:ss tt"}
-            Case 103, 3 : pre = {"d/M/yyyy", "d/M/yyyy H:mm:ss", "d/M/yyyy h:mm:ss tt"}
-            Case 102, 2 : pre = {"yyyy.M.d", "yyyy.M.d H:mm:ss"}
+            Case 103 : pre = {"d/M/yyyy", "d/M/yyyy H:mm:ss", "d/M/yyyy h:mm:ss tt"}
+            Case 102 : pre = {"yyyy.M.d", "yyyy.M.d H:mm:ss"}
             Case 112 : pre = {"yyyyMMdd"}
-            Case 105 : pre = {"d-M-yyyy"}
-            Case 104 : pre = {"d.M.yyyy"}
         End Select
         If pre IsNot Nothing AndAlso DateTime.TryParseExact(s, pre, CultureInfo.InvariantCulture, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
         If DateTime.TryParseExact(s, DateFormats, CultureInfo.InvariantCulture, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
@@ -649,21 +643,6 @@ Public Module TSql
         End Select
     End Function
 
-    Public Function DatePart(part As String, d As Object) As Object
-        Dim x = DateArg(d)
-        If Not x.HasValue Then Return DBNull.Value
-        Select Case part.ToLowerInvariant()
-            Case "year", "yy", "yyyy" : Return CLng(x.Value.Year)
-            Case "month", "mm", "m" : Return CLng(x.Value.Month)
-            Case "weekday", "dw" : Return CLng(x.Value.DayOfWeek) + 1
-            Case "hour", "hh" : Return CLng(x.Value.Hour)
-            Case "minute", "mi", "n" : Return CLng(x.Value.Minute)
-            Case "second", "ss", "s" : Return CLng(x.Value.Second)
-            Case "dayofyear", "dy", "y" : Return CLng(x.Value.DayOfYear)
-            Case Else : Return CLng(x.Value.Day)
-        End Select
-    End Function
-
     Public Function IsNumeric(v As Object) As Long
         If v Is Nothing OrElse TypeOf v Is DBNull Then Return 0
         If TypeOf v Is Long OrElse TypeOf v Is Double Then Return 1
@@ -698,14 +677,6 @@ Public Module TSql
                         Case 112 : s = d.ToString("yyyyMMdd")
                         Case 102 : s = d.ToString("yyyy.MM.dd")
                         Case 103 : s = d.ToString("dd/MM/yyyy")
-                        Case 101 : s = d.ToString("MM/dd/yyyy")
-                        Case 111 : s = d.ToString("yyyy/MM/dd")
-                        Case 105 : s = d.ToString("dd-MM-yyyy")
-                        Case 106 : s = d.ToString("dd MMM yyyy", CultureInfo.InvariantCulture)
-                        Case 108 : s = d.ToString("HH:mm:ss")
-                        Case 23 : s = d.ToString("yyyy-MM-dd")
-                        Case 120 : s = FmtDate(d)
-                        Case 121, 126 : s = d.ToString("yyyy-MM-dd HH:mm:ss.fff")
                         Case Else : s = d.ToString("MMM d yyyy h:mmtt", CultureInfo.InvariantCulture)
                     End Select
                 Else
@@ -755,26 +726,6 @@ End Class
         Return TSql.DateDiff(CStr(a(0)), a(1), a(2))
     End Function
 End Class
-<SqliteFunction(Name:="datepart", Arguments:=2, FuncType:=FunctionType.Scalar)> Public Class FnDatePart : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        Return TSql.DatePart(CStr(a(0)), a(1))
-    End Function
-End Class
-<SqliteFunction(Name:="year", Arguments:=1, FuncType:=FunctionType.Scalar)> Public Class FnYear : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        Return TSql.DatePart("year", a(0))
-    End Function
-End Class
-<SqliteFunction(Name:="month", Arguments:=1, FuncType:=FunctionType.Scalar)> Public Class FnMonth : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        Return TSql.DatePart("month", a(0))
-    End Function
-End Class
-<SqliteFunction(Name:="day", Arguments:=1, FuncType:=FunctionType.Scalar)> Public Class FnDay : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        Return TSql.DatePart("day", a(0))
-    End Function
-End Class
 <SqliteFunction(Name:="isnumeric", Arguments:=1, FuncType:=FunctionType.Scalar)> Public Class FnIsNumeric : Inherits SqliteFunction
     Public Overrides Function Invoke(a As Object()) As Object
         Return TSql.IsNumeric(a(0))
@@ -796,52 +747,6 @@ End Class
         Dim d = DateArg(a(0))
         If d.HasValue AndAlso CLng(a(1)) = 1 Then d = d.Value.Date
         Return If(d.HasValue, CObj(FmtDate(d.Value)), a(0))
-    End Function
-End Class
-<SqliteFunction(Name:="tsql_left", Arguments:=2, FuncType:=FunctionType.Scalar)> Public Class FnLeft : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        If TypeOf a(0) Is DBNull OrElse TypeOf a(1) Is DBNull Then Return DBNull.Value
-        Dim s = AsText(a(0)), n = Math.Max(0, CInt(a(1)))
-        Return If(s.Length > n, s.Substring(0, n), s)
-    End Function
-End Class
-<SqliteFunction(Name:="tsql_right", Arguments:=2, FuncType:=FunctionType.Scalar)> Public Class FnRight : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        If TypeOf a(0) Is DBNull OrElse TypeOf a(1) Is DBNull Then Return DBNull.Value
-        Dim s = AsText(a(0)), n = Math.Max(0, CInt(a(1)))
-        Return If(s.Length > n, s.Substring(s.Length - n), s)
-    End Function
-End Class
-<SqliteFunction(Name:="charindex", Arguments:=-1, FuncType:=FunctionType.Scalar)> Public Class FnCharIndex : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        If TypeOf a(0) Is DBNull OrElse TypeOf a(1) Is DBNull Then Return DBNull.Value
-        Dim start = If(a.Length > 2 AndAlso Not TypeOf a(2) Is DBNull, Math.Max(1, CInt(a(2))), 1)
-        Dim s = AsText(a(1))
-        If start > s.Length Then Return 0L
-        Return CLng(s.IndexOf(AsText(a(0)), start - 1, StringComparison.OrdinalIgnoreCase) + 1)
-    End Function
-End Class
-<SqliteFunction(Name:="space", Arguments:=1, FuncType:=FunctionType.Scalar)> Public Class FnSpace : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        Return New String(" "c, Math.Max(0, CInt(a(0))))
-    End Function
-End Class
-<SqliteFunction(Name:="replicate", Arguments:=2, FuncType:=FunctionType.Scalar)> Public Class FnReplicate : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        If TypeOf a(0) Is DBNull Then Return DBNull.Value
-        Return String.Concat(Enumerable.Repeat(AsText(a(0)), Math.Max(0, CInt(a(1)))))
-    End Function
-End Class
-<SqliteFunction(Name:="tsql_floor", Arguments:=1, FuncType:=FunctionType.Scalar)> Public Class FnFloor : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        If TypeOf a(0) Is DBNull Then Return DBNull.Value
-        Return Math.Floor(CDbl(a(0)))
-    End Function
-End Class
-<SqliteFunction(Name:="tsql_ceiling", Arguments:=1, FuncType:=FunctionType.Scalar)> Public Class FnCeiling : Inherits SqliteFunction
-    Public Overrides Function Invoke(a As Object()) As Object
-        If TypeOf a(0) Is DBNull Then Return DBNull.Value
-        Return Math.Ceiling(CDbl(a(0)))
     End Function
 End Class
 <SqliteFunction(Name:="concat", Arguments:=-1, FuncType:=FunctionType.Scalar)> Public Class FnConcat : Inherits SqliteFunction
