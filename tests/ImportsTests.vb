@@ -264,32 +264,44 @@ Public Class ImportsTests
         settings.Close()
     End Sub
 
+    ''' <summary>Types values into the grid's new (*) row, cell by cell as a user clicking each cell does, and leaves the last cell.</summary>
+    Private Shared Sub TypeNewRow(grid As DataGridView, columns() As String, values() As String)
+        Dim row As Integer = grid.Rows.Count - 1
+        For i = 0 To columns.Length - 1
+            grid.CurrentCell = grid(columns(i), row)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = values(i)
+        Next
+        grid.EndEdit()
+    End Sub
+
     <Fact>
     Public Sub ErrorInfoSplitDateMailTypesAndSwitchesAreSaved()
         Dim settings As New RenleFen.frmManageSettings
         settings.Show()
         Dim xCode As String = "T" & Unique(5)
-        Dim errInfo = OpenChild(Of RenleFen.frmErrAddInfo)(settings, "AdditionalErrorCodeInfoToolStripMenuItem_Click")
-        errInfo.DsErrors.Tables("tblErrCodeAdditional").Rows.Add(Nothing, xCode, "Added by test")
-        errInfo.GetType.GetMethod("DataGridView1_RowValidated", AnyPublic).Invoke(errInfo, {Nothing, New DataGridViewCellEventArgs(0, 0)})
+        settings.AdditionalErrorCodeInfoToolStripMenuItem.PerformClick()
+        Dim errInfo = settings.MdiChildren.OfType(Of RenleFen.frmErrAddInfo).Last
+        Assert.Equal(CInt(Scalar(ConClaims, "Select count(*) from tblErrCodeAdditional")) + 1, errInfo.DataGridView1.Rows.Count)
+        TypeNewRow(errInfo.DataGridView1, {"TErrCodeDataGridViewTextBoxColumn", "TErrDescDataGridViewTextBoxColumn"}, {xCode, "Added by test"})
+        errInfo.DataGridView1.CurrentCell = errInfo.DataGridView1(1, 0)
+        Application.DoEvents()
         Assert.Equal("Added by test", Scalar(ConClaims, "Select tErrDesc from tblErrCodeAdditional where tErrCode = @p0", xCode))
 
         Dim xMail As String = "Mail" & Unique(6), xSwitch As String = "SW" & Unique(6)
-        Dim mail = OpenChild(Of RenleFen.frmEmail)(settings, "SetupMailTypesToolStripMenuItem_Click")
-        Dim mr As DataRow = mail.DsEmail.Tables("tblEmailSettings").NewRow
-        mr("txtMailType") = xMail
-        mr("txtSMTPServer") = "127.0.0.1"
-        mail.DsEmail.Tables("tblEmailSettings").Rows.Add(mr)
-        Click(mail, "Button1_Click")
+        Dim nMail As Integer = CInt(Scalar(ConSTR, "Select count(*) from tblEmailSettings"))
+        settings.SetupMailTypesToolStripMenuItem.PerformClick()
+        Dim mail = settings.MdiChildren.OfType(Of RenleFen.frmEmail).Last
+        TypeNewRow(mail.DataGridView1, {"txtMailType", "txtSMTPServer"}, {xMail, "127.0.0.1"})
+        mail.Button1.PerformClick()
         Assert.Equal("127.0.0.1", Scalar(ConSTR, "Select txtSMTPServer from tblEmailSettings where txtMailType = @p0", xMail))
-        Dim sw = OpenChild(Of RenleFen.frmSwitchManager)(settings, "SwitchRegistrationsToolStripMenuItem_Click")
-        Dim sr As DataRow = sw.DsEmail.Tables("tblSwitchInfo").NewRow
-        For Each c In {"tSwitchID", "tSwitchName", "tMailTo", "fMailFormat", "txtAttachmentFormat"}
-            sr(c) = If(c = "tSwitchID", xSwitch, "Norm")
-        Next
-        sw.DsEmail.Tables("tblSwitchInfo").Rows.Add(sr)
-        Click(sw, "Button1_Click")
+        Assert.Equal(nMail + 1, CInt(Scalar(ConSTR, "Select count(*) from tblEmailSettings")))
+        settings.SwitchRegistrationsToolStripMenuItem.PerformClick()
+        Dim sw = settings.MdiChildren.OfType(Of RenleFen.frmSwitchManager).Last
+        TypeNewRow(sw.DataGridView1, {"tSwitchID", "tSwitchName", "tMailTo", "fMailFormat", "txtAttachmentFormat"}, {xSwitch, "Norm", "Norm", "Norm", "Norm"})
+        sw.Button1.PerformClick()
         Assert.Equal("Norm", Scalar(ConSTR, "Select tSwitchName from tblSwitchInfo where tSwitchID = @p0", xSwitch))
+        Assert.Equal({"Changes saved", "Changes saved"}, Dialogs.Messages)
 
         Dim split = OpenChild(Of RenleFen.frmSplit)(settings, "SplitClaimsToolStripMenuItem_Click")
         Click(split, "Button1_Click")
