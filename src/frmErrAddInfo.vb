@@ -22,7 +22,6 @@ Public Class frmErrAddInfo
 
     Private Sub SaveRows()
         Me.TblErrCodeAdditionalTableAdapter1.Update(Me.DsErrors.tblErrCodeAdditional)
-        NewRow.Finish()
     End Sub
 
     Private Sub frmErrAddInfo_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
