@@ -77,7 +77,7 @@ Partial Public Class RENMEZAImports
 
 
             If String.IsNullOrEmpty(FindXMember) Or String.IsNullOrEmpty(DentalPracNo) Then
-                If String.IsNullOrEmpty(DentalPracNo) Then
+                If Not String.IsNullOrEmpty(FindXMember) Then
                     APOrtho = APOrtho & "Could not load Record No " & i & " from your file name (Practice " & xPracticeNode & " is invalid) - " & xFile & vbCrLf
                 Else
                     APOrtho = APOrtho & "Could not load Record No " & i & " from your file name (Member dependant  " & strMemberNumber & " is invalid) - " & xFile & vbCrLf

@@ -149,19 +149,24 @@ Public Class ImportsTests
         File.Delete(FtpRow("Mem")("BackupFolder") & xZip & ".zip")
     End Sub
 
+    ''' <summary>
+    ''' The practice given with a leading zero is found; an unknown member and an unknown practice are each
+    ''' mailed under their own reason.
+    ''' </summary>
     <Fact>
     Public Sub ImportOrthodonticAuthorisationsWritesOneRowPerTariff()
-        Dim xMem As String = "8" & Unique(7), xPrac As String = "8" & Unique(6), xAgree As String = "OA" & Unique(6)
+        Dim xMem As String = "8" & Unique(7), xPrac As String = "8" & Unique(5), xAgree As String = "OA" & Unique(6)
         Dim ids = AddMember(xMem, Nothing, 1, "Brace", "Bea", 0, "Main", "Bea", "Active", "8001015000081")
         Sql(ConClaims, "Insert into tblMHCP (nPracNo, tPracticeName) Values (@p0, 'Ortho Practice')", xPrac)
-        Dim xml As String = "<Orthodontics><Agreement><Agreement-Number>" & xAgree & "</Agreement-Number><Member-Number>" & xMem &
-            "</Member-Number><Dependant-Number>0</Dependant-Number><Practice>" & xPrac & "</Practice><Partner>1</Partner><Quote-Date>2024-02-01</Quote-Date>" &
-            "<Tariff-Details><Tariff-Detail><Tariff>8840</Tariff><Accept-Full>12000</Accept-Full><Accept-Initial>2000</Accept-Initial><Accept-Monthly>500</Accept-Monthly></Tariff-Detail>" &
-            "<Tariff-Detail><Tariff>8841</Tariff><Accept-Full>900</Accept-Full><Accept-Initial>900</Accept-Initial><Accept-Monthly>0</Accept-Monthly></Tariff-Detail></Tariff-Details></Agreement></Orthodontics>"
-        Dim xBadPrac As String = "6" & Unique(6)
-        xml = xml.Replace("</Orthodontics>", "<Agreement><Agreement-Number>" & xAgree & "X</Agreement-Number><Member-Number>" & xMem & "</Member-Number><Dependant-Number>0</Dependant-Number><Practice>" &
-                          xBadPrac & "</Practice><Partner>1</Partner><Quote-Date>2024-02-01</Quote-Date><Tariff-Details><Tariff-Detail><Tariff>8840</Tariff><Accept-Full>1</Accept-Full><Accept-Initial>1</Accept-Initial>" &
-                          "<Accept-Monthly>0</Accept-Monthly></Tariff-Detail></Tariff-Details></Agreement></Orthodontics>")
+        Dim agreement = Function(x As String, m As String, p As String, tariffs As String) "<Agreement><Agreement-Number>" & x & "</Agreement-Number><Member-Number>" & m &
+            "</Member-Number><Dependant-Number>0</Dependant-Number><Practice>" & p & "</Practice><Partner>1</Partner><Quote-Date>2024-02-01</Quote-Date><Tariff-Details>" & tariffs & "</Tariff-Details></Agreement>"
+        Dim xBadPrac As String = "6" & Unique(6), xBadMem As String = "9" & Unique(7)
+        Dim xml As String = "<Orthodontics>" & agreement(xAgree, xMem, "0" & xPrac, "<Tariff-Detail><Tariff>8840</Tariff><Accept-Full>12000</Accept-Full><Accept-Initial>2000</Accept-Initial><Accept-Monthly>500</Accept-Monthly></Tariff-Detail>" &
+            "<Tariff-Detail><Tariff>8841</Tariff><Accept-Full>900</Accept-Full><Accept-Initial>900</Accept-Initial><Accept-Monthly>0</Accept-Monthly></Tariff-Detail>")
+        For Each x As String() In {New String() {xBadMem, xPrac}, New String() {xMem, xBadPrac}}
+            xml &= agreement(xAgree & "X", x(0), x(1), "<Tariff-Detail><Tariff>8840</Tariff><Accept-Full>1</Accept-Full><Accept-Initial>1</Accept-Initial><Accept-Monthly>0</Accept-Monthly></Tariff-Detail>")
+        Next
+        xml &= "</Orthodontics>"
         Dim xName As String = "ORTHO" & Unique(6)
         MakeZip(xName & ".zip", xName & ".xml", xml)
         ' A session in which Import Members has not run.
@@ -174,6 +179,7 @@ Public Class ImportsTests
         Assert.Equal({"8840", "8841"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("tTariff"))).ToArray)
         Assert.Equal({ids(0), ids(1), 20, 0}, {CInt(rows.Rows(0)("FK_MemberID")), CInt(rows.Rows(0)("FK_DependantID")), CInt(rows.Rows(0)("nNoPayments")), CInt(rows.Rows(1)("nNoPayments"))})
         Dim mail As String = Assert.Single(Directory.GetFiles("/tmp/renlefen/mail", "*", SearchOption.AllDirectories).Select(Function(m) File.ReadAllText(m)).Where(Function(m) m.Contains("Practice " & xBadPrac & " is invalid")))
+        Assert.Contains("(Member dependant  " & xBadMem & " is invalid)", mail)
         Assert.Contains("edi.support@mail.example", mail)
         Assert.Equal(12000D, CDec(rows.Rows(0)("nAccFull")))
         Assert.True(File.Exists(RenleFen.My.MySettings.Default.strRENMEZABackupDir & xName & ".zip"))

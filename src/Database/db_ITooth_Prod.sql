@@ -62,7 +62,7 @@ CREATE TABLE tblSchemeTable (
     dDateFrom datetime, dDateTo datetime, tSchemeClaimFilePrefix nvarchar(20), tXrefCode nvarchar(20))
 GO
 CREATE TABLE tblMHCP (
-    id int IDENTITY(1,1) NOT NULL PRIMARY KEY, nPracNo nvarchar(7), nGrpPracNo nvarchar(7), nSAMDONo nvarchar(max),
+    id int IDENTITY(1,1) NOT NULL PRIMARY KEY, nPracNo bigint, nGrpPracNo bigint, nSAMDONo nvarchar(max),
     FK_Values_Dicipline nvarchar(3), tTitle nvarchar(12), tInitials nvarchar(12), tSurname nvarchar(30),
     tPracticeName nvarchar(255), tStatus nvarchar(15), tPayStatus nvarchar(20), tPosAd1 nvarchar(50), tPosAd2 nvarchar(50),
     tPosAd3 nvarchar(50), tPosAd4 nvarchar(50), tPosCode nvarchar(10))

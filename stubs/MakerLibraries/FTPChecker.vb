@@ -5,8 +5,7 @@ Namespace FTPChecker
 
     Public Class FTPCheckerMainClass
         ''' <summary>
-        ''' BHF practice file: one practice a line, fields separated by "|" in this order. Practice
-        ''' numbers are stored without leading zeros, as the program looks them up.
+        ''' BHF practice file: one practice a line, fields separated by "|" in this order.
         ''' </summary>
         Private Shared ReadOnly BHFColumns() As String = {"nPracNo", "nGrpPracNo", "FK_Values_Dicipline", "tTitle", "tInitials", "tSurname", "tPracticeName", "tStatus",
                                                           "tPayStatus", "tPosAd1", "tPosAd2", "tPosAd3", "tPosAd4", "tPosCode"}
@@ -64,7 +63,7 @@ Namespace FTPChecker
                             Dim xFields() As String = xLine.Split("|"c)
                             Dim cmd As New SqlCommand(strUpdate, cn)
                             For i As Integer = 0 To BHFColumns.Length - 1
-                                cmd.Parameters.AddWithValue("@" & BHFColumns(i), If(BHFColumns(i).StartsWith("n"), xFields(i).Trim.TrimStart("0"c), xFields(i).Trim))
+                                cmd.Parameters.AddWithValue("@" & BHFColumns(i), xFields(i).Trim)
                             Next
                             If cmd.ExecuteNonQuery() = 0 Then
                                 cmd.CommandText = strInsert
