@@ -59,6 +59,24 @@ Friend Class GridNewRow
     End Sub
 
     ''' <summary>
+    ''' Saves as a Save button does: the edit is ended, xUpdate sends the table, and the database's
+    ''' refusal is told in place of "Changes saved".
+    ''' </summary>
+    Friend Sub Save(ByVal xUpdate As Action)
+        EndEdit()
+        Dim xMessage As String = "Changes saved"
+        Try
+            xUpdate()
+        Catch ex As SqlClient.SqlException
+            xMessage = ex.Message
+        End Try
+        Finish()
+        MsgBox(xMessage)
+        ' Mono gives the grid no focus back after the message, so the next typing would be lost.
+        Grid.Focus()
+    End Sub
+
+    ''' <summary>
     ''' Once the added row is stored or dropped, the grid gets its * row back. Binding it anew also
     ''' drops the copy that Mono's grid shows of a committed row.
     ''' </summary>

@@ -100,6 +100,7 @@ Partial Class LoginForm1
         '
         'Cancel
         '
+        Me.Cancel.CausesValidation = False
         Me.Cancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cancel.Location = New System.Drawing.Point(434, 230)
         Me.Cancel.Name = "Cancel"
@@ -150,6 +151,7 @@ Partial Class LoginForm1
         '
         'TextBox1
         '
+        Me.TextBox1.CausesValidation = False
         Me.TextBox1.Location = New System.Drawing.Point(173, 24)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.PasswordChar = Global.Microsoft.VisualBasic.ChrW(35)

@@ -37,6 +37,7 @@ Public Class LoginForm1
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Cancel.Click
+        ' Mono validates every box as the form closes.
         TextBox2.CausesValidation = False
         Me.Close()
         Application.Exit()

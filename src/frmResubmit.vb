@@ -95,15 +95,17 @@ Public Class frmResubmit
         End Try
     End Sub
     ''' <summary>
-    ''' -1 is True in VB, and it is the value Button1_Click tests for. Every row left by the filter
+    ''' True, which Button1_Click's test for -1 takes as ticked. Every row left by the filter
     ''' gets ticked.
     ''' </summary>
     Private Sub SelectAll()
         ' Mono's grid keeps the rows it showed before the filter changed until the bindings are reset.
         Me.LstErrorsHeaderBindingSource.ResetBindings(False)
         Dim xRows As Integer = Me.DataGridView1.Rows.Count
+        ' Off the tick column: the current tick box would write its old edit value back as it is left.
+        If Me.DataGridView1.CurrentRow IsNot Nothing Then Me.DataGridView1.CurrentCell = Me.DataGridView1.CurrentRow.Cells(1)
         For Each xRow As DataGridViewRow In Me.DataGridView1.Rows
-            xRow.Cells(0).Value = -1
+            xRow.Cells(0).Value = True
         Next
     End Sub
     ''' <summary>

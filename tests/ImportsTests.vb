@@ -325,6 +325,49 @@ Public Class ImportsTests
         settings.Close()
     End Sub
 
+    ''' <summary>
+    ''' A code already listed and a switch without a mail address are refused with the database's
+    ''' message, the program goes on, and the corrected rows are stored once.
+    ''' </summary>
+    <Fact>
+    Public Sub SettingsGridsRefuseADuplicateCodeAndAnEmptyMailAddressWithAMessage()
+        Dim settings As New RenleFen.frmManageSettings
+        settings.Show()
+        Dialogs.Reset()
+        settings.AdditionalErrorCodeInfoToolStripMenuItem.PerformClick()
+        Dim grid = settings.MdiChildren.OfType(Of RenleFen.frmErrAddInfo).Last.DataGridView1
+        TypeNewRow(grid, {"TErrCodeDataGridViewTextBoxColumn", "TErrDescDataGridViewTextBoxColumn"}, {"526", "Typed twice"})
+        grid.CurrentCell = grid(1, 0)
+        Application.DoEvents()
+        Assert.Single(Dialogs.Messages)
+        Dim xCode As String = "T" & Unique(5)
+        Dim typed = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) "Typed twice".Equals(r.Cells("TErrDescDataGridViewTextBoxColumn").Value))
+        grid.CurrentCell = typed.Cells("TErrCodeDataGridViewTextBoxColumn")
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = xCode
+        grid.EndEdit()
+        grid.CurrentCell = grid(1, 0)
+        Application.DoEvents()
+        Assert.Equal({1, 1}, {CInt(Scalar(ConClaims, "Select count(*) from tblErrCodeAdditional where tErrCode = '526'")),
+                              CInt(Scalar(ConClaims, "Select count(*) from tblErrCodeAdditional where tErrCode = @p0", xCode))})
+
+        Dim xSwitch As String = "SW" & Unique(6)
+        settings.SwitchRegistrationsToolStripMenuItem.PerformClick()
+        Dim sw = settings.MdiChildren.OfType(Of RenleFen.frmSwitchManager).Last
+        TypeNewRow(sw.DataGridView1, {"tSwitchID", "tSwitchName", "fMailFormat", "txtAttachmentFormat"}, {xSwitch, "No mail", "Norm", "Norm"})
+        sw.Button1.PerformClick()
+        Assert.Equal(2, Dialogs.Messages.Count)
+        Assert.NotEqual("Changes saved", Dialogs.Messages.Last)
+        sw.DataGridView1.CurrentCell = sw.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) xSwitch.Equals(r.Cells("tSwitchID").Value)).Cells("tMailTo")
+        sw.DataGridView1.BeginEdit(True)
+        sw.DataGridView1.EditingControl.Text = "nomail@switch.example"
+        sw.DataGridView1.EndEdit()
+        sw.Button1.PerformClick()
+        Assert.Equal("Changes saved", Dialogs.Messages.Last)
+        Assert.Equal(1, CInt(Scalar(ConSTR, "Select count(*) from tblSwitchInfo where tSwitchID = @p0", xSwitch)))
+        settings.Close()
+    End Sub
+
     <Fact>
     Public Sub ReportingAndAboutOpenFromTheMenu()
         Dim f As RenleFen.Form1 = RenleFen.My.MyProject.Forms.Form1

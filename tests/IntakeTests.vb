@@ -151,6 +151,16 @@ Public Class IntakeTests
         Assert.Contains("Current database connection", RenleFen.My.MyProject.Forms.MyAbout.TextBoxDescription.Text)
         Assert.True(RenleFen.My.MyProject.Forms.frmChangeDB.Visible)
         RenleFen.My.MyProject.Forms.frmChangeDB.Close()
+        ' At the forced password change, from an empty retype box back to the new-password box, then Cancel from the retype box.
+        login.UsernameTextBox.Text = AddUser("99", "first", True)
+        login.PasswordTextBox.Text = "first"
+        login.OK.PerformClick()
+        login.TextBox2.Focus()
+        login.TextBox1.Focus()
+        Assert.True(login.TextBox1.Focused)
+        login.TextBox1.Text = "new"
+        login.TextBox2.Focus()
+        login.Cancel.Focus()
         login.Cancel.PerformClick()
         Application.DoEvents()
         Assert.Empty(Dialogs.Messages)
@@ -262,22 +272,29 @@ Public Class IntakeTests
         Dim oldBatch = FileBatch(fileName)
         Dim errClaim = Claims(fileName).Rows(2)
         Sql(ConClaims, "Update tblMHCP set nGrpPracNo = nPracNo where nPracNo = @p0", EdiSample.ErrPractice(batchText))
+        ' A second claim of the practice, which the user unticks.
+        Dim other = Claims(LoadSample(Unique("B"), Unique("SW"))).Rows(2)
+        Sql(ConSTR, "Update EDIClaimInput set NAD_SupplierNo = @p0 where id = @p1", EdiSample.ErrPractice(batchText), other("id"))
 
         Dim f As New RenleFen.frmResubmit
         Dialogs.Reset()
         f.Show()
         Application.DoEvents()
-        ' The practice typed and left with Tab, the row ticked and "Validate and Re-post" clicked, as the user does.
+        ' The practice typed and left with Tab, the listed rows shown ticked, one unticked and "Validate and Re-post" clicked, as the user does.
         f.TextBox1.Text = EdiSample.ErrPractice(batchText)
         f.SelectNextControl(f.TextBox1, True, True, True, True)
         Application.DoEvents()
-        Assert.Equal(1, f.DataGridView1.Rows.Count)
-        f.DataGridView1.Rows(0).Cells("colSelect").Value = -1
+        Assert.Equal(2, f.DataGridView1.Rows.Count)
+        ' Mono's tick box shows a tick for the Boolean True only.
+        Assert.True(f.DataGridView1.Rows.Cast(Of DataGridViewRow).All(Function(r) True.Equals(r.Cells("colSelect").Value)))
+        f.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) other("id").Equals(r.Cells("colID").Value)).Cells("colSelect").Value = False
+        f.Button1.Focus()
         f.Button1.PerformClick()
         Assert.Contains(errClaim("id"), f.DsEDI1.Tables("EDIClaimInput").Rows.Cast(Of DataRow).Select(Function(r) r("id")))
         Assert.StartsWith("New batch/s has been created", Dialogs.Messages.Last)
 
         Assert.Equal("RD", Scalar(ConSTR, "Select txtErrCode from EDIClaimInput where id = @p0", errClaim("id")))
+        Assert.Equal("952", Scalar(ConSTR, "Select txtErrCode from EDIClaimInput where id = @p0", other("id")))
         Dim copy = Assert.Single(Table(ConSTR, "Select * from EDIClaimInput where txtPrevBatchNo = @p0 and Interchange_Number = '3' and txtFileName = @p1", oldBatch, fileName).Rows.Cast(Of DataRow))
         Assert.Matches("^\d{4}/\d+-C$", CStr(copy("txtBatchNo")))
         Assert.True(IsDBNull(copy("txtErrCode")))
