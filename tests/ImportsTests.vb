@@ -274,11 +274,16 @@ Public Class ImportsTests
     Private Shared Sub TypeNewRow(grid As DataGridView, columns() As String, values() As String)
         Dim row As Integer = grid.Rows.Count - 1
         For i = 0 To columns.Length - 1
-            grid.CurrentCell = grid(columns(i), row)
-            grid.BeginEdit(True)
-            grid.EditingControl.Text = values(i)
+            TypeCell(grid(columns(i), row), values(i))
         Next
         grid.EndEdit()
+    End Sub
+
+    ''' <summary>Types text into a cell as a user clicking it does; the edit stays open.</summary>
+    Private Shared Sub TypeCell(cell As DataGridViewCell, text As String)
+        cell.DataGridView.CurrentCell = cell
+        cell.DataGridView.BeginEdit(True)
+        cell.DataGridView.EditingControl.Text = text
     End Sub
 
     <Fact>
@@ -342,9 +347,7 @@ Public Class ImportsTests
         Assert.Single(Dialogs.Messages)
         Dim xCode As String = "T" & Unique(5)
         Dim typed = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) "Typed twice".Equals(r.Cells("TErrDescDataGridViewTextBoxColumn").Value))
-        grid.CurrentCell = typed.Cells("TErrCodeDataGridViewTextBoxColumn")
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = xCode
+        TypeCell(typed.Cells("TErrCodeDataGridViewTextBoxColumn"), xCode)
         grid.EndEdit()
         grid.CurrentCell = grid(1, 0)
         Application.DoEvents()
@@ -358,9 +361,7 @@ Public Class ImportsTests
         sw.Button1.PerformClick()
         Assert.Equal(2, Dialogs.Messages.Count)
         Assert.NotEqual("Changes saved", Dialogs.Messages.Last)
-        sw.DataGridView1.CurrentCell = sw.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) xSwitch.Equals(r.Cells("tSwitchID").Value)).Cells("tMailTo")
-        sw.DataGridView1.BeginEdit(True)
-        sw.DataGridView1.EditingControl.Text = "nomail@switch.example"
+        TypeCell(sw.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) xSwitch.Equals(r.Cells("tSwitchID").Value)).Cells("tMailTo"), "nomail@switch.example")
         sw.DataGridView1.EndEdit()
         sw.Button1.PerformClick()
         Assert.Equal("Changes saved", Dialogs.Messages.Last)
