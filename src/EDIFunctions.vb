@@ -89,8 +89,8 @@ Module EDIFunctions
         adp = New SqlClient.SqlDataAdapter(strSQL, sqlConnection)
         cmdb = New SqlClient.SqlCommandBuilder(adp)
         adp.Fill(ds, "LastID")
-        ' MAX over an empty table returns NULL, which cannot be converted to Integer.
-        Dim xx As Integer = ds.Tables("LastID").Rows(0).Item("LastID")
+        ' MAX over an empty table returns NULL, which is taken as 0.
+        Dim xx As Integer = If(IsDBNull(ds.Tables("LastID").Rows(0).Item("LastID")), 0, ds.Tables("LastID").Rows(0).Item("LastID"))
         ds.Dispose()
         Return xx
     End Function
@@ -199,8 +199,7 @@ Module EDIFunctions
             If dr.hasrows = True Then
                 While dr.read = True
                     ' MAX over no rows gives a NULL row rather than no row, so both this check and
-                    ' the empty-reader branch return 0. A SqlException also gives 0; other
-                    ' exceptions propagate.
+                    ' the empty-reader branch return 0. Exceptions propagate.
                     If IsDBNull(dr.item("SeqNo")) Then
                         Return 0
                     Else
@@ -210,8 +209,8 @@ Module EDIFunctions
             Else
                 Return 0
             End If
-        Catch ex As SqlClient.SqlException
-            Return 0
+        Finally
+            sqlConnection.Close()
         End Try
     End Function
 
@@ -254,8 +253,8 @@ Module EDIFunctions
             Else
                 Return 0
             End If
-        Catch ex As SqlClient.SqlException
-            Return 0
+        Finally
+            sqlConnection.Close()
         End Try
     End Function
 
@@ -284,6 +283,7 @@ Module EDIFunctions
 
         If String.IsNullOrEmpty(strField) = True Then
             strSQL = "Select tMemNumber, dDOB, nDepID from lstMemberDependant Where(tMemNumber = @MemNumber And dDOB = @DOB) order by MemberDetailsID desc "
+            adp.SelectCommand.CommandText = strSQL
             adp.Fill(ds, "lstMemberDependant")
             If ds.Tables(0).Rows.Count > 0 Then
                 strField = ds.Tables(0).Rows(0).Item(2)
@@ -349,7 +349,7 @@ Module EDIFunctions
         Dim dateFormat As String = System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern
         Dim xFormat As Integer = 103
         If dateFormat.ToLower.StartsWith("m") Then
-            xFormat = 102
+            xFormat = 101
         End If
         Dim cSQL As String = " Where dServIn = Convert(DateTime,@ServDate," & xFormat & _
                              ") And tMemberNo = @Member And tDepNo = @Dep AND tPracticeNo = @Practice AND tTariffCode = @Tariff" & _
@@ -380,6 +380,7 @@ Module EDIFunctions
                              " AND tTariffCode = @Tariff" & _
                              " and nUnits = @Qty and tLineAmt = @Amt" & xSQL1
         strSQL = "Select Headerid, tBatchNo, tClaimNo, tMemberNo, tPracticeNo from tblClaimHeaderDetails " & cSQL
+        adp.SelectCommand.CommandText = strSQL
         adp.Fill(ds, "tblClaimHeader")
         intRows = ds.Tables(0).Rows.Count
         If intRows > 0 Then
@@ -390,6 +391,7 @@ Module EDIFunctions
                            ") And tMemberNo = @Member And tDepNo = @Dep AND tTariffCode = @Tariff" & xSQL1
 
         strSQL = "Select Headerid, tBatchNo, tClaimNo, tMemberNo, tPracticeNo from tblClaimHeaderDetails " & cSQL
+        adp.SelectCommand.CommandText = strSQL
         '7
         adp.Fill(ds, "tblClaimHeader")
         intRows = ds.Tables(0).Rows.Count
