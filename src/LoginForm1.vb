@@ -77,16 +77,22 @@ Public Class LoginForm1
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim mConn As New SqlConnection(My.Settings.conSTR)
+        ' The retype box is validated here too, as it may never have had the focus.
+        Dim xCheck As New ComponentModel.CancelEventArgs
+        TextBox2_Validating(TextBox2, xCheck)
+        If xCheck.Cancel Then Exit Sub
         Dim strSQL As String = "Update Users SET [Pwd] = @Pwd, NewPwd =  0 Where name = @Name"
-        Dim mCmd As New SqlCommand(strSQL, mConn)
         Dim PWord As String
-        mConn.Open()
-        PWord = TextBox1.Text
-        mCmd.Parameters.AddWithValue("@Pwd", HashSHA1(PWord))
-        mCmd.Parameters.AddWithValue("@Name", UsernameTextBox.Text)
-        mCmd.ExecuteNonQuery()
-        mConn.Close()
+        Using mConn As New SqlConnection(My.Settings.conSTR)
+            Using mCmd As New SqlCommand(strSQL, mConn)
+                mConn.Open()
+                PWord = TextBox1.Text
+                mCmd.Parameters.AddWithValue("@Pwd", HashSHA1(PWord))
+                mCmd.Parameters.AddWithValue("@Name", UsernameTextBox.Text)
+                mCmd.ExecuteNonQuery()
+                mConn.Close()
+            End Using
+        End Using
         MsgBox("Record updated New password for user " & UsernameTextBox.Text & " is " & PWord)
         Me.Close()
     End Sub
