@@ -335,9 +335,13 @@ Namespace My
 System.ComponentModel.PropertyChangedEventArgs) Handles Me.PropertyChanged
             Select Case e.PropertyName
                 Case "LocalSetting"
-                    Me("conSTR") = My.Settings().LocalSetting
+                    If My.Settings.MyLocalConn Then
+                        Me("conSTR") = My.Settings().LocalSetting
+                    End If
                 Case "LocalClaims"
-                    Me("conClaims") = My.Settings().LocalClaims
+                    If My.Settings.MyLocalConn Then
+                        Me("conClaims") = My.Settings().LocalClaims
+                    End If
                 Case "ServerSetting"
                     If Not My.Settings.MyLocalConn Then
                         Me("conSTR") = My.Settings.ServerSetting()
@@ -354,13 +358,13 @@ System.ComponentModel.PropertyChangedEventArgs) Handles Me.PropertyChanged
                 Select Case upperName
                     Case "DEVLAPTOP"
                         Me("conSTR") = My.Settings.DevSetting
-                        Me("conClaims") = My.Settings.LocalClaims
+                        Me("conClaims") = My.Settings.DevClaims
                     Case "DEV-NOTEBOOK"
                         Me("conSTR") = My.Settings.DevSetting
-                        Me("conClaims") = My.Settings.LocalClaims
+                        Me("conClaims") = My.Settings.DevClaims
                     Case "OFFICESERVER"
                         Me("conSTR") = My.Settings.DevSetting
-                        Me("conClaims") = My.Settings.LocalClaims
+                        Me("conClaims") = My.Settings.DevClaims
                     Case Else 'use default config values
                 End Select
             End If
