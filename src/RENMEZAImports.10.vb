@@ -272,10 +272,12 @@ Partial Public Class RENMEZAImports
 
         Catch ex As Exception
 
-            ' The failure is only shown on the label and is not rethrown. The count on ProbarLbl2
-            ' has already been shown and the caller carries on.
+            ' The failure is shown on the label, the change count is not logged, and the import
+            ' stops as after Msg 1 and Msg 2.
             Form1.Form1_ProbarLbl1.Text = "Could not update database - Program aborted (Msg 3)"
             Form1.Form1_ProbarLbl1.Refresh()
+            xMemberLoadContinue = False
+            Exit Sub
 
         End Try
 
@@ -333,10 +335,15 @@ Partial Public Class RENMEZAImports
                 Try
 
                     ' BackupFolder is joined straight to the file name, so it must end with a path
-                    ' separator. Move errors are ignored.
-                    x.MoveTo(dsLogon.Tables("FTPDetails").Rows(0).Item("BackupFolder").ToString & x.Name)
-                    If IO.File.Exists(x.Name) = True Then
-                        IO.File.Delete(x.Name)
+                    ' separator. Move errors are ignored. When a copy already exists in the backup
+                    ' folder, that copy is kept and the import file is deleted.
+                    Dim xSource As String = x.FullName
+                    Dim xBackup As String = dsLogon.Tables("FTPDetails").Rows(0).Item("BackupFolder").ToString & x.Name
+                    If IO.File.Exists(xBackup) = False Then
+                        x.MoveTo(xBackup)
+                    End If
+                    If IO.File.Exists(xSource) = True Then
+                        IO.File.Delete(xSource)
                     End If
 
                 Catch ex As Exception
