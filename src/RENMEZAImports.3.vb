@@ -12,8 +12,9 @@ Partial Public Class RENMEZAImports
     ''' <summary>
     ''' Loads each authorisation row into tblAuthority, and its supplier and benefit rows into
     ''' tblAuthAdd. An existing authority with the same member, dependant and auth number is deleted
-    ''' first, so reloading a file replaces it rather than duplicating it. Rows whose member or
-    ''' dependant cannot be found are listed in one error mail sent after the loop.
+    ''' once its replacement is written, so reloading a file replaces it rather than duplicating it.
+    ''' Rows whose member or dependant cannot be found are listed in one error mail sent after the
+    ''' loop.
     ''' </summary>
     Public Shared Sub PostAuth(ByVal ds As DataSet, ByVal xFile As String)
 
@@ -56,6 +57,9 @@ Partial Public Class RENMEZAImports
         ' written.
         For x = 0 To ds.Tables("Authorisation").Rows.Count - 1
             strBSQL = String.Empty
+            xSupplierDetailsID = -1
+            xBenefitDetailsID = -1
+            xDiagnosesID = -1
             Dim strBenSQL As String = String.Empty
             xAuthNo = ds.Tables("Authorisation").Rows(x)("Auth-Number")
             xMem = ds.Tables("Authorisation").Rows(x)("Member-Number")
@@ -122,7 +126,6 @@ Partial Public Class RENMEZAImports
                     Next
 
                 End If
-                xDupda.Update(xdupDs, "duplicate")
 
 
                 ' Rows.Find searches by primary key, so these three tables must have their key on
@@ -296,10 +299,13 @@ Partial Public Class RENMEZAImports
 
                 xRef = copyDataSet.Tables("Benefit").Rows.Count
                 xCols = xBenefit.Columns.Count
+                xBenHol = 0
                 If xRef > 0 And (xBenefit.Columns.Count < 4) Then
                     xBenHol = 0
                 Else
-                    xBenHol = xBenHol + copyDataSet.Tables("Benefit").Rows(ImRow)("Maximum-Cost")
+                    For ImRow = 0 To xRef - 1
+                        xBenHol = xBenHol + copyDataSet.Tables("Benefit").Rows(ImRow)("Maximum-Cost")
+                    Next
                 End If
 
 
@@ -323,37 +329,39 @@ Partial Public Class RENMEZAImports
                 xAuthCmd.Parameters.AddWithValue("@Status", xStatus)
                 xAuthCmd.Parameters.AddWithValue("@UserName", My.User.Name)
                 xAuthCmd.Parameters.AddWithValue("@FileName", xFile)
-                Dim mNewCon As SqlConnection = New SqlConnection(My.Settings.conClaims)
-                mNewCon.Open()
-                Dim cmdNew As SqlCommand = xAuthCmd
-                cmdNew.CommandText = strSQL
-                cmdNew.Connection = mNewCon
-                Dim newAuthorisationID As Integer = CInt(cmdNew.ExecuteScalar())
-                mNewCon.Close()
-                ' Every 'GetID' placeholder is replaced with the new authority id, which links the
-                ' supplier rows to the authority just inserted. This has to run after
-                ' ExecuteScalar has returned that id.
-                strBSQL = strBSQL.Replace("GetID", newAuthorisationID)
-                ' Skipped when there are no suppliers, because a command with empty text cannot be
-                ' executed.
-                If Not String.IsNullOrEmpty(strBSQL) Then
+                Using mNewCon As SqlConnection = New SqlConnection(My.Settings.conClaims)
                     mNewCon.Open()
-                    cmdNew = xAddCmd
-                    cmdNew.CommandText = strBSQL
+                    Dim cmdNew As SqlCommand = xAuthCmd
+                    cmdNew.CommandText = strSQL
                     cmdNew.Connection = mNewCon
-                    cmdNew.ExecuteNonQuery()
+                    Dim newAuthorisationID As Integer = CInt(cmdNew.ExecuteScalar())
                     mNewCon.Close()
-                End If
+                    ' Every 'GetID' placeholder is replaced with the new authority id, which links the
+                    ' supplier rows to the authority just inserted. This has to run after
+                    ' ExecuteScalar has returned that id.
+                    strBSQL = strBSQL.Replace("GetID", newAuthorisationID)
+                    ' Skipped when there are no suppliers, because a command with empty text cannot be
+                    ' executed.
+                    If Not String.IsNullOrEmpty(strBSQL) Then
+                        mNewCon.Open()
+                        cmdNew = xAddCmd
+                        cmdNew.CommandText = strBSQL
+                        cmdNew.Connection = mNewCon
+                        cmdNew.ExecuteNonQuery()
+                        mNewCon.Close()
+                    End If
 
-                strBenSQL = strBenSQL.Replace("GetID", newAuthorisationID)
-                If Not String.IsNullOrEmpty(strBenSQL) Then
-                    mNewCon.Open()
-                    cmdNew = xBenCmd
-                    cmdNew.CommandText = strBenSQL
-                    cmdNew.Connection = mNewCon
-                    cmdNew.ExecuteNonQuery()
-                    mNewCon.Close()
-                End If
+                    strBenSQL = strBenSQL.Replace("GetID", newAuthorisationID)
+                    If Not String.IsNullOrEmpty(strBenSQL) Then
+                        mNewCon.Open()
+                        cmdNew = xBenCmd
+                        cmdNew.CommandText = strBenSQL
+                        cmdNew.Connection = mNewCon
+                        cmdNew.ExecuteNonQuery()
+                        mNewCon.Close()
+                    End If
+                End Using
+                xDupda.Update(xdupDs, "duplicate")
 
                 copyDataSet.Dispose()
             End If
@@ -398,55 +406,58 @@ Partial Public Class RENMEZAImports
 
         Dim mStr As IO.StreamReader
         mStr = New IO.StreamReader(xFileName)
-        strLine = mStr.ReadLine()
-
-        ' The first line is split here only to count columns. The loop below still loads it as a
-        ' data row.
-        xArray = strLine.Split(",")
-        xTable = New DataTable
-        For Each xLine In xArray
-            ' The columns have no names, so SqlBulkCopy maps them by position. The file's field
-            ' order must therefore match the column order of tmpMemberList.
-            xTable.Columns.Add(New DataColumn)
-        Next
-
-        Do
-            If strLine Is Nothing Then
-                Exit Do
-            End If
-            mRow = xTable.NewRow
-            ' Setting ItemArray with more values than the first line had columns throws.
-            mRow.ItemArray = strLine.Split(",")
-
-            ' Lines with an empty first field are skipped, but they are still counted in
-            ' xRowCount.
-            If Not String.IsNullOrEmpty(mRow(0).ToString) Then
-                ' Field 9 is cleared when it repeats field 8.
-                If mRow(9).length > 1 Then
-                    If mRow(9) = mRow(8) Then
-                        mRow(9) = String.Empty
-                    End If
-                End If
-
-                xTable.Rows.Add(mRow)
-            End If
-
-            xRowCount = (xRowCount) + 1
+        Try
             strLine = mStr.ReadLine()
 
-        Loop Until strLine = "END"
+            ' The first line is split here only to count columns. The loop below still loads it as a
+            ' data row.
+            xArray = strLine.Split(",")
+            xTable = New DataTable
+            For Each xLine In xArray
+                ' The columns have no names, so SqlBulkCopy maps them by position. The file's field
+                ' order must therefore match the column order of tmpMemberList.
+                xTable.Columns.Add(New DataColumn)
+            Next
 
-        strBS = New SqlClient.SqlBulkCopy(xNewCon, Data.SqlClient.SqlBulkCopyOptions.TableLock, Nothing)
-        strBS.DestinationTableName = "tmpMemberList"
+            Do
+                If strLine Is Nothing Then
+                    Exit Do
+                End If
+                mRow = xTable.NewRow
+                ' Setting ItemArray with more values than the first line had columns throws.
+                mRow.ItemArray = strLine.Split(",")
 
-        ' A batch size equal to the row count sends all rows as one batch.
-        strBS.BatchSize = xTable.Rows.Count
-        xNewCon.Open()
-        strBS.WriteToServer(xTable)
-        xNewCon.Close()
-        strBS.Close()
-        xTable.Dispose()
-        mStr.Close()
+                ' Lines with an empty first field are skipped, but they are still counted in
+                ' xRowCount.
+                If Not String.IsNullOrEmpty(mRow(0).ToString) Then
+                    ' Field 9 is cleared when it repeats field 8.
+                    If mRow(9).length > 1 Then
+                        If mRow(9) = mRow(8) Then
+                            mRow(9) = String.Empty
+                        End If
+                    End If
+
+                    xTable.Rows.Add(mRow)
+                End If
+
+                xRowCount = (xRowCount) + 1
+                strLine = mStr.ReadLine()
+
+            Loop Until strLine = "END"
+
+            strBS = New SqlClient.SqlBulkCopy(xNewCon, Data.SqlClient.SqlBulkCopyOptions.TableLock, Nothing)
+            strBS.DestinationTableName = "tmpMemberList"
+
+            ' A batch size equal to the row count sends all rows as one batch.
+            strBS.BatchSize = xTable.Rows.Count
+            xNewCon.Open()
+            strBS.WriteToServer(xTable)
+        Finally
+            xNewCon.Close()
+            If strBS IsNot Nothing Then strBS.Close()
+            If xTable IsNot Nothing Then xTable.Dispose()
+            mStr.Close()
+        End Try
 
     End Sub
 
@@ -506,6 +517,7 @@ Partial Public Class RENMEZAImports
             Catch ex As Ionic.Zip.ZipException
                 MsgBox("Could not unzip file " & tstr & _
                                   " because " & ex.Message)
+                Continue For
             End Try
 
             'Load tmpMemberList
@@ -598,7 +610,7 @@ Partial Public Class RENMEZAImports
 
                 Dim xReturnParam As New ArrayList
                 Try
-                    Call iToothSharedCode.Mailer.GetMailParameters(My.Settings.AppMailType, My.Settings.conSTR)
+                    xReturnParam = iToothSharedCode.Mailer.GetMailParameters(My.Settings.AppMailType, My.Settings.conSTR)
 
                 Catch ex As Exception
                     Console.Write("Message sending problems " & ex.Message.ToString)
