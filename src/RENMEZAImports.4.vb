@@ -38,21 +38,22 @@ Partial Public Class RENMEZAImports
                 Try
 
                     ' The scheme id is the second "|"-separated part of the lookup result. If the
-                    ' lookup fails, the message is shown and processing goes on with inSchemeID
-                    ' still 0.
+                    ' lookup fails, the message is shown and the record is skipped.
                     SchemeID = EDIFunctions.bdQuickFind(My.Settings.conClaims, "tOption", CStr(inOption), _
                                                         "tblSchemeTable", "", "", "id", Nothing)
                     SchemeID = SchemeID.Split("|")
                     inSchemeID = CInt(SchemeID(1))
                 Catch ex As Exception
                     MsgBox("Could not update for scheme " & inOption & vbCrLf & ex.Message)
+                    Form1.From1_ProgBar.Value = Form1.From1_ProgBar.Value + 1
+                    Continue For
                 End Try
                 If strOption = "CURRENT" Then
 
                     Dim exists0 As String = Nothing
                     exists0 = EDIFunctions.bdQuickFind(My.Settings.conClaims, "tMemNumber", strMemNo, _
                                                        "tblMemScheme", "FK_SchemeID", CStr(inSchemeID), "tStatus", Nothing)
-                    If (String.IsNullOrEmpty(exists0) And split(16) = "H") Then
+                    If ((String.IsNullOrEmpty(exists0) OrElse exists0.Contains("Cur")) And split(16) = "H") Then
                         'UPDATE THE SURNAME AND INITIALS
                         Dim CheckSQL As String = "Select * from tblMemScheme where tMemnumber = @MemNo and FK_SchemeID = @SchemeID and (tStatus is null or tStatus = 'Cur')"
                         Dim ds As New DataSet
@@ -80,7 +81,7 @@ Partial Public Class RENMEZAImports
                         dteExitDatex = split(23).ToString
                         ' An exit date earlier than the join date is replaced by the short-date
                         ' text of Date.MinValue.
-                        If CDate(dteExitDatex) < CDate(dteJoinDate) Then
+                        If dteExitDatex.Trim <> "" AndAlso CDate(dteExitDatex) < CDate(dteJoinDate) Then
                             dteExitDatex = Date.MinValue.ToShortDateString
                         End If
 
@@ -91,24 +92,23 @@ Partial Public Class RENMEZAImports
                         ' proper-cased first names.
                         split(8) = split(8).replace("'", "")
 
-                        ' This swaps the first two parts of a dd/MM/yyyy short date, so
-                        ' "05/03/2024" becomes "03/05/2024". It relies on a two-digit day and
-                        ' month.
-                        dteExitDate = dteExitDate.Substring(3, 2) & "/" & dteExitDate.Substring(0, 2) & "/" & dteExitDate.Substring(6, 4)
+                        ' This writes today's date as MM/dd/yyyy, so 5 March 2024 becomes
+                        ' "03/05/2024".
+                        dteExitDate = Now.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
                         Dim RecordsRet As Integer = ds.Tables(0).Rows.Count
                         ' The row is changed only when exactly one current row matches. With two
                         ' or more matches, nothing is updated or inserted.
                         If RecordsRet = 1 Then
                             For f As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                                ds.Tables(0).Rows(f)("tMM_Surname") = strSurname
-                                ds.Tables(0).Rows(f)("tMM_Name") = strFirstnames
+                                ds.Tables(0).Rows(f)("tMM_Surname") = strSurname.Replace("''", "'")
+                                ds.Tables(0).Rows(f)("tMM_Name") = strFirstnames.Replace("''", "'")
                                 ds.Tables(0).Rows(f)("tMM_Initials") = strInitials
                                 ds.Tables(0).Rows(f)("dLogDate") = Now
                                 ds.Tables(0).Rows(f)("txtImportFile") = xFile
                                 ds.Tables(0).Rows(f)("tStatus") = "Cur"
                                 ds.Tables(0).Rows(f)("dtePolicyStart") = dteJoinDate
-                                ds.Tables(0).Rows(f)("dteSuspensionStart") = dteSuspensionStart
+                                ds.Tables(0).Rows(f)("dteSuspensionStart") = If(dteSuspensionStart.HasValue, CObj(dteSuspensionStart.Value), DBNull.Value)
                             Next
                             da.Update(ds, "ActiveMembers")
                         End If
@@ -176,8 +176,11 @@ Partial Public Class RENMEZAImports
                         ' Field 7 of the record is stored as the scheme exit date.
                         myCommand.Parameters.AddWithValue("@SchemeExit", split(7))
                         myCommand.Parameters.AddWithValue("@MemberID", MemNo)
-                        myCommand.ExecuteNonQuery()
-                        myConnection.Close()
+                        Try
+                            myCommand.ExecuteNonQuery()
+                        Finally
+                            myConnection.Close()
+                        End Try
                     End If
                 End If
             End If
