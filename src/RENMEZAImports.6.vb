@@ -101,8 +101,10 @@ Partial Public Class RENMEZAImports
             If xDepCount > 0 And xDepCount > xDelCount Then
                 xds.Tables("tblMemDetails").Rows(xDepCount - 1)("tSchemeStatus") = "Left"
                 xds.Tables("tblMemDetails").Rows(xDepCount - 1)("tFlag1") = "X"
-                ' CDate throws if the off date is empty or not a date.
-                xds.Tables("tblMemDetails").Rows(xDepCount - 1)("dSchemeExit") = CDate(xds.Tables("tmpImport").Rows(i)("Dependant Off Date"))
+                ' The exit date is only set when the off date holds a date.
+                If IsDate(xds.Tables("tmpImport").Rows(i)("Dependant Off Date")) Then
+                    xds.Tables("tblMemDetails").Rows(xDepCount - 1)("dSchemeExit") = CDate(xds.Tables("tmpImport").Rows(i)("Dependant Off Date"))
+                End If
                 xds.Tables("tblMemDetails").Rows(xDepCount - 1)("tLogDate") = Now()
                 xds.Tables("tblMemDetails").Rows(xDepCount - 1)("tLogUser") = My.User.Name
 
@@ -125,7 +127,12 @@ Partial Public Class RENMEZAImports
             xDCAdap.Update(xds, "tblMemDetails")
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            If Auto = False Then
+                MsgBox(ex.Message)
+            Else
+                Console.WriteLine(ex.Message)
+            End If
+            xDelCount = 0
         End Try
 
         If Auto = False Then
