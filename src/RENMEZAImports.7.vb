@@ -108,12 +108,11 @@ Partial Public Class RENMEZAImports
             dtrs = Nothing
             Try
                 ' xPos is the cursor into dviMembers. Once it runs past the last current member,
-                ' the indexer throws and the cursor steps back one. Every remaining file row is
-                ' then compared against that last current member.
+                ' the indexer throws and every remaining file row is then compared against that
+                ' last current member.
                 dtrs = dviMembers.Item(xPos)
             Catch ex
-                xPos -= 1
-                dtrs = dviMembers.Item(xPos)
+                dtrs = dviMembers.Item(dviMembers.Count - 1)
             End Try
             MMCounter = MMCounter + 1
 
@@ -145,7 +144,7 @@ Partial Public Class RENMEZAImports
                             Throw ex1
 
                         End Try
-                    Else
+                    ElseIf xPos < dviMembers.Count Then
                         ' The file member exists in tblMemScheme but not at the cursor, so the
                         ' cursor's member is treated as missing from the file and is resigned
                         ' along with its dependants.
@@ -183,6 +182,36 @@ Partial Public Class RENMEZAImports
                 End If
             End If
         Next
+
+        ' Current members left after the last file row are missing from the file.
+        Do While xPos < dviMembers.Count
+            dtrs = dviMembers.Item(xPos)
+            Console.WriteLine("Deleted - " & dtrs.Item(2) & "/" & dtrs.Item(1))
+            arlMemTbd.Add(dtrs.Item(2))
+            dtrs.Item(7) = "(2) " & strTempFileParts(strTempFileParts.length - 1)
+            dtrs.Item(8) = Now.ToShortDateString
+            dtrs.Item(9) = "Res"
+            dtrs.Item(11) = Now
+            dtrs.Item(12) = xFund
+
+            xValue = "FK_MemberID = " & dtrs(0)
+
+            dtrImportedDependancies = New DataView(dtsAll.Tables("CurrentBeneficieries"), xValue, "", DataViewRowState.CurrentRows)
+
+            RowCount = dtrImportedDependancies.Count
+
+            For x = 0 To RowCount - 1
+
+                xMember = dtrImportedDependancies(x)
+
+                xMember.Item(11) = Now
+                xMember.Item(12) = "Left"
+                xMember.Item(19) = Now
+                xMember.Item(20) = "iTooth Member Import"
+
+            Next
+            xPos += 1
+        Loop
 
         intSecs = DateDiff(DateInterval.Second, DtM, Now)
 
@@ -266,16 +295,16 @@ Partial Public Class RENMEZAImports
                 xBen_row.Item("tMemType") = strMemberTypes
 
                 xBen_row.Item("tSurname") = StrConv(dviTempMembers.Item(x).Item("Dependant Surname"), VbStrConv.ProperCase)
-                xBen_row.Item("tNames") = StrConv(dviTempMembers.Item(x).Item("Dependant First Name"), VbStrConv.ProperCase) & StrConv(dviTempMembers.Item(x).Item("Dependant Second Names"), VbStrConv.ProperCase)
+                xBen_row.Item("tNames") = Trim(StrConv(dviTempMembers.Item(x).Item("Dependant First Name"), VbStrConv.ProperCase) & " " & StrConv(dviTempMembers.Item(x).Item("Dependant Second Names"), VbStrConv.ProperCase))
                 xBen_row.Item("tInitials") = dviTempMembers.Item(x).Item("Dependant Initials")
 
                 dtm1 = Date.Parse(dviTempMembers.Item(x).Item("Dependant Birth Date"))
                 DepB = dtm1.ToShortDateString
 
-                ' Years before 1950 or in the future are rebuilt by inserting "19" after the
-                ' seventh character, so 01-Feb-45 becomes 01-Feb-1945. Values shorter than nine
-                ' characters make Substring throw.
-                If DepB.Year < 1950 Or DepB > Date.Today Then
+                ' Years before 1950 or in the future, given with two digits, are rebuilt by
+                ' inserting "19" after the seventh character, so 01-Feb-45 becomes 01-Feb-1945.
+                ' Values shorter than nine characters make Substring throw.
+                If (DepB.Year < 1950 Or DepB > Date.Today) AndAlso Not CStr(dviTempMembers.Item(x).Item("Dependant Birth Date")).Contains(CStr(DepB.Year)) Then
                     dmcomm = dviTempMembers.Item(x).Item("Dependant Birth Date").substring(0, 7) & "19" _
                     & dviTempMembers.Item(x).Item("Dependant Birth Date").substring(7, 2)
                     xBen_row.Item("dDOB") = dmcomm
