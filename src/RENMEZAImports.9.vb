@@ -235,7 +235,7 @@ Partial Public Class RENMEZAImports
 
         Form1.Form1_ProbarLbl1.Text = "Updating database with new and resigned dependants...."
         Form1.Form1_ProbarLbl1.Refresh()
-        Form1.Form1_ProbarLbl2.Text = xNew.Count - 1 & " dependants added"
+        Form1.Form1_ProbarLbl2.Text = xNew.Count & " dependants added"
         Form1.Form1_ProbarLbl2.Refresh()
 
         Dim xCmc As New SqlClient.SqlCommandBuilder(xCmd3)
