@@ -16,9 +16,9 @@ Partial Public Class ReadEDIFACT
         Dim Da1 As SqlDataAdapter
 
         If xTreatDR.Length = 0 Then
-            Da1 = New SqlDataAdapter("Update tblClaimHeader Set nTotAmt = " & xTot & ", nLineAmtTot = " & xTot & " Where id = " & xHeaderID, My.Settings.conClaims)
+            Da1 = New SqlDataAdapter("Update tblClaimHeader Set nTotAmt = " & xTot.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", nLineAmtTot = " & xTot.ToString(System.Globalization.CultureInfo.InvariantCulture) & " Where id = " & xHeaderID, My.Settings.conClaims)
         Else
-            Da1 = New SqlDataAdapter("Update tblClaimHeader Set nTotAmt = " & xTot & ", nLineAmtTot = " & xTot & ", tTreatingPracNo = @TreatDR Where id = " & xHeaderID, My.Settings.conClaims)
+            Da1 = New SqlDataAdapter("Update tblClaimHeader Set nTotAmt = " & xTot.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", nLineAmtTot = " & xTot.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", tTreatingPracNo = @TreatDR Where id = " & xHeaderID, My.Settings.conClaims)
             Da1.SelectCommand.Parameters.AddWithValue("@TreatDR", xTreatDR)
         End If
 
@@ -196,6 +196,8 @@ Partial Public Class ReadEDIFACT
                     xClaimLineFields.Add(ecolSize)
                 Next
             Catch
+                xClaimLineFields.Clear()
+                Throw
             Finally
                 If reader IsNot Nothing AndAlso Not reader.IsClosed Then
                     reader.Close()
@@ -253,8 +255,11 @@ Partial Public Class ReadEDIFACT
         Dim dte As Date
         ' Only the first row is read. With no row, the value becomes the default Date, which turns
         ' splitting off.
-        dte = cmd.ExecuteScalar()
-        ConGP.Close()
+        Try
+            dte = cmd.ExecuteScalar()
+        Finally
+            ConGP.Close()
+        End Try
         If dte = #12:00:00 AM# Then
             SplitClaims = False
         Else
