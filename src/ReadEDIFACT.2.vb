@@ -118,7 +118,7 @@ Partial Public Class ReadEDIFACT
                         ' first.
                         If LineNumberCodes.ContainsKey(FieldName) Then
                             LineNumberCodes.Remove(FieldName)
-                            LineNumberCodes.Add(FieldName, RFFArray(1))
+                            LineNumberCodes.Add(FieldName, If(RFFArray.length > 1, RFFArray(1), "No PTN name supplied"))
                         Else
                             If RFFArray.length > 1 Then 'to handle err 8 error
                                 LineNumberCodes.Add(FieldName, RFFArray(1))
@@ -251,6 +251,10 @@ Partial Public Class ReadEDIFACT
 
                                 ClaimLineDr("FK_EDIClaimInputID") = -1
 
+                                ClaimLineDr("dteUpdateDate") = Now
+
+                                ClaimLineDr("txtUpdateUser") = My.User.Name
+
                                 ClaimLineDr("txtBatchNo") = "New"
 
                                 ClaimLineDr("txtClaimNo") = "New"
@@ -299,6 +303,10 @@ Partial Public Class ReadEDIFACT
                                 'Go back one step since we read the next segment already
                                 i = i - 1
                                 ClaimLineDr("FK_EDIClaimInputID") = -1
+
+                                ClaimLineDr("dteUpdateDate") = Now
+
+                                ClaimLineDr("txtUpdateUser") = My.User.Name
 
                                 ClaimLineDr("txtBatchNo") = "New"
 
