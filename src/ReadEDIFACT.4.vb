@@ -75,10 +75,13 @@ Partial Public Class ReadEDIFACT
         Try
             daHeader.Update(BatchDS.Tables("BatchHeader"))
             ' The batch number is appended with a "|" separator only when the header insert
-            ' succeeds. Processing continues after a failure message.
+            ' succeeds. Processing stops after a failure message.
             ResubmitVariables.xBatchArrlist += xNewBatchNo & "|"
         Catch Ex As System.Exception
             MsgBox("Batch Header Update Issue ---- " & Ex.Message)
+            daHeader.Dispose()
+            BatchDS.Dispose()
+            Exit Sub
         End Try
 
         daHeader.Dispose()
@@ -314,6 +317,7 @@ Partial Public Class ReadEDIFACT
                 HeaderDS.Tables("ClaimLines").Clear() 'I guess this is done so the data is reffreshed for the next run of the loop or just clear in case
             Catch Ex As System.Exception
                 MsgBox("Claim Lines Numbering Issue ---- " & Ex.Message)
+                HeaderDS.Tables("ClaimLines").Clear()
             End Try
         Next
         ' The duplicate check runs only after every claim in the batch has been numbered.
