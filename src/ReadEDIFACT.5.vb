@@ -95,6 +95,7 @@ Partial Public Class ReadEDIFACT
         ds2.Tables("ClaimHeader").Clear()
 
         Dim xBatch As String = String.Empty
+        Dim daMems As SqlDataAdapter = Nothing
         If cnBatchesX > 0 Then
             Form1.From1_ProgBar.Minimum = 0
             Form1.From1_ProgBar.Maximum = cnBatchesX
@@ -105,7 +106,7 @@ Partial Public Class ReadEDIFACT
             Form1.Form1_ProbarLbl2.Text = ""
             Form1.Form1_ProbarLbl2.Refresh()
             'Load existing members
-            Dim daMems As New SqlDataAdapter("SELECT id, [FK_SchemeID],[tMemNumber],[tStatus],[dtePolicyStart],[dteSuspensionStart],[tFund] FROM [db_iTooth_Prod].[dbo].[tblMemScheme] Where tMemNumber In (Select Distinct NAD_MemberNo FROM [renleFen].[dbo].[EDIClaimInput] where txtBatchNo = @BatchNo)", My.Settings.conClaims)
+            daMems = New SqlDataAdapter("SELECT id, [FK_SchemeID],[tMemNumber],[tStatus],[dtePolicyStart],[dteSuspensionStart],[tFund] FROM [db_iTooth_Prod].[dbo].[tblMemScheme] Where tMemNumber In (Select Distinct NAD_MemberNo FROM [renleFen].[dbo].[EDIClaimInput] where txtBatchNo = @BatchNo)", My.Settings.conClaims)
             daMems.SelectCommand.Parameters.AddWithValue("@BatchNo", ds.Tables("OpenEDIInput").Rows(rowBat).Item("txtBatchNo"))
             daMems.Fill(ds, "ThisBatchMembers")
 
@@ -115,6 +116,7 @@ Partial Public Class ReadEDIFACT
             Form1.Form1_ProbarLbl2.Text = ""
             Form1.Form1_ProbarLbl2.Refresh()
             ' With no open rows, nothing is validated, reported or written back.
+            daCon.Dispose()
             Exit Sub
         End If
         Try
@@ -123,6 +125,11 @@ Partial Public Class ReadEDIFACT
                 ' xBatch holds the previous row's batch number.
                 If xTxt <> xBatch Then
                     xBatchArray.Add(xTxt)
+                    If rowBat > 0 Then
+                        daMems.SelectCommand.Parameters("@BatchNo").Value = xTxt
+                        ds.Tables("ThisBatchMembers").Clear()
+                        daMems.Fill(ds, "ThisBatchMembers")
+                    End If
                     Form1.Form1_ProbarLbl1.Text = xTxt1 & " to Batch No. " & xTxt
                     Form1.Form1_ProbarLbl1.Refresh()
                 End If
@@ -159,6 +166,7 @@ Partial Public Class ReadEDIFACT
                         xTriff(2) = "0"
                     End If
                 Catch ex As Exception
+                    xTriff = New String() {"0", "0", "0"}
                     MsgBox("EDI Input Update Issue (Doctor not found) ---- " & ex.Message)
                 End Try
                 daRowHead("tRefNo") = ds.Tables("OpenEDIInput").Rows(rowBat).Item("RFF_AccountNo")
@@ -240,32 +248,38 @@ Partial Public Class ReadEDIFACT
                         xRoles(1) = "0"
                     End If
                 Catch ex As Exception
+                    xRoles = New String() {"0", "0"}
                     MsgBox("EDI Input Update Issue (Doctor not found) ---- " & ex.Message)
                 End Try
 
                 ds2.Tables("ClaimHeader").Rows.Add(daRowHead)
+                Dim xHeadOK As Boolean = False
                 Try
                     ' Update sends only rows in the Added state and accepts them afterwards, so
                     ' each call inserts just this claim's header and _ID then holds its new id. If
-                    ' the insert fails, xHead keeps the previous claim's value and the row stays
-                    ' Added, so it is sent again with the next Update.
+                    ' the insert fails, the row is removed and this claim is left open.
                     daHead.Update(ds2, "ClaimHeader")
                     xHead = _ID.Value
+                    xHeadOK = True
                 Catch ex As Exception
+                    ds2.Tables("ClaimHeader").Rows.Remove(daRowHead)
                     MsgBox("Claim Header Update Issue ---- " & ex.Message)
                 End Try
 
-                ' The Posted status stays in memory until daEDI.Update at the end. If the run
-                ' stops before then, these rows are still open and are picked up again.
-                ds.Tables("OpenEDIInput").Rows(rowBat).Item("txtStatus") = "Posted"
-                'Post claim details
-                PostClaimDetail(CInt(xMemID), xMem, xTxt, CStr(xClaimNo), CInt(xHead), CInt(xRoles(1)), xString1, xTreatPrac, xSchemeID)
+                If xHeadOK Then
+                    ' The Posted status stays in memory until daEDI.Update at the end. If the run
+                    ' stops before then, these rows are still open and are picked up again.
+                    ds.Tables("OpenEDIInput").Rows(rowBat).Item("txtStatus") = "Posted"
+                    'Post claim details
+                    PostClaimDetail(CInt(xMemID), xMem, xTxt, CStr(xClaimNo), CInt(xHead), CInt(xRoles(1)), xString1, xTreatPrac, xSchemeID)
+                End If
                 xBatch = xTxt
                 Form1.From1_ProgBar.Value = Form1.From1_ProgBar.Value + 1
             Next
         Catch ex As Exception
             MessageBox.Show("Exception occured" & ex.Message)
         End Try
+        daCon.Dispose()
 
         ' Each stage renames the label by replacing the exact prefix set by the stage before.
         ' Changing one prefix stops every later Replace from matching.
@@ -331,7 +345,7 @@ Partial Public Class ReadEDIFACT
         End Try
 
         ' The table lookup is case-insensitive, so "distinctBatches" finds DistinctBatches.
-        Dim errCnter As Integer = ds.Tables("distinctBatches").Rows.Count
+        Dim errCnter As Integer = If(ds.Tables.Contains("DistinctBatches"), ds.Tables("distinctBatches").Rows.Count, 0)
         Dim rowNum As Integer
         For rowNum = 0 To errCnter - 1
 
