@@ -42,15 +42,16 @@ Partial Public Class ReadEDIFACT
     Public Shared Sub UpdateBatchStatus(ByVal xBatchNo As String)
         Try
 
-            Dim xConn = New SqlConnection(My.Settings.conClaims)
+            Using xConn As New SqlConnection(My.Settings.conClaims)
 
-            xConn.Open()
-            Dim Comm13 As New SqlCommand("Update tblBatchSummary Set tStatus = 'Posted' where tBatchNo = @BatchNo", xConn)
-            ' Nothing is sent as DBNull, which the equality test does not match, so no batch
-            ' changes.
-            Comm13.Parameters.AddWithValue("@BatchNo", If(xBatchNo, CObj(DBNull.Value)))
-            Comm13.ExecuteNonQuery()
-            xConn.Close()
+                xConn.Open()
+                Dim Comm13 As New SqlCommand("Update tblBatchSummary Set tStatus = 'Posted' where tBatchNo = @BatchNo", xConn)
+                ' Nothing is sent as DBNull, which the equality test does not match, so no batch
+                ' changes.
+                Comm13.Parameters.AddWithValue("@BatchNo", If(xBatchNo, CObj(DBNull.Value)))
+                Comm13.ExecuteNonQuery()
+                xConn.Close()
+            End Using
         Catch ex As Exception
             ' The failure is only shown to the user and not rethrown, so callers cannot tell
             ' whether the batch was posted.
