@@ -21,7 +21,7 @@ Partial Public Class ReadEDIFACT
                 v_da1 = New SqlDataAdapter("Update EDIClaimInput Set txtErrCode = Null Where txtFileName = @FileName", My.Settings.conSTR)
                 v_da1.SelectCommand.Parameters.AddWithValue("@FileName", If(xFileName, String.Empty))
             Else
-                v_da1 = New SqlDataAdapter("Update EDIClaimInput Set txtErrCode = Null Where txtErrCode Is Null and txtBatchNo = @BatchNo", My.Settings.conSTR)
+                v_da1 = New SqlDataAdapter("Update EDIClaimInput Set txtErrCode = Null Where txtBatchNo = @BatchNo", My.Settings.conSTR)
                 v_da1.SelectCommand.Parameters.AddWithValue("@BatchNo", xBatchNo)
             End If
             v_cbOri = New SqlCommandBuilder(v_da1)
@@ -152,7 +152,7 @@ Partial Public Class ReadEDIFACT
                 If VChkItems(v_i, 0) = "NAD_TreatingDr" And String.IsNullOrEmpty(MNS(v_ds.Tables("EDIClaims").Rows(v_d).Item(VChkItems(v_i, 0)))) Then
                     GoTo Next_v_i
                 End If
-                vNum = v_ds.Tables("EDIClaims").Rows(v_d).Item(VChkItems(v_i, 0))
+                vNum = vFldVal
 
                 vNum = Trim(vNum)
                 If VChkItems(v_i, 3) = "nGrpPracNo" Or VChkItems(v_i, 3) = "nPracNo" Then
@@ -368,7 +368,7 @@ Next_v_i:
             v_l = v_ds.Tables("HeaderDups").Rows(1).Item("id")
 
             'check header dependents match
-            v_da2 = New SqlDataAdapter("Select * From tblEDILineItems Where FK_EDIClaimInputID = " & v_InID & " or FK_EDIClaimInputID = " & v_l, My.Settings.conSTR)
+            v_da2 = New SqlDataAdapter("Select * From tblEDILineItems Where FK_EDIClaimInputID = " & v_InID & " or FK_EDIClaimInputID = " & v_l & " Order by Case When FK_EDIClaimInputID = " & v_InID & " Then 0 Else 1 End, id", My.Settings.conSTR)
             v_da2.Fill(v_ds, "DetailDups")
             v_result2 = v_ds.Tables("DetailDups").Rows.Count
 
@@ -396,8 +396,8 @@ Next_v_i:
 
                 For v_c = 0 To v_rows - 1
                     V_A1 = v_ds.Tables("DetailDups").Rows(v_c)
-                    ' Row c is paired with row c + v_rows, so this relies on all lines of v_InID
-                    ' being read into DetailDups before those of v_l.
+                    ' Row c is paired with row c + v_rows. The order by reads all lines of v_InID
+                    ' into DetailDups before those of v_l.
                     V_B1 = v_ds.Tables("DetailDups").Rows(v_c + v_rows)
                     ' Once one pair differs, vResub stays False and the remaining pairs are not
                     ' compared.
