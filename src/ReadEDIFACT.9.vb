@@ -193,7 +193,7 @@ Partial Public Class ReadEDIFACT
                             If aryDependant.Length = 1 Then
                                 xMemdependant = aryDependant(0).ItemArray(2)
                             Else
-                                Dim xPROVIDED_DEP_NO As Integer = CInt(n.Tables("MemDep").Rows(iRow).Item("RFF_DependantNo"))
+                                Dim xPROVIDED_DEP_NO As Integer = Val(MNS(n.Tables("MemDep").Rows(iRow).Item("RFF_DependantNo")))
                                 Dim xPATNAME As String = n.Tables("MemDep").Rows(iRow).Item("RFF_PatName").ToString.ToUpper
                                 xMemdependant = String.Empty
                                 For jRow = 0 To aryDependant.Length - 1
@@ -320,7 +320,7 @@ Partial Public Class ReadEDIFACT
                         End If
                     Catch ex As Exception
 
-                        MsgBox("Tariff check failed on record " & CStr(iCount) & "(Member / Dependant valid See Message" & ex.Message)
+                        MsgBox("Tariff check failed on record " & CStr(iRow) & "(Member / Dependant valid See Message" & ex.Message)
                     End Try
 
                 Else
@@ -392,7 +392,7 @@ Partial Public Class ReadEDIFACT
                                 If aryDependant0.Length = 1 Then
                                     xMemdependant = aryDependant0(0).ItemArray(2)
                                 Else
-                                    Dim xPROVIDED_DEP_NO As Integer = CInt(n.Tables("MemDep").Rows(iRow).Item("RFF_DependantNo"))
+                                    Dim xPROVIDED_DEP_NO As Integer = Val(MNS(n.Tables("MemDep").Rows(iRow).Item("RFF_DependantNo")))
                                     Dim xPATNAME As String = n.Tables("MemDep").Rows(iRow).Item("RFF_PatName").ToString.ToUpper
                                     xMemdependant = String.Empty
                                     For jRow = 0 To aryDependant0.Length - 1
@@ -446,7 +446,7 @@ Partial Public Class ReadEDIFACT
                             End If
                         End If
                     Catch ex As Exception
-                        MsgBox("Dependant check failed on record " & CStr(iCount) & " See Message" & ex.Message)
+                        MsgBox("Dependant check failed on record " & CStr(iRow) & " See Message" & ex.Message)
                     End Try
                     xFoundFirst = False
                     Try
@@ -491,7 +491,7 @@ Partial Public Class ReadEDIFACT
                             End If
                         End If
                     Catch ex As Exception
-                        MsgBox("Tariff check failed on record " & CStr(iCount) & " See Message" & ex.Message)
+                        MsgBox("Tariff check failed on record " & CStr(iRow) & " See Message" & ex.Message)
                     End Try
 
                 End If
