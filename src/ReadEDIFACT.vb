@@ -61,6 +61,9 @@ Partial Public Class ReadEDIFACT
             objStreamReader.Close()
         Catch ex As Exception
             logMsg = "Edifcact Reader Msg No 1 - " & entirefile & ex.Message
+            DoLogFileEntry(xFile & " - " & logMsg & " " & Now.ToShortTimeString)
+            dr("txtEDIMessage") = ex.Message
+            Exit Sub
         End Try
 
         xSlitClaim()
@@ -93,7 +96,7 @@ Partial Public Class ReadEDIFACT
         ' segments.
         If strArr1.Length() = 0 Or strArr1.Length() = 1 Then ''''i.e. no records in file
             MsgBox("Reading file - " & xFile & " and the file either contained no records or is in the incorrect format")
-            DoLogFileEntry(xFile & " - file either contained no records or is in the incorrect format " & Date.Today.ToShortTimeString)
+            DoLogFileEntry(xFile & " - file either contained no records or is in the incorrect format " & Now.ToShortTimeString)
             dr("txtEDIMessage") = "The file contained no records or is in the incorrect format"
             dr("txtSwitchID") = xSender
             Exit Sub
@@ -118,7 +121,7 @@ Partial Public Class ReadEDIFACT
             UpdateLineRecs(xEDILink)
             ' Guards the index on the next line, since group processing may have moved past the
             ' last segment.
-            If xPlaceHolder >= strArr1.Length Then Exit While
+            If xPlaceHolder + 1 >= strArr1.Length Then Exit While
 
             ''''''Get Running Total
             If strArr1(xPlaceHolder + 1).StartsWith("CNT") Then
@@ -135,7 +138,7 @@ Partial Public Class ReadEDIFACT
                     xPlaceHolder2 += 1
                 Loop
 
-                If xValueCtr - xClaimLabValue <> xTotClaimValue Then
+                If Math.Round(xValueCtr - xClaimLabValue, 2) <> Math.Round(xTotClaimValue, 2) Then
                     xValueCtr = xValueCtr ''''Trap
                     DoLogFileEntry(xFile & " - One or more claims does not balance " & Now.ToLongTimeString)
                     dr("txtEDIMessage") = "One or more claims does not balance"
@@ -178,9 +181,9 @@ Partial Public Class ReadEDIFACT
             Dim xSwID As String = EDIFunctions.bdQuickFind(My.Settings.conSTR, "tSwitchID", xSender, "tblSwitchInfo", "", "", Nothing, Nothing)
 
             If String.IsNullOrEmpty(xSwID) Then '''Switch not known
-                DoLogFileEntry(xFile & " - File out of balance - Claims loaded " & xUNZCounter & " versus " & intTotRecs & " THE SWITCH " & xSender & " IS ALSO UNKNOWN " & Date.Today.ToShortTimeString)
+                DoLogFileEntry(xFile & " - File out of balance - Claims loaded " & xUNZCounter & " versus " & intTotRecs & " THE SWITCH " & xSender & " IS ALSO UNKNOWN " & Now.ToShortTimeString)
             Else
-                DoLogFileEntry(xFile & " - File out of balance - Claims loaded " & xUNZCounter & " versus " & intTotRecs & " " & Date.Today.ToShortTimeString)
+                DoLogFileEntry(xFile & " - File out of balance - Claims loaded " & xUNZCounter & " versus " & intTotRecs & " " & Now.ToShortTimeString)
             End If
             dr("txtEDIMessage") = "Number of claims in file is out of balance - Claim File stated total " & xUNZCounter
             dr("numClaimCount") = intNoOfClaims.ToString
