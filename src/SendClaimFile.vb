@@ -159,6 +159,7 @@ Public Class SendClaimFile
             End If
         Catch ex As Exception
             MsgBox(ex.Message, , Form1.Text)
+            Exit Sub
 
         End Try
 
@@ -551,19 +552,21 @@ Public Class SendClaimFile
 
         If xScheme = "12" Then
             For Each tDR As DataRow In xDS.Tables("ClaimInfo").Rows
+                ' A null benefit, which the header totals allow for this scheme, counts as 0.
+                Dim xBenefit As Decimal = If(IsDBNull(tDR.Item("nLineAmt_Benefit")), 0, tDR.Item("nLineAmt_Benefit"))
                 ' A line paid below its amount (tLineAmt 500, benefit 400, difference 100) must
                 ' carry an error code.
-                If (tDR.Item("tLineAmt") - tDR.Item("nLineAmt_Benefit") > 0) And (String.IsNullOrEmpty(tDR.Item("ErrorCode").ToString)) Then   ' Overprice Code
+                If (tDR.Item("tLineAmt") - xBenefit > 0) And (String.IsNullOrEmpty(tDR.Item("ErrorCode").ToString)) Then   ' Overprice Code
                     xText = "Should have error code Overprice Error code " & tDR.Item("id") & " Claim No " & tDR.Item("tClaimNo")
                 End If
 
                 ' Any code other than 526 counts as a rejection and requires a zero benefit.
-                If (Not String.IsNullOrEmpty(tDR.Item("ErrorCode").ToString) And tDR.Item("ErrorCode").ToString <> "526") And (tDR.Item("nLineAmt_Benefit") > 0) Then   ' Overprice Code
+                If (Not String.IsNullOrEmpty(tDR.Item("ErrorCode").ToString) And tDR.Item("ErrorCode").ToString <> "526") And (xBenefit > 0) Then   ' Overprice Code
                     xText = "Rejection should have zero benefit amount " & tDR.Item("id") & " Claim No " & tDR.Item("tClaimNo")
                 End If
 
                 ' Code 526 requires a benefit above zero.
-                If (tDR.Item("nLineAmt_Benefit") = 0) And (tDR.Item("ErrorCode").ToString = "526") Then   ' Overprice Code
+                If (xBenefit = 0) And (tDR.Item("ErrorCode").ToString = "526") Then   ' Overprice Code
                     xText = "A benefit amount of 0 is not allowed with this " & tDR.Item("ErrorCode").ToString & " error code" & tDR.Item("id") & " Claim No " & tDR.Item("tClaimNo")
 
                 End If
