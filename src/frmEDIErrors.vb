@@ -107,7 +107,12 @@ Public Class frmEDIErrors
 
         ' Reselects by index, so it lands on the same batch only if the sorted list keeps its
         ' order.
-        Me.DataGridView1.CurrentCell = Me.DataGridView1.Item(0, intCurPos)
+        If intCurPos >= LstUnionClaimErrorsBindingSource.Count Then
+            intCurPos = LstUnionClaimErrorsBindingSource.Count - 1
+        End If
+        If intCurPos >= 0 Then
+            Me.DataGridView1.CurrentCell = Me.DataGridView1.Item(0, intCurPos)
+        End If
         Me.DataGridView2.Invalidate()
 
     End Sub
