@@ -70,8 +70,8 @@ Public Class frmManageSettings
     ''' </summary>
     Public Shared Sub SendAuthMail(ByVal xSMTP As String, ByVal xUser As String, ByVal xPwd As String, ByVal xTo As String, ByVal xFrom As String, ByVal xCC As String, ByVal xBCC As String, ByVal xSubject As String, Optional ByVal xAttach As String = "")
        
+        Dim MyMailMessage As New System.Net.Mail.MailMessage()
         Try
-            Dim MyMailMessage As New System.Net.Mail.MailMessage()
 
             Dim address_from() = xFrom.Split(";")
             Dim x, y, z As Integer
@@ -128,6 +128,8 @@ Public Class frmManageSettings
             SMTP.Send(MyMailMessage)
         Catch ex As Exception
             MsgBox("Mail message could not be send due to an SMTP Exeption - " & ex.Message.ToString)
+        Finally
+            MyMailMessage.Dispose()
         End Try
     End Sub
 
