@@ -147,8 +147,11 @@ Public Class frmMove2FTP
         ' Only Yes runs the update. The lists are reloaded either way.
         If myanswer = vbYes Then
             sqlconn.Open()
-            sqlcomm.ExecuteNonQuery()
-            sqlconn.Close()
+            Try
+                sqlcomm.ExecuteNonQuery()
+            Finally
+                sqlconn.Close()
+            End Try
         End If
         Button2_Click(Me, Nothing)
         Me.Refresh()
