@@ -63,12 +63,13 @@ Public Class frmResendMails
         Try
             frmManageSettings.SendConfirmation(ds, False)
         Catch ex As Exception
+            Cursor = Cursors.Default
             MsgBox("One or more mail message could not be send" & vbCrLf & ex.ToString)
             ' On failure the form stays open.
             Exit Sub
         End Try
 
-        Cursor = Cursors.WaitCursor
+        Cursor = Cursors.Default
         MsgBox("Confirmation mails send")
 
         Me.Close()
@@ -165,6 +166,10 @@ Public Class frmResendMails
             ' SenderID is the text before the first "|". For "ABC|Name", length 8 and position 3
             ' give start = 8 - (8 - 3) = 3, so SenderID is "ABC".
             sPos = ComboBox1.Text.IndexOf("|")
+            If sPos < 0 Then
+                MsgBox("Select a switch to resend")
+                Exit Sub
+            End If
             sLength = Len(ComboBox1.Text)
             start = sLength - (sLength - sPos)
             SenderID = ComboBox1.Text.Substring(0, start)
@@ -181,6 +186,7 @@ Public Class frmResendMails
         resendFilesAdapter.Fill(ds, "tblFiles")
 
         MessageBody = String.Empty
+        dsConfirm.Tables("Confirmations").Clear()
 
         TheFilesList = New ArrayList
         For i = 0 To ds.Tables("tblFiles").Rows.Count - 1
