@@ -12,6 +12,11 @@ Public Class frmResubmit
     Dim xRePostArray As New ArrayList
 
     ''' <summary>
+    ''' Set when the claim being copied fails in its header or line items.
+    ''' </summary>
+    Private xClaimFailed As Boolean
+
+    ''' <summary>
     ''' The low four bits of a system command are used by Windows itself, so they are masked off
     ''' before matching. On close, validation of the practice box is switched off so the form can
     ''' shut even while that box holds a value its Validating handler would reject.
@@ -53,7 +58,7 @@ Public Class frmResubmit
                     Me.LstErrorsHeaderBindingSource.Sort = "Msg_Date"
                     SelectAll()
                 Catch ex As Exception
-
+                    MsgBox("Could not filter the list - " & ex.Message)
                 End Try
             Else
                 MsgBox("Practice number is not registered in the database")
@@ -149,9 +154,11 @@ Public Class frmResubmit
                 Next
                 ' The full claim table is loaded so that FindByid can locate each ticked id.
                 Me.EdiClaimInputTableAdapter1.Fill(Me.DsEDI1.EDIClaimInput)
+                Dim xDoneArray As New ArrayList
                 For xxx As Integer = 0 To xRows - 1
                     ' A failing claim shows a message, and the loop goes on with the next one.
                     Try
+                        xClaimFailed = False
                         Dim xCurrowItemzi As dsEDI.EDIClaimInputRow = Me.DsEDI1.EDIClaimInput.FindByid(CLng(xRePostArray(xxx)))
                         Dim xSelVals As String = String.Empty
                         Dim xxxyyy As Int32
@@ -164,6 +171,7 @@ Public Class frmResubmit
                         Next
 
                         CreateResubmitHeader(xCurrowItemzi)
+                        If Not xClaimFailed Then xDoneArray.Add(xRePostArray(xxx))
                     Catch ex As Exception
                         MsgBox("OOOOps some error occured - Contact the system administrator")
                     End Try
@@ -173,7 +181,7 @@ Public Class frmResubmit
                 ' Cleared here and shown in the closing message.
                 xBatchArrlist = String.Empty
                 UpdateBatch("", xRows, "Sub")
-                UpdateReposted(xRePostArray, xRows)
+                If xDoneArray.Count > 0 Then UpdateReposted(xDoneArray, xDoneArray.Count)
                 MsgBox("New batch/s has been created" & ControlChars.NewLine & "Batches - " & xBatchArrlist)
             End If
         End If
@@ -238,6 +246,7 @@ Public Class frmResubmit
             'Create Claim Detail
             CreateResubmitDetail(xOldID, xLastID)
         Catch ex As Exception
+            xClaimFailed = True
             MsgBox("Claim Log ----- " & ex.Message)
         End Try
 
@@ -285,15 +294,17 @@ Public Class frmResubmit
                 xDsLine.Tables("ClaimLines").AcceptChanges()
                 xDsLine.Tables("ClaimLines").Rows(0).SetAdded()
                 xDaLine.Update(xDsLine.Tables("ClaimLines"))
-                ' The work row is reset after each insert, so the next line starts again from the
+            Catch ex As Exception
+                xClaimFailed = True
+                MsgBox("Claim Lines ---- " & ex.Message)
+            Finally
+                ' The work row is reset after each line, so the next line starts again from the
                 ' preset fields only.
                 xDsLine.Tables(0).Clear()
                 xRowLine = xDsLine.Tables(0).NewRow
                 xRowLine.Item("txtBatchNo") = "New"
                 xRowLine.Item("dteUpdateDate") = Now()
                 xRowLine.Item("txtUpdateUser") = My.User.Name
-            Catch ex As Exception
-                MsgBox("Claim Lines ---- " & ex.Message)
             End Try
         Next
 
@@ -314,8 +325,11 @@ Public Class frmResubmit
             xSqlCmd.Parameters.AddWithValue("@id" & xxx, xIDs(xxx))
         Next
         xsqlConn.Open()
-        xSqlCmd.ExecuteNonQuery()
-        xsqlConn.Close()
+        Try
+            xSqlCmd.ExecuteNonQuery()
+        Finally
+            xsqlConn.Close()
+        End Try
 
         ' The list is reloaded so the grid reflects the changed error codes.
         Me.LstErrorsHeaderTableAdapter.Fill(Me.DsErrors.lstErrorsHeader)
