@@ -189,7 +189,7 @@ Public Class ImportsTests
     ''' <summary>Two secondary procedure codes and two benefit ranges: each is stored once, nothing asked.</summary>
     <Fact>
     Public Sub ImportPreAuthorisationsWritesAuthoritySupplierAndBenefitRows()
-        Dim xMem As String = "7" & Unique(7), xAuth As String = "PA" & Unique(6)
+        Dim xMem As String = "7" & Unique(7), xAuth As String = "PA" & Unique(6), xAuth2 As String = "PB" & Unique(6)
         Dim ids = AddMember(xMem, Nothing, 1, "Auth", "Ann", 0, "Main", "Ann", "Active", "8101015000081")
         Dim xml As String = "<Authorisations><Authorisation><Auth-Number>" & xAuth & "</Auth-Number><Member-Number>" & xMem & "</Member-Number>" &
             "<Dependent-Number>0</Dependent-Number><Type>Dental</Type><Status>Approved</Status><Start-Date>2024-03-01</Start-Date><End-Date>2024-09-30</End-Date>" &
@@ -197,6 +197,8 @@ Public Class ImportsTests
             "<Diagnoses><ICD-Code Type=""P"">K02.1</ICD-Code><ICD-Code Type=""S"">K03.2</ICD-Code><ICD-Code Type=""S"">K04.0</ICD-Code></Diagnoses>" &
             "<Procedures><Type>P</Type><CPT-Code>8101</CPT-Code></Procedures><Procedures><Type>S</Type><CPT-Code>8102</CPT-Code></Procedures><Procedures><Type>S</Type><CPT-Code>8103</CPT-Code></Procedures>" &
             "<Benefit-Details><Benefit><Tariff-From>8101</Tariff-From><Tariff-To>8199</Tariff-To></Benefit><Benefit><Tariff-From>8301</Tariff-From><Tariff-To>8399</Tariff-To></Benefit></Benefit-Details>" &
+            "</Authorisation><Authorisation><Auth-Number>" & xAuth2 & "</Auth-Number><Member-Number>" & xMem & "</Member-Number>" &
+            "<Dependent-Number>0</Dependent-Number><Type>Dental</Type><Status>Approved</Status><Start-Date>2024-03-01</Start-Date><End-Date>2024-09-30</End-Date>" &
             "</Authorisation></Authorisations>"
         Dim xName As String = "Auth" & Unique(7)
         Dim xZip As Byte() = File.ReadAllBytes(MakeZip(xName & ".zip", xName & ".xml", xml))
@@ -213,6 +215,8 @@ Public Class ImportsTests
         Dim add As DataTable = Table(ConClaims, "Select * from tblAuthAdd where FK_AuthorityID = @p0 order by id", auth("id"))
         Assert.Equal({"Sup|0123456|A|", "Sup|0654321|R|", "Ben|0|0|8101", "Ben|0|0|8301"},
                      add.Rows.Cast(Of DataRow).Select(Function(r) r("tType") & "|" & r("tPracNo") & "|" & r("tRole") & "|" & If(r("tType") = "Ben", r("tTariffFrom"), "")).ToArray)
+        ' The second authorisation has no suppliers or benefits of its own.
+        Assert.Equal(0, CInt(Scalar(ConClaims, "Select Count(*) from tblAuthAdd where FK_AuthorityID in (Select id from tblAuthority where tAuthNo = @p0)", xAuth2)))
         Assert.Equal(xZip, File.ReadAllBytes(RenleFen.My.MySettings.Default.strRENMEZABackupDir & xName & ".zip"))
         Assert.False(File.Exists(RenleFen.My.MySettings.Default.strRENMEZAImpDir & xName & ".zip"))
     End Sub

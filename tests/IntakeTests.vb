@@ -117,6 +117,11 @@ Public Class IntakeTests
         Assert.True(login.GroupBox1.Visible)
         Assert.Equal(0, LogCount(user, "Login"))
         login.TextBox1.Text = "second"
+        ' The retype box never had the focus, so the change button itself checks it.
+        Dialogs.Reset()
+        Click(login, "Button2_Click")
+        Assert.Equal({"The retyped password does not match the new password"}, Dialogs.Messages)
+        Assert.True(CBool(Scalar(ConSTR, "Select NewPwd from Users where name = @p0", user)))
         login.TextBox2.Text = "second"
         Click(login, "Button2_Click")
         Assert.Equal(iToothSharedCode.HashSHA1("second"), CStr(Scalar(ConSTR, "Select Pwd from Users where name = @p0", user)))
