@@ -129,6 +129,10 @@ SELECT h.id AS Headerid, h.tBatchNo, h.tClaimNo, h.tMemberNo, h.tPracticeNo, d.i
        d.tTariffCode, d.nUnits, d.tLineAmt, d.tToothNo
 FROM tblClaimHeader h INNER JOIN tblClaimDetail d ON d.FK_HeaderID = h.id
 GO
+-- The same lines under the name that CheckDup's near-match checks (codes 8 and 7) read.
+CREATE VIEW tblClaimHeaderDetails AS
+SELECT * FROM lstClaimHeaderDetails
+GO
 -- One row per claim line of a batch for the claim output file (SendClaimFile).
 CREATE VIEW lstClaimOutput AS
 SELECT d.id, h.id AS HeaderID, h.tBatchNo, h.tClaimNo, h.tMemberNo, d.tDepNo,
