@@ -78,6 +78,8 @@ Public Class ClaimsTests
         Assert.Equal({400D, 250D}, Column(det, 2))
         Assert.Equal({50D, 50D}, Column(det, 3))
         Assert.Equal(3, Scalar(ConClaims, "Select Count(*) from tblClaimDetail where FK_HeaderID = @p0", hdr.Rows(1)("id")))
+        ' The second claim's 8101 repeats the first claim's member, dependant, date and tooth at another amount.
+        Assert.Equal(7, CInt(Scalar(ConClaims, "Select bErr from tblClaimDetail where FK_HeaderID = @p0 and tTariffCode = '8101'", hdr.Rows(1)("id"))))
         Assert.Equal("Posted", Scalar(ConClaims, "Select tStatus from tblBatchSummary where tBatchNo = @p0", batch))
         Assert.Equal(2, Scalar(ConSTR, "Select Count(*) from EDIClaimInput where txtBatchNo = @p0 and txtStatus = 'Posted'", batch))
         Assert.Contains(batch, f.RichTextBox1.Text)
