@@ -98,6 +98,9 @@ Public Class ImportsTests
         Dim idC = AddMember(mC, "Topmed", xScheme, "Gone", "Peter", 0, "Main", "Peter", "Active", "6501015000083")
         Dim idR = AddMember(mR, "Topmed", xScheme, "Back", "Rita", 0, "Main", "Rita", "Left", "6801015000084")
         Dim idL = AddMember(mL, "Topmed", xScheme, "Leaver", "Lee", 0, "Main", "Lee", "Active", "6901015000085", 1, "Spouse", "Lia", "Active", "7101015000086")
+        ' Absent from the file and sorted after its last member.
+        Dim mZ As String = CStr(b)
+        AddMember(mZ, "Topmed", xScheme, "Last", "Zed", 0, "Main", "Zed", "Active", "6601015000080")
 
         Dim lines As New List(Of String)
         For Each x As String() In {New String() {mN, "0", "Nora", "New", "F", "H", "CURRENT", "7501015000087"}, New String() {mN, "1", "Ned", "New", "M", "S", "CURRENT", "7601015000088"},
@@ -122,6 +125,7 @@ Public Class ImportsTests
         Assert.Equal({"Smyth|Active", "Smyth|Active", "Smyth|Active"}, dep(mA).Rows.Cast(Of DataRow).Select(Function(r) r("tSurname") & "|" & r("tSchemeStatus")).ToArray)
         Assert.Equal("Res", hdr(mC).Rows(0)("tStatus"))
         Assert.Equal("Left", dep(mC).Rows(0)("tSchemeStatus"))
+        Assert.Equal({"Res", "Left"}, {hdr(mZ).Rows(0)("tStatus"), dep(mZ).Rows(0)("tSchemeStatus")})
         Assert.Equal({"Active", "R"}, {dep(mR).Rows(0)("tSchemeStatus"), dep(mR).Rows(0)("tFlag1")})
         Assert.Equal({"Active|", "Left|X"}, dep(mL).Rows.Cast(Of DataRow).Select(Function(r) r("tSchemeStatus") & "|" & r("tFlag1").ToString).ToArray)
         Assert.Equal(8, CInt(Scalar(ConClaims, "Select count(*) from tmpMemberList where Policy = @p0", xPolicy)))
