@@ -235,6 +235,8 @@ Public Class IntakeTests
         Assert.Equal(System.Drawing.Color.LightPink, main.tb_BatchNo.BackColor)
         Assert.Equal(0, CInt(Scalar(ConSTR, "Select Count(*) from EDIClaimInput where txtBatchNo = @p0 and txtErrCode is not null", testBatch)))
 
+        ' A recheck replaces the codes an earlier check left.
+        Sql(ConSTR, "Update EDIClaimInput set txtErrCode = '900' where txtBatchNo = @p0", testBatch)
         Dialogs.Reset()
         main.tb_BatchNo.Text = testBatch
         Click(main, "Button4_Click")
