@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 9 jobs: post claims, re-price, rules and report buttons, output files, FTP upload, modifiers and
+''' Claim jobs: post claims, re-price, rules and report buttons, output files, FTP upload, modifiers and
 ''' provider letters, each through Form1's buttons and the forms they open, on the intake's sample batch.
 ''' </summary>
 Public Class ClaimsTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs of issue 10: FTP downloads and the BHF import, the member, orthodontic and pre-authorisation imports,
+''' FTP downloads and the BHF import, the member, orthodontic and pre-authorisation imports,
 ''' the Manage Settings screens, Reporting and About, each run through the program's own handlers.
 ''' </summary>
 Public Class ImportsTests

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Security.Principal
 
 ''' <summary>
-''' Login and the EDIFACT intake jobs (issue 8), through the program's own forms and handlers.
+''' Login and the EDIFACT intake jobs, through the program's own forms and handlers.
 ''' </summary>
 Public Class IntakeTests
     Private Const MailDir As String = "/tmp/renlefen/mail"
