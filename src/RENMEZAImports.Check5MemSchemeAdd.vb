@@ -26,10 +26,8 @@ Partial Public Class RENMEZAImports
         Dim ex As IndexOutOfRangeException
         Dim xFind As String
         Dim ex1 As Exception
-        Dim dtrImportedDependancies As DataView
-        Dim x, RowCount As Integer
-        Dim xValue As String
-        Dim xMember, xNewMember As DataRowView
+        Dim x As Integer
+        Dim xNewMember As DataRowView
         Dim arlMembers As Object
         Dim tmpbuilder As SqlCommandBuilder
         Dim ex2 As Exception
@@ -148,32 +146,7 @@ Partial Public Class RENMEZAImports
                         ' The file member exists in tblMemScheme but not at the cursor, so the
                         ' cursor's member is treated as missing from the file and is resigned
                         ' along with its dependants.
-                        Console.WriteLine("Deleted - " & dtrs.Item(2) & "/" & dtrs.Item(1))
-                        arlMemTbd.Add(dtrs.Item(2))
-                        ' Columns are set by position, so this relies on the column order returned
-                        ' by Select * from tblMemScheme and tblMemDetails.
-                        dtrs.Item(7) = "(2) " & strTempFileParts(strTempFileParts.length - 1)
-                        dtrs.Item(8) = Now.ToShortDateString
-                        dtrs.Item(9) = "Res"
-                        dtrs.Item(11) = Now
-                        dtrs.Item(12) = xFund
-
-                        xValue = "FK_MemberID = " & dtrs(0)
-
-                        dtrImportedDependancies = New DataView(dtsAll.Tables("CurrentBeneficieries"), xValue, "", DataViewRowState.CurrentRows)
-
-                        RowCount = dtrImportedDependancies.Count
-
-                        For x = 0 To RowCount - 1
-
-                            xMember = dtrImportedDependancies(x)
-
-                            xMember.Item(11) = Now
-                            xMember.Item(12) = "Left"
-                            xMember.Item(19) = Now
-                            xMember.Item(20) = "iTooth Member Import"
-
-                        Next
+                        ResignMember(dtrs, arlMemTbd, strTempFileParts(strTempFileParts.length - 1), xFund, dtsAll.Tables("CurrentBeneficieries"))
                         xPos += 1
                         ' Only the current-member cursor moved, so the same file row is compared
                         ' again against the next current member.
@@ -185,31 +158,7 @@ Partial Public Class RENMEZAImports
 
         ' Current members left after the last file row are missing from the file.
         Do While xPos < dviMembers.Count
-            dtrs = dviMembers.Item(xPos)
-            Console.WriteLine("Deleted - " & dtrs.Item(2) & "/" & dtrs.Item(1))
-            arlMemTbd.Add(dtrs.Item(2))
-            dtrs.Item(7) = "(2) " & strTempFileParts(strTempFileParts.length - 1)
-            dtrs.Item(8) = Now.ToShortDateString
-            dtrs.Item(9) = "Res"
-            dtrs.Item(11) = Now
-            dtrs.Item(12) = xFund
-
-            xValue = "FK_MemberID = " & dtrs(0)
-
-            dtrImportedDependancies = New DataView(dtsAll.Tables("CurrentBeneficieries"), xValue, "", DataViewRowState.CurrentRows)
-
-            RowCount = dtrImportedDependancies.Count
-
-            For x = 0 To RowCount - 1
-
-                xMember = dtrImportedDependancies(x)
-
-                xMember.Item(11) = Now
-                xMember.Item(12) = "Left"
-                xMember.Item(19) = Now
-                xMember.Item(20) = "iTooth Member Import"
-
-            Next
+            ResignMember(dviMembers.Item(xPos), arlMemTbd, strTempFileParts(strTempFileParts.length - 1), xFund, dtsAll.Tables("CurrentBeneficieries"))
             xPos += 1
         Loop
 
@@ -369,5 +318,42 @@ Partial Public Class RENMEZAImports
         streamSQL.Close()
         Form1.Form1_ProbarLbl2.Text = arlMemNTbd.Count & " New Main Members"
         Form1.Form1_ProbarLbl2.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Marks a current member missing from the file as resigned, and its dependants in
+    ''' xDependants as left.
+    ''' </summary>
+    Private Shared Sub ResignMember(ByVal dtrs As DataRowView, ByVal arlMemTbd As ArrayList, ByVal xFileName As String, ByVal xFund As String, ByVal xDependants As DataTable)
+        Dim xValue As String
+        Dim dtrImportedDependancies As DataView
+        Dim x, RowCount As Integer
+        Dim xMember As DataRowView
+        Console.WriteLine("Deleted - " & dtrs.Item(2) & "/" & dtrs.Item(1))
+        arlMemTbd.Add(dtrs.Item(2))
+        ' Columns are set by position, so this relies on the column order returned
+        ' by Select * from tblMemScheme and tblMemDetails.
+        dtrs.Item(7) = "(2) " & xFileName
+        dtrs.Item(8) = Now.ToShortDateString
+        dtrs.Item(9) = "Res"
+        dtrs.Item(11) = Now
+        dtrs.Item(12) = xFund
+
+        xValue = "FK_MemberID = " & dtrs(0)
+
+        dtrImportedDependancies = New DataView(xDependants, xValue, "", DataViewRowState.CurrentRows)
+
+        RowCount = dtrImportedDependancies.Count
+
+        For x = 0 To RowCount - 1
+
+            xMember = dtrImportedDependancies(x)
+
+            xMember.Item(11) = Now
+            xMember.Item(12) = "Left"
+            xMember.Item(19) = Now
+            xMember.Item(20) = "iTooth Member Import"
+
+        Next
     End Sub
 End Class
