@@ -699,8 +699,8 @@ Public Class Form1
                             ds.Tables("ClmUpdate").Rows(0).Item("nLineAmt_Member") = CDbl(Decimal.Parse(dRow("tLineAmt"))) - dTariffAmount
                             daUpdate.Update(ds, "ClmUpdate")
                         End If
-                        ' Both scratch tables are cleared per line so that Rows(0) above always
-                        ' refers to the current detail line.
+                        ' Both scratch tables are cleared per line, here and after a failed line,
+                        ' so that Rows(0) above always refers to the current detail line.
                         ds.Tables("ClmUpdate").Clear()
                         ds.Tables("ClmErr").Clear()
                     Else
@@ -710,6 +710,8 @@ Public Class Form1
                     End If
                 Catch ex As Exception
                     MsgBox("Tariff Calculation Problem ----" & sTariffCode & ex.Message)
+                    If ds.Tables.Contains("ClmUpdate") Then ds.Tables("ClmUpdate").Clear()
+                    If ds.Tables.Contains("ClmErr") Then ds.Tables("ClmErr").Clear()
                 End Try
             Next
             Dim dres As DialogResult

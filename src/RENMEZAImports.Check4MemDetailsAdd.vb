@@ -122,10 +122,9 @@ Partial Public Class RENMEZAImports
                             Dim MemberType As String = GetMemberType(memArray(16), memArray(15))
                             Dim ds2 = New DataSet()
                             Dim tdate As String
-                            tdate = Now.ToShortDateString
-                            ' This assumes the short date is dd/MM/yyyy and swaps day and month,
-                            ' so "16/01/2012" becomes "01/16/2012". A different culture format
-                            ' gives a wrong or failing result.
+                            tdate = Now.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
+                            ' The date is written as dd/MM/yyyy whatever the culture, and day and
+                            ' month are swapped, so "16/01/2012" becomes "01/16/2012".
                             tdate = tdate.Substring(3, 2) & "/" & _
                             tdate.Substring(0, 2) & "/" & _
                             tdate.Substring(6, 4)

@@ -245,6 +245,7 @@ Partial Public Class RENMEZAImports
         For Each xFileDetail In xFile
             Try
                 UnzipFiles(xFileDetail.Name, My.Settings.strRENMEZAImpDir, My.Settings.strRENMEZAImpDir)
+                If Not IsUnzipped Then Continue For
                 XMLPath = xFileDetail.FullName
                 XMLPath = XMLPath.Replace("zip", "xml")
                 objReader = New XmlTextReader(XMLPath)

@@ -402,6 +402,7 @@ Partial Public Class RENMEZAImports
                 Try
                     'Unzip the Zip File
                     Call UnzipFiles(fi.Name, My.Settings.strRENMEZAImpDir, My.Settings.strRENMEZAImpDir)
+                    If Not IsUnzipped Then Continue For
 
                     'Load the xml Data
 

@@ -222,6 +222,7 @@ Partial Public Class ReadEDIFACT
             daClaimLines.Update(LineDS.Tables("ClaimLines"))
         Catch Ex As System.Exception
             MsgBox("Claim EDI Lines Batch Update Issue ---- " & Ex.Message)
+            Throw
         End Try
 
         daClaimLines.Dispose()

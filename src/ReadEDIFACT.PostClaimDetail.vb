@@ -70,10 +70,11 @@ Partial Public Class ReadEDIFACT
                 intNumOfTeeth = ds.Tables("EDILines").Rows(y).Item("dNoofUnits") / 100
             End If
 
-            ' A count below 1 falls into the split branch, where the loop runs zero times. Such a
-            ' line produces no detail rows and adds nothing to the claim total.
+            ' A count below 1 is taken as one, so the line keeps its single detail row and its
+            ' amount in the claim total; the split loop below would run zero times.
             If intNumOfTeeth < 1 Then
                 strtemp = "X"
+                intNumOfTeeth = 1
             End If
             If intNumOfTeeth = 1 Then
                 newClaimDetailRow = ds.Tables("ClaimDetails").NewRow
@@ -108,14 +109,14 @@ Partial Public Class ReadEDIFACT
                 If varDepInfo Is Nothing Then
                     newClaimDetailRow.Item("tDepName") = ds.Tables("EDILines").Rows(y).Item("RFF_PatName")
                     newClaimDetailRow.Item("dDepBirthDate") = dteDepBirthDate
-                    ' DateDiff by year counts calendar-year boundaries, not completed years. Born
-                    ' 31 Dec 2010 with service on 1 Jan 2011 gives an age of 1.
-                    newClaimDetailRow.Item("nDepAge") = DateDiff(DateInterval.Year, dteDepBirthDate, ds.Tables("EDILines").Rows(y).Item("DTM_ServiceDate"))
+                    ' The age is in completed years. Born 31 Dec 2010 with service on 1 Jan 2011
+                    ' gives an age of 0.
+                    newClaimDetailRow.Item("nDepAge") = AgeOnDate(dteDepBirthDate, ds.Tables("EDILines").Rows(y).Item("DTM_ServiceDate"))
                     newClaimDetailRow.Item("tDepNo") = strDepNo
                 Else
                     newClaimDetailRow.Item("tDepName") = varDepInfo(2)
                     newClaimDetailRow.Item("dDepBirthDate") = varDepInfo(1)
-                    newClaimDetailRow.Item("nDepAge") = DateDiff(DateInterval.Year, varDepInfo(1), ds.Tables("EDILines").Rows(y).Item("DTM_ServiceDate"))
+                    newClaimDetailRow.Item("nDepAge") = AgeOnDate(varDepInfo(1), ds.Tables("EDILines").Rows(y).Item("DTM_ServiceDate"))
                     newClaimDetailRow.Item("tDepNo") = varDepInfo(3)
 
                 End If
@@ -283,12 +284,12 @@ Partial Public Class ReadEDIFACT
                     If varDepInfo Is Nothing Then
                         newClaimDetailRow.Item("tDepName") = ds.Tables("EDILines").Rows(y).Item("RFF_PatName")
                         newClaimDetailRow.Item("dDepBirthDate") = dteDepBirthDate
-                        newClaimDetailRow.Item("nDepAge") = DateDiff(DateInterval.Year, dteDepBirthDate, ds.Tables("EDILines").Rows(y).Item("DTM_ServiceDate"))
+                        newClaimDetailRow.Item("nDepAge") = AgeOnDate(dteDepBirthDate, ds.Tables("EDILines").Rows(y).Item("DTM_ServiceDate"))
                         newClaimDetailRow.Item("tDepNo") = strDepNo
                     Else
                         newClaimDetailRow.Item("tDepName") = varDepInfo(2)
                         newClaimDetailRow.Item("dDepBirthDate") = varDepInfo(1)
-                        newClaimDetailRow.Item("nDepAge") = DateDiff(DateInterval.Year, varDepInfo(1), ds.Tables("EDILines").Rows(y).Item("DTM_ServiceDate"))
+                        newClaimDetailRow.Item("nDepAge") = AgeOnDate(varDepInfo(1), ds.Tables("EDILines").Rows(y).Item("DTM_ServiceDate"))
                         newClaimDetailRow.Item("tDepNo") = varDepInfo(3)
 
                     End If
@@ -462,5 +463,11 @@ Partial Public Class ReadEDIFACT
         ds.Dispose()
 
     End Sub
+
+    ''' <summary>Completed years of age on the service date.</summary>
+    Private Shared Function AgeOnDate(ByVal xBirthDate As Date, ByVal xServiceDate As Date) As Integer
+        AgeOnDate = DateDiff(DateInterval.Year, xBirthDate, xServiceDate)
+        If xBirthDate.AddYears(AgeOnDate) > xServiceDate Then AgeOnDate -= 1
+    End Function
 
 End Class

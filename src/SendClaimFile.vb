@@ -316,12 +316,13 @@ Public Class SendClaimFile
 
         Catch ex As ZipException
             MsgBox(ex.Message, , Form1.Text)
+            Exit Sub
         End Try
 
         '' To avoid the zipped file being locked by the Zip process When zipped and moved straight away
         Try
-            ' Zip and backup errors are only shown to the user. Logging, closing and queuing still
-            ' run after them.
+            ' A zip error stops above; a backup error is only shown to the user. Logging, closing
+            ' and queuing still run after it.
             frmStartClaimOutput.Move2Backup(xFileName)
         Catch ex As Exception
             MsgBox(ex.Message, , Form1.Text)

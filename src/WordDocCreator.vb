@@ -58,14 +58,15 @@ Partial Public Class WordDocCreator
             xDa3.Fill(xDs, "DetInfo")
             Dim xProvArr As New ArrayList
             Dim xTableLoop As Integer
-            ' Null columns are skipped, which shifts later positions. xProvArr(2) is nPracNo only
-            ' when tTitle and NameofPractice are both non-null.
+            ' Null columns are skipped, which shifts later positions, so the practice number is
+            ' found by its value.
             For xTableLoop = 0 To xDs.Tables("ProvInfo").Columns.Count - 1
                 If IsDBNull(xDs.Tables("ProvInfo").Rows(0).Item(xTableLoop)) = False Then
                     xProvArr.Add(xDs.Tables("ProvInfo").Rows(0).Item(xTableLoop))
                 End If
             Next
-            xProvArr(2) = "Practice Number: " & xProvArr(2)
+            Dim xPracIdx As Integer = xProvArr.IndexOf(xDs.Tables("ProvInfo").Rows(0).Item("nPracNo"))
+            xProvArr(xPracIdx) = "Practice Number: " & xProvArr(xPracIdx)
             Dim XClaimRowArr As New ArrayList
             Dim xDateReceive As String
             ' GetBatchDateReceive returns 0 when the batch is missing or the query fails.
@@ -161,6 +162,8 @@ Partial Public Class WordDocCreator
             End If
         Catch ex As Exception
             Return 0
+        Finally
+            batchCon.Close()
         End Try
     End Function
 
@@ -242,7 +245,8 @@ Partial Public Class WordDocCreator
                     xProvArr.Add(xDs.Tables("ProvInfo").Rows(0).Item(xTableLoop))
                 End If
             Next
-            xProvArr(2) = "Practice Number: " & xProvArr(2)
+            Dim xPracIdx As Integer = xProvArr.IndexOf(xDs.Tables("ProvInfo").Rows(0).Item("nPracNo"))
+            xProvArr(xPracIdx) = "Practice Number: " & xProvArr(xPracIdx)
             Dim XClaimRowArr As New ArrayList
             Dim xDateReceive As String
             xDateReceive = GetBatchDateReceive(xDs.Tables("ClaimInfo").Rows(0).Item("tBatchNo"))

@@ -67,16 +67,21 @@ Public Class ClaimsTests
 
     <Fact>
     Public Sub GetErrorLogToClaims_PostsHeaderThroughProcedureAndPricedLines()
-        Dim batch As String = PostBatch()
+        Dim batch As String = LoadBatch()
+        ' A lab line with no whole unit, and a patient whose birthday falls the day after the service date.
+        Sql(ConSTR, "Update tblEDILineItems set dNoofUnits = 0 where id = (Select Max(id) from tblEDILineItems where txtBatchNo = @p0 and tTariffCode = '8099')", batch)
+        Sql(ConSTR, "Update tblEDILineItems set RFF_BirthDate = @p1 where txtBatchNo = @p0", batch, EdiSample.ServiceDate.AddDays(1).AddYears(-32).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
+        Click(f, "Button3_Click")
         Dim hdr As DataTable = Table(ConClaims, "Select id, tClaimNo, tMemberNo, tPracticeNo, nTotAmt, tStatus from tblClaimHeader where tBatchNo = @p0 order by id", batch)
         Assert.Equal(2, hdr.Rows.Count)
         Assert.Equal({prac, prac}, Column(hdr, 3))
         Assert.Equal(750D, CDec(hdr.Rows(0)("nTotAmt")))
         Assert.Equal(CDec(Scalar(ConClaims, "Select Sum(tLineAmt) from tblClaimDetail where FK_HeaderID = @p0", hdr.Rows(1)("id"))), CDec(hdr.Rows(1)("nTotAmt")))
-        Dim det As DataTable = Table(ConClaims, "Select tTariffCode, tLineAmt, nLineAmt_Benefit, nLineAmt_Member, nUnits from tblClaimDetail where FK_HeaderID = @p0 order by nLineNo", hdr.Rows(0)("id"))
+        Dim det As DataTable = Table(ConClaims, "Select tTariffCode, tLineAmt, nLineAmt_Benefit, nLineAmt_Member, nUnits, nDepAge from tblClaimDetail where FK_HeaderID = @p0 order by nLineNo", hdr.Rows(0)("id"))
         Assert.Equal({"8101", "8102"}, Column(det))
         Assert.Equal({400D, 250D}, Column(det, 2))
         Assert.Equal({50D, 50D}, Column(det, 3))
+        Assert.Equal({31, 31}, Column(det, 5).Select(Function(a) CInt(a)))
         Assert.Equal(3, Scalar(ConClaims, "Select Count(*) from tblClaimDetail where FK_HeaderID = @p0", hdr.Rows(1)("id")))
         ' The second claim's 8101 repeats the first claim's member, dependant, date and tooth at another amount.
         Assert.Equal(7, CInt(Scalar(ConClaims, "Select bErr from tblClaimDetail where FK_HeaderID = @p0 and tTariffCode = '8101'", hdr.Rows(1)("id"))))
@@ -98,6 +103,13 @@ Public Class ClaimsTests
         Assert.Equal({"Do you want to do clinical rules Yes/No", "Do you want to do scheme rules Yes/No"}, Dialogs.Messages)
         Assert.Equal({380D, 250D}, Column(Table(ConClaims, "Select nLineAmt_Benefit from tblClaimDetail where id in (@p0, @p1) order by id", ids.Rows(0)(0), ids.Rows(1)(0))))
         Assert.Equal(70D, CDec(Scalar(ConClaims, "Select nLineAmt_Member from tblClaimDetail where id = @p0", ids.Rows(0)(0))))
+        ' The first claim's practice is not found now: its lines fail, and the next claim's prices stay on its own lines.
+        Sql(ConClaims, "Update tblClaimHeader set tTreatingPracNo = @p1 where id = @p0", ids.Rows(0)(1), "9" & key)
+        Sql(ConClaims, "Delete from tblClaimErr where FK_ClaimDetailID = @p0", ids.Rows(1)(0))
+        Dialogs.Reset(DialogResult.OK, DialogResult.OK, DialogResult.No, DialogResult.No)
+        Click(f, "Button10_Click")
+        Assert.StartsWith("Tariff Calculation Problem", Dialogs.Messages(1))
+        Assert.Equal({380D, 250D}, Column(Table(ConClaims, "Select nLineAmt_Benefit from tblClaimDetail where id in (@p0, @p1) order by id", ids.Rows(0)(0), ids.Rows(1)(0))))
         f.tb_BatchNo.Text = "2019/0-X" & key
         Click(f, "Button10_Click")
         Assert.Equal("No records found for batch " & f.tb_BatchNo.Text, Dialogs.Messages.Last)
@@ -148,6 +160,15 @@ Public Class ClaimsTests
         Sql(ConClaims, "Insert into tblBatchSummary (tBatchNo, tStatus) Values (@p0, 'Posted')", empty)
         Click(f, "Button5_Click")
         Dim fm = OpenForm(Of RenleFen.frmMove2FTP)()
+        fm.ListBox1.SetSelected(fm.ListBox1.Items.IndexOf(batch), True)
+        Click(fm, "Button3_Click")
+        ' A zip that cannot be written stops the batch before its backup, log and closing.
+        Directory.CreateDirectory(S.strClaimDir & OutputName() & ".zip")
+        Click(fm, "Button1_Click")
+        Directory.Delete(S.strClaimDir & OutputName() & ".zip")
+        Assert.Equal("Bad Directory", Dialogs.Messages.Last)
+        Assert.False(File.Exists(S.strClaimBackup & OutputName() & ".dat"))
+        Assert.Equal("Posted", Scalar(ConClaims, "Select tStatus from tblBatchSummary where tBatchNo = @p0", batch))
         fm.ListBox1.SetSelected(fm.ListBox1.Items.IndexOf(batch), True)
         Click(fm, "Button3_Click")
         Click(fm, "Button1_Click")

@@ -175,10 +175,15 @@ Public Class ImportsTests
         MakeZip(xName & ".zip", xName & ".xml", xml)
         ' A session in which Import Members has not run.
         RenleFen.RENMEZAImports.dsLogon.Tables.Clear()
+        ' A zip that cannot be read is shown and left in place; the other file is still imported.
+        Dim xBad As String = RenleFen.My.MySettings.Default.strRENMEZAImpDir & "ORTHO" & Unique(6) & ".zip"
+        File.WriteAllText(xBad, "not a zip")
 
         Click(RenleFen.My.MyProject.Forms.Form1, "Button9_Click")
 
-        Assert.Empty(Dialogs.Messages)
+        Assert.True(File.Exists(xBad))
+        File.Delete(xBad)
+        Assert.Equal({"Cannot read that as a ZipFile"}, Dialogs.Messages)
         Dim rows As DataTable = Table(ConClaims, "Select * from tblMemOrthodontics where tAuth = @p0 order by tTariff", xAgree)
         Assert.Equal({"8840", "8841"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("tTariff"))).ToArray)
         Assert.Equal({ids(0), ids(1), 20, 0}, {CInt(rows.Rows(0)("FK_MemberID")), CInt(rows.Rows(0)("FK_DependantID")), CInt(rows.Rows(0)("nNoPayments")), CInt(rows.Rows(1)("nNoPayments"))})
@@ -208,10 +213,15 @@ Public Class ImportsTests
         Dim xZip As Byte() = File.ReadAllBytes(MakeZip(xName & ".zip", xName & ".xml", xml))
         ' A file of that name was imported before.
         File.WriteAllText(RenleFen.My.MySettings.Default.strRENMEZABackupDir & xName & ".zip", "earlier file")
+        ' A zip that cannot be read is shown and left in place; the other file is still imported.
+        Dim xBad As String = RenleFen.My.MySettings.Default.strRENMEZAImpDir & "Auth" & Unique(7) & ".zip"
+        File.WriteAllText(xBad, "not a zip")
 
         Click(RenleFen.My.MyProject.Forms.Form1, "Button13_Click")
 
-        Assert.Empty(Dialogs.Messages)
+        Assert.True(File.Exists(xBad))
+        File.Delete(xBad)
+        Assert.Equal({"Cannot read that as a ZipFile"}, Dialogs.Messages)
         Dim auth As DataRow = Table(ConClaims, "Select * from tblAuthority where tAuthNo = @p0", xAuth).Rows(0)
         Assert.Equal({ids(0), ids(1)}, {CInt(auth("FK_MemberID")), CInt(auth("FK_DependantID"))})
         Assert.Equal({"0123456", "0654321", "K02.1", "K03.2", "K04.0", "8101", "8102", "8103", "Approved"},
